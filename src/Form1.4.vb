@@ -8,7 +8,7 @@ Partial Public Class Form1
     '  Form 1 Load Event
     '
     '**************************************
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Fills every tab from the game's files when the form opens. Each section has its own Try
         ' with an empty Catch, so a failing read skips only the rest of that section and leaves
         ' its remaining controls at their designer state.

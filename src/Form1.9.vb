@@ -95,28 +95,28 @@ Partial Public Class Form1
                 ' follow its own read before the next read overwrites them. Each group has its own
                 ' Try: a throw skips only the rest of that group, leaving those controls with
                 ' their earlier values, and the next group still loads.
-                ReaderInfo(dWidth)
-                tb_Width.Text = rKeyOut
-                ReaderInfo(dHeight)
-                tb_Height.Text = rKeyOut
-                ReaderInfo(dFOV)
-                tb_FOV.Text = rKeyOut
-                ReadCBInfo(dFullscreen)
-                cb_FullScreen.CheckState = rcbOut
-                ReadCBInfo(dVSync)
-                cb_VSync.CheckState = rcbOut
-                ReaderSSInfo(dYourSurroundSound)
-                cmb_YourSoundSystem.Text = rKeyOut
+                RInfo.ReaderInfo(dWidth)
+                tb_Width.Text = RInfo.rKeyOut
+                RInfo.ReaderInfo(dHeight)
+                tb_Height.Text = RInfo.rKeyOut
+                RInfo.ReaderInfo(dFOV)
+                tb_FOV.Text = RInfo.rKeyOut
+                RInfo.ReadCBInfo(dFullscreen)
+                cb_FullScreen.CheckState = RInfo.rcbOut
+                RInfo.ReadCBInfo(dVSync)
+                cb_VSync.CheckState = RInfo.rcbOut
+                RInfo.ReaderSSInfo(dYourSurroundSound)
+                cmb_YourSoundSystem.Text = RInfo.rKeyOut
                 ' The check state is loaded from the file even when the 5.1 branch has disabled
                 ' this box.
-                ReadCBInfo(dStereoMode)
-                cb_StereoMode.CheckState = rcbOut
-                ReadTBarInfo(dDialogueVolume)
+                RInfo.ReadCBInfo(dStereoMode)
+                cb_StereoMode.CheckState = RInfo.rcbOut
+                RInfo.ReadTBarInfo(dDialogueVolume)
                 ' Setting a TrackBar Value outside its Minimum to Maximum range throws. That ends
                 ' this group, so Music Volume would be skipped as well.
-                tbar_DialogueVolume.Value = rKeyOut
-                ReadTBarInfo(dMusicVolume)
-                tbar_MusicVolume.Value = rKeyOut
+                tbar_DialogueVolume.Value = RInfo.rKeyOut
+                RInfo.ReadTBarInfo(dMusicVolume)
+                tbar_MusicVolume.Value = RInfo.rKeyOut
             Catch ex As Exception
 
             End Try
@@ -124,365 +124,365 @@ Partial Public Class Form1
             Try
                 ' The graphics reads use several different readers, but all return through rKeyOut
                 ' or rcbOut. A throw here leaves every later graphics control unchanged.
-                ReadCMBInfo(dTextureQuality)
-                cmb_Texture.Text = rKeyOut
-                ReadCMBInfo(dShadowQuality)
-                cmb_Shadow.Text = rKeyOut
-                ReadCMBInfo(dEffectsQuality)
-                cmb_Effects.Text = rKeyOut
-                ReadCMBInfo(dMeshQuality)
-                cmb_Mesh.Text = rKeyOut
-                ReadCMBInfo(dTerrainQuality)
-                cmb_Terrain.Text = rKeyOut
-                ReadCMBInfo(dUndergrowthQuality)
-                cmb_Undergrowth.Text = rKeyOut
-                ReadAADInfo(dAntiAliasingDeferred)
-                cmb_AntiAliasingDeferred.Text = rKeyOut
-                ReaderAAPInfo(dAntiAliasingPost)
-                cmb_AntiAliasingPost.Text = rKeyOut
-                ReadCBInfo(dMotionBlurEnabled)
-                cb_MotionBlur.CheckState = rcbOut
-                ReaderAFInfo(dAnisotropicFilter)
-                cmb_AnisotropicFilter.Text = rKeyOut
-                ReaderOCInfo(dAmbientOcclusion)
-                cmb_AmbientOcclusion.Text = rKeyOut
-                ReadCBInfo(dTransparentShadows)
-                cb_TransparentShadows.CheckState = rcbOut
-                ReadCBInfo(dEnlighten)
-                cb_Enlighten.CheckState = rcbOut
-                ReaderOGQInfo(dOverallGraphicsQuality)
-                cmb_OverallGraphicsQuality.Text = rKeyOut
+                RInfo.ReadCMBInfo(dTextureQuality)
+                cmb_Texture.Text = RInfo.rKeyOut
+                RInfo.ReadCMBInfo(dShadowQuality)
+                cmb_Shadow.Text = RInfo.rKeyOut
+                RInfo.ReadCMBInfo(dEffectsQuality)
+                cmb_Effects.Text = RInfo.rKeyOut
+                RInfo.ReadCMBInfo(dMeshQuality)
+                cmb_Mesh.Text = RInfo.rKeyOut
+                RInfo.ReadCMBInfo(dTerrainQuality)
+                cmb_Terrain.Text = RInfo.rKeyOut
+                RInfo.ReadCMBInfo(dUndergrowthQuality)
+                cmb_Undergrowth.Text = RInfo.rKeyOut
+                RInfo.ReadAADInfo(dAntiAliasingDeferred)
+                cmb_AntiAliasingDeferred.Text = RInfo.rKeyOut
+                RInfo.ReaderAAPInfo(dAntiAliasingPost)
+                cmb_AntiAliasingPost.Text = RInfo.rKeyOut
+                RInfo.ReadCBInfo(dMotionBlurEnabled)
+                cb_MotionBlur.CheckState = RInfo.rcbOut
+                RInfo.ReaderAFInfo(dAnisotropicFilter)
+                cmb_AnisotropicFilter.Text = RInfo.rKeyOut
+                RInfo.ReaderOCInfo(dAmbientOcclusion)
+                cmb_AmbientOcclusion.Text = RInfo.rKeyOut
+                RInfo.ReadCBInfo(dTransparentShadows)
+                cb_TransparentShadows.CheckState = RInfo.rcbOut
+                RInfo.ReadCBInfo(dEnlighten)
+                cb_Enlighten.CheckState = RInfo.rcbOut
+                RInfo.ReaderOGQInfo(dOverallGraphicsQuality)
+                cmb_OverallGraphicsQuality.Text = RInfo.rKeyOut
             Catch ex As Exception
 
             End Try
 
             Try
-                ReadCBInfo(dMouseRawInput)
-                cb_MouseRawInput.CheckState = rcbOut
-                ReadCBInfo(dHoldButtonToZoom)
-                cb_HoldButtonToZoom.CheckState = rcbOut
-                ReadCBInfo(dVibration)
-                cb_Vibration.CheckState = rcbOut
-                ReadTBar2Info(dJoyStickSensitivity)
+                RInfo.ReadCBInfo(dMouseRawInput)
+                cb_MouseRawInput.CheckState = RInfo.rcbOut
+                RInfo.ReadCBInfo(dHoldButtonToZoom)
+                cb_HoldButtonToZoom.CheckState = RInfo.rcbOut
+                RInfo.ReadCBInfo(dVibration)
+                cb_Vibration.CheckState = RInfo.rcbOut
+                RInfo.ReadTBar2Info(dJoyStickSensitivity)
                 ' A throw on this track bar skips Brightness, Contrast and Dead Zone, which follow
                 ' in the same group.
-                tbar_JoystickSensitivity.Value = rKeyOut
-                ReadTBarInfo(dBrightness)
-                tbar_Brightness.Value = rKeyOut
-                ReadTBarInfo(dContrast)
-                tbar_Contrast.Value = rKeyOut
-                ReadTBarInfo(dDeadZone)
-                tbar_DeadZone.Value = rKeyOut
+                tbar_JoystickSensitivity.Value = RInfo.rKeyOut
+                RInfo.ReadTBarInfo(dBrightness)
+                tbar_Brightness.Value = RInfo.rKeyOut
+                RInfo.ReadTBarInfo(dContrast)
+                tbar_Contrast.Value = RInfo.rKeyOut
+                RInfo.ReadTBarInfo(dDeadZone)
+                tbar_DeadZone.Value = RInfo.rKeyOut
             Catch ex As Exception
 
             End Try
 
             Try
-                ReadTBarInfo(dMouseSensitivity)
+                RInfo.ReadTBarInfo(dMouseSensitivity)
                 ' If Mouse Sensitivity throws, the vertical look settings and vehicle sensitivity
                 ' below are skipped too.
-                tbar_MouseSensitivity.Value = rKeyOut
-                ReadCBInfo(dVerticalLook)
-                cb_VerticalLook.CheckState = rcbOut
-                ReadCBInfo(dVerticalFlight)
-                cb_VerticalFlight.CheckState = rcbOut
-                ReadTBarInfo(dMouseSensitivityVehicle)
-                tbar_MouseSensitivityVehicle.Value = rKeyOut
+                tbar_MouseSensitivity.Value = RInfo.rKeyOut
+                RInfo.ReadCBInfo(dVerticalLook)
+                cb_VerticalLook.CheckState = RInfo.rcbOut
+                RInfo.ReadCBInfo(dVerticalFlight)
+                cb_VerticalFlight.CheckState = RInfo.rcbOut
+                RInfo.ReadTBarInfo(dMouseSensitivityVehicle)
+                tbar_MouseSensitivityVehicle.Value = RInfo.rKeyOut
             Catch ex As Exception
 
             End Try
 
             Try
                 ' Controls Keyboard.
-                ReadKBInfo(kForward)
+                RInfo.ReadKBInfo(kForward)
                 ' Each default below applies only when isThere is False right after the read, and
                 ' it overrides whatever rKeyOut held. The default is placed in the box only; this
                 ' handler never writes it to the file.
-                tb_KForward.Text = rKeyOut
-                If isThere = False Then
+                tb_KForward.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_KForward.Text = "W"
                 Else
                 End If
-                ReadKBInfo(kBackward)
-                tb_kBackward.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kBackward)
+                tb_kBackward.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kBackward.Text = "S"
                 Else
                 End If
-                ReadKBInfo(kRight)
-                tb_kRight.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kRight)
+                tb_kRight.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kRight.Text = "D"
                 Else
                 End If
-                ReadKBInfo(kLeft)
-                tb_kLeft.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kLeft)
+                tb_kLeft.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kLeft.Text = "A"
                 Else
                 End If
-                ReadKBInfo(kLookUp)
+                RInfo.ReadKBInfo(kLookUp)
                 ' The look keys have no default, so the box takes rKeyOut exactly as the reader
                 ' left it.
-                tb_kLookup.Text = rKeyOut
-                ReadKBInfo(kLookDown)
-                tb_kLookdown.Text = rKeyOut
-                ReadKBInfo(kLookRight)
-                tb_kLookRight.Text = rKeyOut
-                ReadKBInfo(kLookLeft)
-                tb_kLookLeft.Text = rKeyOut
+                tb_kLookup.Text = RInfo.rKeyOut
+                RInfo.ReadKBInfo(kLookDown)
+                tb_kLookdown.Text = RInfo.rKeyOut
+                RInfo.ReadKBInfo(kLookRight)
+                tb_kLookRight.Text = RInfo.rKeyOut
+                RInfo.ReadKBInfo(kLookLeft)
+                tb_kLookLeft.Text = RInfo.rKeyOut
 
                 'Jump
-                ReadKBInfo(kJump)
-                tb_kJump.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kJump)
+                tb_kJump.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kJump.Text = "SPACE"
                 Else
                 End If
 
                 'Parachute
-                ReadKBInfo(kParachute)
-                tb_kParachute.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kParachute)
+                tb_kParachute.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kParachute.Text = "SPACE"
                 Else
                 End If
 
                 'SprintHold
-                ReadKBInfo(kSprintHold)
-                tb_kSprintHold.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kSprintHold)
+                tb_kSprintHold.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kSprintHold.Text = "LSHIFT"
                 Else
                 End If
 
                 'SteadyScope
-                ReadKBInfo(kSteadyScope)
-                tb_kSteadyScope.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kSteadyScope)
+                tb_kSteadyScope.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kSteadyScope.Text = "LSHIFT"
                 Else
                 End If
 
                 'Crouch Hold
-                ReadKBInfo(kCrouchHold)
-                tb_kCrouchHold.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kCrouchHold)
+                tb_kCrouchHold.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kCrouchHold.Text = "LCTRL"
                 Else
                 End If
 
                 'Crouch Toggle
-                ReadKBInfo(kCrouchToggle)
-                tb_kCrouchToggle.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kCrouchToggle)
+                tb_kCrouchToggle.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kCrouchToggle.Text = "X"
                 Else
                 End If
 
                 'Prone
-                ReadKBInfo(kProne)
-                tb_kProne.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kProne)
+                tb_kProne.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kProne.Text = "Z"
                 Else
                 End If
 
                 'CrouchProneHold
-                ReadKBInfo(kCrouchProneHold)
+                RInfo.ReadKBInfo(kCrouchProneHold)
                 ' Crouch/Prone Hold, Fire and Zoom have no keyboard default. Fire and Zoom get
                 ' mouse defaults in the next group instead.
-                tb_kCrouchPronehold.Text = rKeyOut
+                tb_kCrouchPronehold.Text = RInfo.rKeyOut
 
-                ReadKBInfo(kFire)
-                tb_kFire.Text = rKeyOut
+                RInfo.ReadKBInfo(kFire)
+                tb_kFire.Text = RInfo.rKeyOut
 
-                ReadKBInfo(kZoom)
-                tb_kZoom.Text = rKeyOut
+                RInfo.ReadKBInfo(kZoom)
+                tb_kZoom.Text = RInfo.rKeyOut
 
                 'Reload
-                ReadKBInfo(kReload)
-                tb_kReload.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kReload)
+                tb_kReload.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kReload.Text = "R"
                 Else
                 End If
 
-                ReadKBInfo(kSwitchInventoryUp)
-                tb_kSwitchInventoryUp.Text = rKeyOut
-                ReadKBInfo(kSwitchInventoryDown)
-                tb_kSwitchInventoryDown.Text = rKeyOut
+                RInfo.ReadKBInfo(kSwitchInventoryUp)
+                tb_kSwitchInventoryUp.Text = RInfo.rKeyOut
+                RInfo.ReadKBInfo(kSwitchInventoryDown)
+                tb_kSwitchInventoryDown.Text = RInfo.rKeyOut
 
                 'Select Primary Weapon
-                ReadKBInfo(kSelectPrimaryWeapon)
-                tb_kSelectPrimaryWeapon.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kSelectPrimaryWeapon)
+                tb_kSelectPrimaryWeapon.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kSelectPrimaryWeapon.Text = "1"
                 Else
                 End If
 
                 'Select Secondary Weapon
-                ReadKBInfo(kSelectSecondaryWeapon)
-                tb_kSelectSecondaryWeapon.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kSelectSecondaryWeapon)
+                tb_kSelectSecondaryWeapon.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kSelectSecondaryWeapon.Text = "2"
                 Else
                 End If
 
                 'Select Underslung Weapon
-                ReadKBInfo(kSelectUnderslungWeapon)
-                tb_kSelectUnderslungWeapon.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kSelectUnderslungWeapon)
+                tb_kSelectUnderslungWeapon.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kSelectUnderslungWeapon.Text = "3"
                 Else
                 End If
 
                 'Select Gadget 1
-                ReadKBInfo(kSelectGadget1)
-                tb_kSelectGadget1.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kSelectGadget1)
+                tb_kSelectGadget1.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     ' Gadget 1 falls back to "3" here.
                     tb_kSelectGadget1.Text = "3"
                 Else
                 End If
 
                 'Select Gadget 2
-                ReadKBInfo(kSelectGadget2)
-                tb_kSelectGadget2.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kSelectGadget2)
+                tb_kSelectGadget2.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kSelectGadget2.Text = "4"
                 Else
                 End If
 
                 'Select Grenade
-                ReadKBInfo(kSelectGrenade)
-                tb_kSelectGrenade.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kSelectGrenade)
+                tb_kSelectGrenade.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kSelectGrenade.Text = "5"
                 Else
                 End If
 
                 'Select Knife
-                ReadKBInfo(kSelectKnife)
-                tb_kSelectKnife.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kSelectKnife)
+                tb_kSelectKnife.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kSelectKnife.Text = "6"
                 Else
                 End If
 
                 'Melee Attack
-                ReadKBInfo(kMeleeAttack)
-                tb_kMeleeAttack.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kMeleeAttack)
+                tb_kMeleeAttack.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kMeleeAttack.Text = "F"
                 Else
                 End If
 
                 'Throw Grenade
-                ReadKBInfo(kThrowGrenade)
-                tb_kThrowGrenade.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kThrowGrenade)
+                tb_kThrowGrenade.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kThrowGrenade.Text = "G"
                 Else
                 End If
 
                 'Cycle Fire Mode
-                ReadKBInfo(kCycleFireMode)
-                tb_kCycleFiremode.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kCycleFireMode)
+                tb_kCycleFiremode.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kCycleFiremode.Text = "V"
                 Else
                 End If
 
                 'Toggle Weapon Light
-                ReadKBInfo(kToggleWeaponLight)
-                tb_kToggleWeaponLight.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kToggleWeaponLight)
+                tb_kToggleWeaponLight.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kToggleWeaponLight.Text = "T"
                 Else
                 End If
 
                 'Toggle Primary Weapon
-                ReadKBInfo(kTogglePrimaryWeapon)
+                RInfo.ReadKBInfo(kTogglePrimaryWeapon)
                 ' The toggle bindings have no default and show rKeyOut as read.
-                tb_kTogglePrimaryWeapon.Text = rKeyOut
+                tb_kTogglePrimaryWeapon.Text = RInfo.rKeyOut
 
                 'Toggle Underslung Weapon
-                ReadKBInfo(kToggleUnderslungWeapon)
-                tb_kToggleUnderslungWeapon.Text = rKeyOut
+                RInfo.ReadKBInfo(kToggleUnderslungWeapon)
+                tb_kToggleUnderslungWeapon.Text = RInfo.rKeyOut
 
                 'Toggle gadget 1
-                ReadKBInfo(kToggleGadget1)
-                tb_kToggleGadget1.Text = rKeyOut
+                RInfo.ReadKBInfo(kToggleGadget1)
+                tb_kToggleGadget1.Text = RInfo.rKeyOut
 
                 'Toggle gadget 2
-                ReadKBInfo(kToggleGadget2)
-                tb_kToggleGadget2.Text = rKeyOut
+                RInfo.ReadKBInfo(kToggleGadget2)
+                tb_kToggleGadget2.Text = RInfo.rKeyOut
 
                 'Interact
-                ReadKBInfo(kInteract)
-                tb_kInteract.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kInteract)
+                tb_kInteract.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kInteract.Text = "E"
                 Else
                 End If
 
                 'Enter Exit Vehicle
-                ReadKBInfo(kEnterExitVehicle)
-                tb_kEnterExitVehicle.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kEnterExitVehicle)
+                tb_kEnterExitVehicle.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kEnterExitVehicle.Text = "E"
                 Else
                 End If
 
                 'Change Vehicle Seat
-                ReadKBInfo(kChangeVehicleSeat)
-                tb_kChangeVehicleSeat.Text = rKeyOut
+                RInfo.ReadKBInfo(kChangeVehicleSeat)
+                tb_kChangeVehicleSeat.Text = RInfo.rKeyOut
 
                 'Vehicle Seat 1
-                ReadKBInfo(kVehicleSeat1)
-                tb_kVehicleSeat1.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVehicleSeat1)
+                tb_kVehicleSeat1.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kVehicleSeat1.Text = "F1"
                 Else
                 End If
 
                 'Vehicle Seat 2
-                ReadKBInfo(kVehicleSeat2)
-                tb_kVehicleSeat2.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVehicleSeat2)
+                tb_kVehicleSeat2.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kVehicleSeat2.Text = "F2"
                 Else
                 End If
 
                 'Vehicle Seat 3
-                ReadKBInfo(kVehicleSeat3)
-                tb_kVehicleSeat3.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVehicleSeat3)
+                tb_kVehicleSeat3.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kVehicleSeat3.Text = "F3"
                 Else
                 End If
 
                 'Vehicle Seat 4
-                ReadKBInfo(kVehicleSeat4)
-                tb_kVehicleSeat4.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVehicleSeat4)
+                tb_kVehicleSeat4.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kVehicleSeat4.Text = "F4"
                 Else
                 End If
 
                 'Vehicle Seat 5
-                ReadKBInfo(kVehicleSeat5)
-                tb_kVehicleSeat5.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVehicleSeat5)
+                tb_kVehicleSeat5.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kVehicleSeat5.Text = "F5"
                 Else
                 End If
 
                 'Vehicle Seat 6
-                ReadKBInfo(kVehicleSeat6)
-                tb_kVehicleSeat6.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVehicleSeat6)
+                tb_kVehicleSeat6.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kVehicleSeat6.Text = "F6"
                 Else
                 End If
@@ -494,196 +494,196 @@ Partial Public Class Form1
                 ' Controls Mouse.
 
                 'Forward
-                ReadMBInfo(mForward)
+                RInfo.ReadMBInfo(mForward)
                 ' Most mouse bindings have no default. Only Fire and Zoom in this group fall back
                 ' to LMB and RMB.
-                tb_mForward.Text = rKeyOut
+                tb_mForward.Text = RInfo.rKeyOut
 
 
                 'Backward
-                ReadMBInfo(mBackward)
-                tb_mBackward.Text = rKeyOut
+                RInfo.ReadMBInfo(mBackward)
+                tb_mBackward.Text = RInfo.rKeyOut
 
                 'Right
-                ReadMBInfo(mRight)
-                tb_mRight.Text = rKeyOut
+                RInfo.ReadMBInfo(mRight)
+                tb_mRight.Text = RInfo.rKeyOut
 
                 'Left
-                ReadMBInfo(mLeft)
-                tb_mLeft.Text = rKeyOut
+                RInfo.ReadMBInfo(mLeft)
+                tb_mLeft.Text = RInfo.rKeyOut
 
                 'Look Up
-                ReadMBInfo(mLookUp)
-                tb_mLookup.Text = rKeyOut
+                RInfo.ReadMBInfo(mLookUp)
+                tb_mLookup.Text = RInfo.rKeyOut
 
                 'Look Down
-                ReadMBInfo(mLookDown)
-                tb_mLookdown.Text = rKeyOut
+                RInfo.ReadMBInfo(mLookDown)
+                tb_mLookdown.Text = RInfo.rKeyOut
 
                 'Look Right
-                ReadMBInfo(mLookRight)
-                tb_mLookRight.Text = rKeyOut
+                RInfo.ReadMBInfo(mLookRight)
+                tb_mLookRight.Text = RInfo.rKeyOut
 
                 'Look Left
-                ReadMBInfo(mLookLeft)
-                tb_mLookLeft.Text = rKeyOut
+                RInfo.ReadMBInfo(mLookLeft)
+                tb_mLookLeft.Text = RInfo.rKeyOut
 
                 'Jump
-                ReadMBInfo(mJump)
-                tb_mJump.Text = rKeyOut
+                RInfo.ReadMBInfo(mJump)
+                tb_mJump.Text = RInfo.rKeyOut
 
                 'Parachute
-                ReadMBInfo(mParachute)
-                tb_mParachute.Text = rKeyOut
+                RInfo.ReadMBInfo(mParachute)
+                tb_mParachute.Text = RInfo.rKeyOut
 
                 'SprintHold
-                ReadMBInfo(mSprintHold)
-                tb_mSprintHold.Text = rKeyOut
+                RInfo.ReadMBInfo(mSprintHold)
+                tb_mSprintHold.Text = RInfo.rKeyOut
 
                 'SteadyScope
-                ReadMBInfo(mSteadyScope)
-                tb_mSteadyScope.Text = rKeyOut
+                RInfo.ReadMBInfo(mSteadyScope)
+                tb_mSteadyScope.Text = RInfo.rKeyOut
 
                 'Crouch Hold
-                ReadMBInfo(mCrouchHold)
-                tb_mCrouchHold.Text = rKeyOut
+                RInfo.ReadMBInfo(mCrouchHold)
+                tb_mCrouchHold.Text = RInfo.rKeyOut
 
                 'Crouch Toggle
-                ReadMBInfo(mCrouchToggle)
-                tb_mCrouchToggle.Text = rKeyOut
+                RInfo.ReadMBInfo(mCrouchToggle)
+                tb_mCrouchToggle.Text = RInfo.rKeyOut
 
                 'Prone
-                ReadMBInfo(mProne)
-                tb_mProne.Text = rKeyOut
+                RInfo.ReadMBInfo(mProne)
+                tb_mProne.Text = RInfo.rKeyOut
 
                 'CrouchPronehold
-                ReadMBInfo(mCrouchProneHold)
-                tb_mCrouchPronehold.Text = rKeyOut
+                RInfo.ReadMBInfo(mCrouchProneHold)
+                tb_mCrouchPronehold.Text = RInfo.rKeyOut
 
                 'Fire
-                ReadMBInfo(mFire)
-                tb_mFire.Text = rKeyOut
+                RInfo.ReadMBInfo(mFire)
+                tb_mFire.Text = RInfo.rKeyOut
                 ' The LMB and RMB defaults only fill the boxes. The file is not changed here.
-                If isThere = False Then
+                If RInfo.isThere = False Then
                     tb_mFire.Text = "LMB"
                 Else
                 End If
 
                 'Zoom
-                ReadMBInfo(mZoom)
-                tb_mZoom.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadMBInfo(mZoom)
+                tb_mZoom.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mZoom.Text = "RMB"
                 Else
                 End If
 
                 'Reload
-                ReadMBInfo(mReload)
-                tb_mReload.Text = rKeyOut
+                RInfo.ReadMBInfo(mReload)
+                tb_mReload.Text = RInfo.rKeyOut
 
                 'Inventory Up
-                ReadMBInfo(mSwitchInventoryUp)
-                tb_mSwitchInventoryUp.Text = rKeyOut
+                RInfo.ReadMBInfo(mSwitchInventoryUp)
+                tb_mSwitchInventoryUp.Text = RInfo.rKeyOut
 
                 'Inventory Down
-                ReadMBInfo(mSwitchInventoryDown)
-                tb_mSwitchInventoryDown.Text = rKeyOut
+                RInfo.ReadMBInfo(mSwitchInventoryDown)
+                tb_mSwitchInventoryDown.Text = RInfo.rKeyOut
 
                 'select Primary Weapon
-                ReadMBInfo(mSelectPrimaryWeapon)
-                tb_mSelectPrimaryWeapon.Text = rKeyOut
+                RInfo.ReadMBInfo(mSelectPrimaryWeapon)
+                tb_mSelectPrimaryWeapon.Text = RInfo.rKeyOut
 
                 'select Secondary Weapon
-                ReadMBInfo(mSelectSecondaryWeapon)
-                tb_mSelectSecondaryWeapon.Text = rKeyOut
+                RInfo.ReadMBInfo(mSelectSecondaryWeapon)
+                tb_mSelectSecondaryWeapon.Text = RInfo.rKeyOut
 
                 'select Underslung Weapon
-                ReadMBInfo(mSelectUnderslungWeapon)
-                tb_mSelectUnderslungWeapon.Text = rKeyOut
+                RInfo.ReadMBInfo(mSelectUnderslungWeapon)
+                tb_mSelectUnderslungWeapon.Text = RInfo.rKeyOut
 
                 'select Gadget 1
-                ReadMBInfo(mSelectGadget1)
-                tb_mSelectGadget1.Text = rKeyOut
+                RInfo.ReadMBInfo(mSelectGadget1)
+                tb_mSelectGadget1.Text = RInfo.rKeyOut
 
                 'select Gadget 2
-                ReadMBInfo(mSelectGadget2)
-                tb_mSelectGadget2.Text = rKeyOut
+                RInfo.ReadMBInfo(mSelectGadget2)
+                tb_mSelectGadget2.Text = RInfo.rKeyOut
 
                 'select Grenade
-                ReadMBInfo(mSelectGrenade)
-                tb_mSelectGrenade.Text = rKeyOut
+                RInfo.ReadMBInfo(mSelectGrenade)
+                tb_mSelectGrenade.Text = RInfo.rKeyOut
 
                 'select Knife
-                ReadMBInfo(mSelectKnife)
-                tb_mSelectKnife.Text = rKeyOut
+                RInfo.ReadMBInfo(mSelectKnife)
+                tb_mSelectKnife.Text = RInfo.rKeyOut
 
                 'Melee Attack
-                ReadMBInfo(mMeleeAttack)
-                tb_mMeleeAttack.Text = rKeyOut
+                RInfo.ReadMBInfo(mMeleeAttack)
+                tb_mMeleeAttack.Text = RInfo.rKeyOut
 
                 'Throw Grenade
-                ReadMBInfo(mThrowGrenade)
-                tb_mThrowGrenade.Text = rKeyOut
+                RInfo.ReadMBInfo(mThrowGrenade)
+                tb_mThrowGrenade.Text = RInfo.rKeyOut
 
                 'Cycle Firemode
-                ReadMBInfo(mCycleFireMode)
-                tb_mCycleFiremode.Text = rKeyOut
+                RInfo.ReadMBInfo(mCycleFireMode)
+                tb_mCycleFiremode.Text = RInfo.rKeyOut
 
                 'Toggle Weapon Light
-                ReadMBInfo(mToggleWeaponLight)
-                tb_mToggleWeaponLight.Text = rKeyOut
+                RInfo.ReadMBInfo(mToggleWeaponLight)
+                tb_mToggleWeaponLight.Text = RInfo.rKeyOut
 
                 'Toggle Primary Weapon
-                ReadMBInfo(mTogglePrimaryWeapon)
-                tb_mTogglePrimaryWeapon.Text = rKeyOut
+                RInfo.ReadMBInfo(mTogglePrimaryWeapon)
+                tb_mTogglePrimaryWeapon.Text = RInfo.rKeyOut
 
                 'Toggle Underslung Weapon
-                ReadMBInfo(mToggleUnderslungWeapon)
-                tb_mToggleUnderslungWeapon.Text = rKeyOut
+                RInfo.ReadMBInfo(mToggleUnderslungWeapon)
+                tb_mToggleUnderslungWeapon.Text = RInfo.rKeyOut
 
                 'Toggle gadget 1
-                ReadMBInfo(mToggleGadget1)
-                tb_mToggleGadget1.Text = rKeyOut
+                RInfo.ReadMBInfo(mToggleGadget1)
+                tb_mToggleGadget1.Text = RInfo.rKeyOut
 
                 'Toggle gadget 2
-                ReadMBInfo(mToggleGadget2)
-                tb_mToggleGadget2.Text = rKeyOut
+                RInfo.ReadMBInfo(mToggleGadget2)
+                tb_mToggleGadget2.Text = RInfo.rKeyOut
 
                 'Interact
-                ReadMBInfo(mInteract)
-                tb_mInteract.Text = rKeyOut
+                RInfo.ReadMBInfo(mInteract)
+                tb_mInteract.Text = RInfo.rKeyOut
 
                 'Enter Exit Vehicle
-                ReadMBInfo(mEnterExitVehicle)
-                tb_mEnterExitVehicle.Text = rKeyOut
+                RInfo.ReadMBInfo(mEnterExitVehicle)
+                tb_mEnterExitVehicle.Text = RInfo.rKeyOut
 
                 'Change Vehicle Seat
-                ReadMBInfo(mChangeVehicleSeat)
-                tb_mChangeVehicleSeat.Text = rKeyOut
+                RInfo.ReadMBInfo(mChangeVehicleSeat)
+                tb_mChangeVehicleSeat.Text = RInfo.rKeyOut
 
                 'Vehicle Seat 1
-                ReadMBInfo(mVehicleSeat1)
-                tb_mVehicleSeat1.Text = rKeyOut
+                RInfo.ReadMBInfo(mVehicleSeat1)
+                tb_mVehicleSeat1.Text = RInfo.rKeyOut
 
                 'Vehicle Seat 2
-                ReadMBInfo(mVehicleSeat2)
-                tb_mVehicleSeat2.Text = rKeyOut
+                RInfo.ReadMBInfo(mVehicleSeat2)
+                tb_mVehicleSeat2.Text = RInfo.rKeyOut
 
                 'Vehicle Seat 3
-                ReadMBInfo(mVehicleSeat3)
-                tb_mVehicleSeat3.Text = rKeyOut
+                RInfo.ReadMBInfo(mVehicleSeat3)
+                tb_mVehicleSeat3.Text = RInfo.rKeyOut
 
                 'Vehicle Seat 4
-                ReadMBInfo(mVehicleSeat4)
-                tb_mVehicleSeat4.Text = rKeyOut
+                RInfo.ReadMBInfo(mVehicleSeat4)
+                tb_mVehicleSeat4.Text = RInfo.rKeyOut
 
                 'Vehicle Seat 5
-                ReadMBInfo(mVehicleSeat5)
-                tb_mVehicleSeat5.Text = rKeyOut
+                RInfo.ReadMBInfo(mVehicleSeat5)
+                tb_mVehicleSeat5.Text = RInfo.rKeyOut
 
                 'Vehicle Seat 6
-                ReadMBInfo(mVehicleSeat6)
-                tb_mVehicleSeat6.Text = rKeyOut
+                RInfo.ReadMBInfo(mVehicleSeat6)
+                tb_mVehicleSeat6.Text = RInfo.rKeyOut
             Catch ex As Exception
 
             End Try
@@ -692,195 +692,195 @@ Partial Public Class Form1
             ' vehicle seats fall back to F1 to F6.
             Try
                 'Controls Vehicle Ground Keyboard
-                ReadKBInfo(kVAccelerate)
-                tb_kVAccelerate.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVAccelerate)
+                tb_kVAccelerate.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kVAccelerate.Text = "W"
                 Else
                 End If
-                ReadKBInfo(kVBrakeReverse)
-                tb_kVBrakeReverse.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVBrakeReverse)
+                tb_kVBrakeReverse.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kVBrakeReverse.Text = "S"
                 Else
                 End If
-                ReadKBInfo(kVSteerRight)
-                tb_kVSteerRight.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVSteerRight)
+                tb_kVSteerRight.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kVSteerRight.Text = "D"
                 Else
                 End If
-                ReadKBInfo(kVSteerLeft)
-                tb_kVSteerLeft.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVSteerLeft)
+                tb_kVSteerLeft.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kVSteerLeft.Text = "A"
                 Else
                 End If
-                ReadKBInfo(kVAimUp)
-                tb_kvAimUp.Text = rKeyOut
-                ReadKBInfo(kVAimDown)
-                tb_kvAimDown.Text = rKeyOut
-                ReadKBInfo(kVAimRight)
-                tb_kvAimRight.Text = rKeyOut
-                ReadKBInfo(kVAimLeft)
-                tb_kvAimLeft.Text = rKeyOut
+                RInfo.ReadKBInfo(kVAimUp)
+                tb_kvAimUp.Text = RInfo.rKeyOut
+                RInfo.ReadKBInfo(kVAimDown)
+                tb_kvAimDown.Text = RInfo.rKeyOut
+                RInfo.ReadKBInfo(kVAimRight)
+                tb_kvAimRight.Text = RInfo.rKeyOut
+                RInfo.ReadKBInfo(kVAimLeft)
+                tb_kvAimLeft.Text = RInfo.rKeyOut
 
                 'Boost Hold
-                ReadKBInfo(kVBoostHold)
-                tb_kvBoostHold.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVBoostHold)
+                tb_kvBoostHold.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kvBoostHold.Text = "LSHIFT"
                 Else
                 End If
 
                 'Crawlspeed Hold
-                ReadKBInfo(kVCrawlspeedHold)
-                tb_kvCrawlspeedHold.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVCrawlspeedHold)
+                tb_kvCrawlspeedHold.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kvCrawlspeedHold.Text = "LCTRL"
                 Else
                 End If
 
                 'Toggle Chase Camera
-                ReadKBInfo(kVToggleChaseCamera)
-                tb_kVToggleChaseCamera.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVToggleChaseCamera)
+                tb_kVToggleChaseCamera.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kVToggleChaseCamera.Text = "C"
                 Else
                 End If
 
                 'Freelook Up
-                ReadKBInfo(kVFreeLookUp)
-                tb_kvFreelookUp.Text = rKeyOut
+                RInfo.ReadKBInfo(kVFreeLookUp)
+                tb_kvFreelookUp.Text = RInfo.rKeyOut
 
                 'Freelook Down
-                ReadKBInfo(kVFreeLookDown)
-                tb_kvFreelookDown.Text = rKeyOut
+                RInfo.ReadKBInfo(kVFreeLookDown)
+                tb_kvFreelookDown.Text = RInfo.rKeyOut
 
                 'Freelook Right
-                ReadKBInfo(kVFreeLookRight)
-                tb_kvFreelookRight.Text = rKeyOut
+                RInfo.ReadKBInfo(kVFreeLookRight)
+                tb_kvFreelookRight.Text = RInfo.rKeyOut
 
                 'Freelook Left
-                ReadKBInfo(kVFreeLookLeft)
-                tb_kVFreelookLeft.Text = rKeyOut
+                RInfo.ReadKBInfo(kVFreeLookLeft)
+                tb_kVFreelookLeft.Text = RInfo.rKeyOut
 
                 'Fire
-                ReadKBInfo(kVFire)
-                tb_kVFire.Text = rKeyOut
+                RInfo.ReadKBInfo(kVFire)
+                tb_kVFire.Text = RInfo.rKeyOut
 
                 'Zoom
-                ReadKBInfo(kVZoom)
-                tb_kVZoom.Text = rKeyOut
+                RInfo.ReadKBInfo(kVZoom)
+                tb_kVZoom.Text = RInfo.rKeyOut
 
                 'Reload
-                ReadKBInfo(kVReload)
-                tb_kVReload.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVReload)
+                tb_kVReload.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kVReload.Text = "R"
                 Else
                 End If
 
                 'Switch weapon
-                ReadKBInfo(kVSwitchWeapon)
-                tb_KVSwitchWeapon.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVSwitchWeapon)
+                tb_KVSwitchWeapon.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_KVSwitchWeapon.Text = "I"
                 Else
                 End If
 
                 'Select Primary Weapon
-                ReadKBInfo(kVSelectPrimaryWeapon)
-                tb_kVSelectPrimaryWeapon.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVSelectPrimaryWeapon)
+                tb_kVSelectPrimaryWeapon.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kVSelectPrimaryWeapon.Text = "1"
                 Else
                 End If
 
                 'Select Secondary Weapon
-                ReadKBInfo(kVSelectSecondaryWeapon)
-                tb_kVSelectSecondaryWeapon.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVSelectSecondaryWeapon)
+                tb_kVSelectSecondaryWeapon.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kVSelectSecondaryWeapon.Text = "2"
                 Else
                 End If
 
                 'Select Tertary Weapon
-                ReadKBInfo(kVSelectTertaryWeapon)
-                tb_kVSelectTertaryWeapon.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVSelectTertaryWeapon)
+                tb_kVSelectTertaryWeapon.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kVSelectTertaryWeapon.Text = "3"
                 Else
                 End If
 
                 'Fire Counter Measures
-                ReadKBInfo(kVFireCounterMeasures)
-                tb_kVFireCounterMeasures.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVFireCounterMeasures)
+                tb_kVFireCounterMeasures.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kVFireCounterMeasures.Text = "X"
                 Else
                 End If
 
                 'Interact
-                ReadKBInfo(kVInteract)
-                tb_kVInteract.Text = rKeyOut
+                RInfo.ReadKBInfo(kVInteract)
+                tb_kVInteract.Text = RInfo.rKeyOut
 
                 'Enter Exit Vehicle
-                ReadKBInfo(kVEnterExitVehicle)
-                tb_kVEnterExitVehicle.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVEnterExitVehicle)
+                tb_kVEnterExitVehicle.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kVEnterExitVehicle.Text = "E"
                 Else
                 End If
 
                 'Switch Seat
-                ReadKBInfo(kVSwitchSeat)
-                tb_kVSwitchSeat.Text = rKeyOut
+                RInfo.ReadKBInfo(kVSwitchSeat)
+                tb_kVSwitchSeat.Text = RInfo.rKeyOut
 
                 'Vehicle Seat 1
-                ReadKBInfo(kVVehicleSeat1)
-                tb_kVVehicleSeat1.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVVehicleSeat1)
+                tb_kVVehicleSeat1.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kVVehicleSeat1.Text = "F1"
                 Else
                 End If
 
                 'Vehicle Seat 2
-                ReadKBInfo(kVVehicleSeat2)
-                tb_kVVehicleSeat2.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVVehicleSeat2)
+                tb_kVVehicleSeat2.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kVVehicleSeat2.Text = "F2"
                 Else
                 End If
 
                 'Vehicle Seat 3
-                ReadKBInfo(kVVehicleSeat3)
-                tb_kVVehicleSeat3.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVVehicleSeat3)
+                tb_kVVehicleSeat3.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kVVehicleSeat3.Text = "F3"
                 Else
                 End If
 
                 'Vehicle Seat 4
-                ReadKBInfo(kVVehicleSeat4)
-                tb_kVVehicleSeat4.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVVehicleSeat4)
+                tb_kVVehicleSeat4.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kVVehicleSeat4.Text = "F4"
                 Else
                 End If
 
                 'Vehicle Seat 5
-                ReadKBInfo(kVVehicleSeat5)
-                tb_kVVehicleSeat5.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVVehicleSeat5)
+                tb_kVVehicleSeat5.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kVVehicleSeat5.Text = "F5"
                 Else
                 End If
 
                 'Vehicle Seat 6
-                ReadKBInfo(kVVehicleSeat6)
-                tb_kVVehicleSeat6.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kVVehicleSeat6)
+                tb_kVVehicleSeat6.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kVVehicleSeat6.Text = "F6"
                 Else
                 End If
@@ -893,200 +893,200 @@ Partial Public Class Form1
                 'Controls Vehicle Ground Mouse
                 'accelerate
 
-                ReadMBInfo(mVAccelerate)
-                tb_mVAccelerate.Text = rKeyOut
+                RInfo.ReadMBInfo(mVAccelerate)
+                tb_mVAccelerate.Text = RInfo.rKeyOut
 
                 ' One mouse axis drives both directions, so an axis on Accelerate is copied into
                 ' Brake/Reverse. The Brake/Reverse read just below replaces this copy, so the copy
                 ' only stays if that read throws.
-                If rKeyOut = "AXIS 0 Y" Then
+                If RInfo.rKeyOut = "AXIS 0 Y" Then
                     tb_mVBrakeReverse.Text = "AXIS 0 Y"
                 Else
                 End If
                 'Brake/Reverse
-                ReadMBInfo(mVBrakeReverse)
-                tb_mVBrakeReverse.Text = rKeyOut
+                RInfo.ReadMBInfo(mVBrakeReverse)
+                tb_mVBrakeReverse.Text = RInfo.rKeyOut
 
                 ' This check runs after both Accelerate and Brake/Reverse have been read. So when
                 ' Brake/Reverse is on "AXIS 0 Y", both boxes end up showing that axis, whatever
                 ' Accelerate held.
-                If rKeyOut = "AXIS 0 Y" Then
+                If RInfo.rKeyOut = "AXIS 0 Y" Then
                     tb_mVAccelerate.Text = "AXIS 0 Y"
                 Else
                 End If
                 'Steer Right
-                ReadMBInfo(mVSteerRight)
-                tb_mVSteerRight.Text = rKeyOut
+                RInfo.ReadMBInfo(mVSteerRight)
+                tb_mVSteerRight.Text = RInfo.rKeyOut
 
                 ' An axis on Steer Right is copied into Steer Left. The Steer Left read below
                 ' replaces it unless that read throws.
-                If rKeyOut = "AXIS 0 X" Then
+                If RInfo.rKeyOut = "AXIS 0 X" Then
                     tb_mVSteerLeft.Text = "AXIS 0 X"
                 Else
                 End If
                 'Steer Left
-                ReadMBInfo(mVSteerLeft)
-                tb_mVSteerLeft.Text = rKeyOut
+                RInfo.ReadMBInfo(mVSteerLeft)
+                tb_mVSteerLeft.Text = RInfo.rKeyOut
 
                 ' Runs after both steer reads, so when Steer Left is on "AXIS 0 X" both steer
                 ' boxes show the axis.
-                If rKeyOut = "AXIS 0 X" Then
+                If RInfo.rKeyOut = "AXIS 0 X" Then
                     tb_mVSteerRight.Text = "AXIS 0 X"
                 Else
                 End If
                 'Aim Up
-                ReadMBInfo(mVAimUp)
+                RInfo.ReadMBInfo(mVAimUp)
                 ' Ground vehicle aim and freelook get axis defaults when missing, but unlike
                 ' accelerate and steer they are never mirrored into the opposite box.
-                tb_mVAimUp.Text = rKeyOut
-                If isThere = False Then
+                tb_mVAimUp.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mVAimUp.Text = "AXIS 0 Y"
                 Else
                 End If
 
-                ReadMBInfo(mVAimDown)
-                tb_mVAimDown.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadMBInfo(mVAimDown)
+                tb_mVAimDown.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mVAimDown.Text = "AXIS 0 Y"
                 Else
                 End If
 
-                ReadMBInfo(mVAimRight)
-                tb_mVAimRight.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadMBInfo(mVAimRight)
+                tb_mVAimRight.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mVAimRight.Text = "AXIS 0 X"
                 Else
                 End If
 
-                ReadMBInfo(mVAimLeft)
-                tb_mVAimLeft.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadMBInfo(mVAimLeft)
+                tb_mVAimLeft.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mVAimLeft.Text = "AXIS 0 X"
                 Else
                 End If
 
                 'Boost Hold
-                ReadMBInfo(mVBoostHold)
-                tb_mVBoostHold.Text = rKeyOut
+                RInfo.ReadMBInfo(mVBoostHold)
+                tb_mVBoostHold.Text = RInfo.rKeyOut
 
                 'CrawlSpeed Hold
-                ReadMBInfo(mVCrawlspeedHold)
-                tb_mVCrawlspeedHold.Text = rKeyOut
+                RInfo.ReadMBInfo(mVCrawlspeedHold)
+                tb_mVCrawlspeedHold.Text = RInfo.rKeyOut
 
                 'Toggle Chase Camera
-                ReadMBInfo(mVToggleChaseCamera)
-                tb_mVToggleChaseCamera.Text = rKeyOut
+                RInfo.ReadMBInfo(mVToggleChaseCamera)
+                tb_mVToggleChaseCamera.Text = RInfo.rKeyOut
 
 
                 'free look up
-                ReadMBInfo(mVFreeLookUp)
-                tb_mVFreelookUp.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadMBInfo(mVFreeLookUp)
+                tb_mVFreelookUp.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mVFreelookUp.Text = "AXIS 0 Y"
                 Else
                 End If
 
                 'Free look Down
-                ReadMBInfo(mVFreeLookDown)
-                tb_mVFreelookDown.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadMBInfo(mVFreeLookDown)
+                tb_mVFreelookDown.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mVFreelookDown.Text = "AXIS 0 Y"
                 Else
                 End If
 
                 'FreeLook Right
-                ReadMBInfo(mVFreeLookRight)
-                tb_mVFreelookRight.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadMBInfo(mVFreeLookRight)
+                tb_mVFreelookRight.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mVFreelookRight.Text = "AXIS 0 X"
                 Else
                 End If
 
-                ReadMBInfo(mVFreeLookLeft)
-                tb_mVFreelookLeft.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadMBInfo(mVFreeLookLeft)
+                tb_mVFreelookLeft.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mVFreelookLeft.Text = "AXIS 0 X"
                 Else
                 End If
 
                 'Fire
-                ReadMBInfo(mVFire)
-                tb_mVFire.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadMBInfo(mVFire)
+                tb_mVFire.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mVFire.Text = "LMB"
                 Else
                 End If
 
                 'Zoom
-                ReadMBInfo(mVZoom)
-                tb_mVZoom.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadMBInfo(mVZoom)
+                tb_mVZoom.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mVZoom.Text = "RMB"
                 Else
                 End If
 
                 'Reload
-                ReadMBInfo(mVReload)
-                tb_mVReload.Text = rKeyOut
+                RInfo.ReadMBInfo(mVReload)
+                tb_mVReload.Text = RInfo.rKeyOut
 
                 'Switch Weapons
-                ReadMBInfo(mVSwitchWeapon)
-                tb_mVSwitchWeapon.Text = rKeyOut
+                RInfo.ReadMBInfo(mVSwitchWeapon)
+                tb_mVSwitchWeapon.Text = RInfo.rKeyOut
 
                 'Select Primary
-                ReadMBInfo(mVSelectPrimaryWeapon)
-                tb_mVSelectPrimaryWeapon.Text = rKeyOut
+                RInfo.ReadMBInfo(mVSelectPrimaryWeapon)
+                tb_mVSelectPrimaryWeapon.Text = RInfo.rKeyOut
 
                 'Select Secondary
-                ReadMBInfo(mVSelectSecondaryWeapon)
-                tb_mVSelectSecondaryWeapon.Text = rKeyOut
+                RInfo.ReadMBInfo(mVSelectSecondaryWeapon)
+                tb_mVSelectSecondaryWeapon.Text = RInfo.rKeyOut
 
                 'select tertary
-                ReadMBInfo(mVSelectTertaryWeapon)
-                tb_mVSelectTertaryWeapon.Text = rKeyOut
+                RInfo.ReadMBInfo(mVSelectTertaryWeapon)
+                tb_mVSelectTertaryWeapon.Text = RInfo.rKeyOut
 
                 'Fire Counter Measures
-                ReadMBInfo(mVFireCounterMeasures)
-                tb_mVFireCounterMeasures.Text = rKeyOut
+                RInfo.ReadMBInfo(mVFireCounterMeasures)
+                tb_mVFireCounterMeasures.Text = RInfo.rKeyOut
 
                 'Interact
-                ReadMBInfo(mVInteract)
-                tb_mVInteract.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadMBInfo(mVInteract)
+                tb_mVInteract.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mVInteract.Text = "LMB"
                 Else
                 End If
                 'Enter Exit Vehicle
-                ReadMBInfo(mVEnterExitVehicle)
-                tb_mVEnterExitVehicle.Text = rKeyOut
+                RInfo.ReadMBInfo(mVEnterExitVehicle)
+                tb_mVEnterExitVehicle.Text = RInfo.rKeyOut
 
                 'Switch Seat
-                ReadMBInfo(mVSwitchSeat)
-                tb_mVSwitchSeat.Text = rKeyOut
+                RInfo.ReadMBInfo(mVSwitchSeat)
+                tb_mVSwitchSeat.Text = RInfo.rKeyOut
 
                 'Seat 1
-                ReadMBInfo(mVVehicleSeat1)
-                tb_mVVehicleSeat1.Text = rKeyOut
+                RInfo.ReadMBInfo(mVVehicleSeat1)
+                tb_mVVehicleSeat1.Text = RInfo.rKeyOut
 
                 'Seat 2 
-                ReadMBInfo(mVVehicleSeat2)
-                tb_mVVehicleSeat2.Text = rKeyOut
+                RInfo.ReadMBInfo(mVVehicleSeat2)
+                tb_mVVehicleSeat2.Text = RInfo.rKeyOut
 
                 'Seat 3
-                ReadMBInfo(mVVehicleSeat3)
-                tb_mVVehicleSeat3.Text = rKeyOut
+                RInfo.ReadMBInfo(mVVehicleSeat3)
+                tb_mVVehicleSeat3.Text = RInfo.rKeyOut
 
                 'seat 4
-                ReadMBInfo(mVVehicleSeat4)
-                tb_mVVehicleSeat4.Text = rKeyOut
+                RInfo.ReadMBInfo(mVVehicleSeat4)
+                tb_mVVehicleSeat4.Text = RInfo.rKeyOut
 
                 'Seat 5
-                ReadMBInfo(mVVehicleSeat5)
-                tb_mVVehicleSeat5.Text = rKeyOut
+                RInfo.ReadMBInfo(mVVehicleSeat5)
+                tb_mVVehicleSeat5.Text = RInfo.rKeyOut
 
                 'Seat 6
-                ReadMBInfo(mVVehicleSeat6)
-                tb_mVVehicleSeat6.Text = rKeyOut
+                RInfo.ReadMBInfo(mVVehicleSeat6)
+                tb_mVVehicleSeat6.Text = RInfo.rKeyOut
 
             Catch ex As Exception
 
@@ -1097,33 +1097,33 @@ Partial Public Class Form1
             Try
                 'Controls Vehicle Jet Keyboard
                 'Throttle Up
-                ReadKBInfo(kJThrottleUp)
-                tb_kJThrottleUp.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kJThrottleUp)
+                tb_kJThrottleUp.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kJThrottleUp.Text = "W"
                 Else
                 End If
 
                 'Throttle Down
-                ReadKBInfo(kJThrottleDown)
-                tb_kJThrottleDown.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kJThrottleDown)
+                tb_kJThrottleDown.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kJThrottleDown.Text = "S"
                 Else
                 End If
 
                 'yaw right
-                ReadKBInfo(kJYawRight)
-                tb_kJYawRight.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kJYawRight)
+                tb_kJYawRight.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kJYawRight.Text = "D"
                 Else
                 End If
 
                 'yaw left
-                ReadKBInfo(kJYawLeft)
-                tb_kJYawLeft.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kJYawLeft)
+                tb_kJYawLeft.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kJYawLeft.Text = "A"
                 Else
                 End If
@@ -1131,128 +1131,128 @@ Partial Public Class Form1
                 ' just before the jet pitch and roll reads.
                 kbInfo.rKeyIn = ""
                 'pitch down
-                ReadKBInfo(kJPitchDown)
+                RInfo.ReadKBInfo(kJPitchDown)
                 ' Pitch Down falls back to UP and Pitch Up to DOWN. The helicopter block uses the
                 ' same pairing.
-                tb_kJPitchDown.Text = rKeyOut
-                If isThere = False Then
+                tb_kJPitchDown.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kJPitchDown.Text = "UP"
                 Else
                 End If
 
                 'pitch up
-                ReadKBInfo(kJPitchUp)
-                tb_kJPitchUp.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kJPitchUp)
+                tb_kJPitchUp.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kJPitchUp.Text = "DOWN"
                 Else
                 End If
 
                 'roll right
-                ReadKBInfo(kJRollRight)
-                tb_kJRollRight.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kJRollRight)
+                tb_kJRollRight.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kJRollRight.Text = "RIGHT"
                 Else
                 End If
 
                 'roll left
-                ReadKBInfo(kJRollLeft)
-                tb_kJRollLeft.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kJRollLeft)
+                tb_kJRollLeft.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kJRollLeft.Text = "LEFT"
                 Else
                 End If
 
                 'afterburner hold
-                ReadKBInfo(kJAfterBurnerHold)
-                tb_kJAfterburnerHold.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kJAfterBurnerHold)
+                tb_kJAfterburnerHold.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kJAfterburnerHold.Text = "LSHIFT"
                 Else
                 End If
 
                 'Toggle Chase Camera
-                ReadKBInfo(kJToggleChaseCamera)
-                tb_kJToggleChaseCamera.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kJToggleChaseCamera)
+                tb_kJToggleChaseCamera.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kJToggleChaseCamera.Text = "C"
                 Else
                 End If
 
                 'Freelook Hold
-                ReadKBInfo(kJFreeLookHold)
-                tb_kJFreelookHold.Text = rKeyOut
+                RInfo.ReadKBInfo(kJFreeLookHold)
+                tb_kJFreelookHold.Text = RInfo.rKeyOut
 
                 'freelook up
-                ReadKBInfo(kJFreeLookUp)
-                tb_kJFreelookUp.Text = rKeyOut
+                RInfo.ReadKBInfo(kJFreeLookUp)
+                tb_kJFreelookUp.Text = RInfo.rKeyOut
 
                 'Freelook down
-                ReadKBInfo(kJFreeLookDown)
-                tb_kJFreelookDown.Text = rKeyOut
+                RInfo.ReadKBInfo(kJFreeLookDown)
+                tb_kJFreelookDown.Text = RInfo.rKeyOut
 
                 'freelook right
-                ReadKBInfo(kJFreeLookRight)
-                tb_kJFreelookRight.Text = rKeyOut
+                RInfo.ReadKBInfo(kJFreeLookRight)
+                tb_kJFreelookRight.Text = RInfo.rKeyOut
 
                 'freelook left
-                ReadKBInfo(kJFreeLookLeft)
-                tb_kJFreelookLeft.Text = rKeyOut
+                RInfo.ReadKBInfo(kJFreeLookLeft)
+                tb_kJFreelookLeft.Text = RInfo.rKeyOut
 
                 'Fire
-                ReadKBInfo(kJFire)
-                tb_kJFire.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kJFire)
+                tb_kJFire.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kJFire.Text = "SPACE"
                 Else
                 End If
 
                 'Reload
-                ReadKBInfo(kJReload)
-                tb_kJReload.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kJReload)
+                tb_kJReload.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kJReload.Text = "R"
                 Else
                 End If
 
                 'Switch Weapons
-                ReadKBInfo(kJSwitchWeapon)
-                tb_kJSwitchWeapon.Text = rKeyOut
+                RInfo.ReadKBInfo(kJSwitchWeapon)
+                tb_kJSwitchWeapon.Text = RInfo.rKeyOut
 
-                If isThere = False Then
+                If RInfo.isThere = False Then
                     tb_kJSwitchWeapon.Text = "F"
                 Else
                 End If
 
                 'Select Primary Weapon
-                ReadKBInfo(kJSelectPrimaryWeapon)
-                tb_kJSelectPrimaryWeapon.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kJSelectPrimaryWeapon)
+                tb_kJSelectPrimaryWeapon.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kJSelectPrimaryWeapon.Text = "1"
                 Else
                 End If
 
                 'Select secondary Weapon
-                ReadKBInfo(kJSelectSecondaryWeapon)
-                tb_kJSelectSecondaryWeapon.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kJSelectSecondaryWeapon)
+                tb_kJSelectSecondaryWeapon.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kJSelectSecondaryWeapon.Text = "2"
                 Else
                 End If
 
                 'Fire Counter Measures
-                ReadKBInfo(kJFireCounterMeasures)
-                tb_kJFireCounterMeasures.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kJFireCounterMeasures)
+                tb_kJFireCounterMeasures.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kJFireCounterMeasures.Text = "X"
                 Else
                 End If
 
                 'Enter Exit Vehicle
-                ReadKBInfo(kJEnterExitVehicle)
-                tb_kJEnterExitVehicle.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kJEnterExitVehicle)
+                tb_kJEnterExitVehicle.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kJEnterExitVehicle.Text = "E"
                 Else
                 End If
@@ -1260,205 +1260,205 @@ Partial Public Class Form1
                 'Controls Vehicle Jet Mouse
                 'Throttle up
 
-                ReadMBInfo(mJThrottleUp)
-                tb_mJThrottleUp.Text = rKeyOut
+                RInfo.ReadMBInfo(mJThrottleUp)
+                tb_mJThrottleUp.Text = RInfo.rKeyOut
 
                 ' The Throttle Down read below replaces this copy; the later check on Throttle
                 ' Down decides what both boxes finally show.
-                If rKeyOut = "AXIS 0 Y" Then
+                If RInfo.rKeyOut = "AXIS 0 Y" Then
                     tb_mJThrottleDown.Text = "AXIS 0 Y"
                 Else
                 End If
                 'Throttle Down
-                ReadMBInfo(mJThrottleDown)
-                tb_mJThrottleDown.Text = rKeyOut
+                RInfo.ReadMBInfo(mJThrottleDown)
+                tb_mJThrottleDown.Text = RInfo.rKeyOut
 
                 ' Runs after both throttle reads, so an axis on Throttle Down ends up in both
                 ' boxes.
-                If rKeyOut = "AXIS 0 Y" Then
+                If RInfo.rKeyOut = "AXIS 0 Y" Then
                     tb_mJThrottleUp.Text = "AXIS 0 Y"
                 Else
                 End If
 
                 'YawRight
-                ReadMBInfo(mJYawRight)
-                tb_mJYawRight.Text = rKeyOut
+                RInfo.ReadMBInfo(mJYawRight)
+                tb_mJYawRight.Text = RInfo.rKeyOut
 
                 ' The Yaw Left read below replaces this copy unless that read throws.
-                If rKeyOut = "AXIS 0 X" Then
+                If RInfo.rKeyOut = "AXIS 0 X" Then
                     tb_mJYawLeft.Text = "AXIS 0 X"
                 Else
                 End If
 
                 'Yaw Left
-                ReadMBInfo(mJYawLeft)
-                tb_mJYawLeft.Text = rKeyOut
+                RInfo.ReadMBInfo(mJYawLeft)
+                tb_mJYawLeft.Text = RInfo.rKeyOut
 
                 ' Runs after both yaw reads, so an axis on Yaw Left ends up in both yaw boxes.
-                If rKeyOut = "AXIS 0 X" Then
+                If RInfo.rKeyOut = "AXIS 0 X" Then
                     tb_mJYawRight.Text = "AXIS 0 X"
                 Else
                 End If
 
                 'Pitch Down
-                ReadMBInfo(mJPitchDown)
-                tb_mJPitchDown.Text = rKeyOut
+                RInfo.ReadMBInfo(mJPitchDown)
+                tb_mJPitchDown.Text = RInfo.rKeyOut
                 ' The default goes into the box only. The mirror check below tests rKeyOut, not
                 ' the box, so a defaulted Pitch Down is not copied to Pitch Up.
-                If isThere = False Then
+                If RInfo.isThere = False Then
                     tb_mJPitchDown.Text = "AXIS 0 Y"
                 Else
                 End If
                 ' Pitch Up is overwritten by its own read just below. Its check can then overwrite
                 ' Pitch Down in turn, so Pitch Up's value decides the pair.
-                If rKeyOut = "AXIS 0 Y" Then
+                If RInfo.rKeyOut = "AXIS 0 Y" Then
                     tb_mJPitchUp.Text = "AXIS 0 Y"
                 Else
                 End If
 
                 'Pitch Up
-                ReadMBInfo(mJPitchUp)
-                tb_mJPitchUp.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadMBInfo(mJPitchUp)
+                tb_mJPitchUp.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mJPitchUp.Text = "AXIS 0 Y"
                 Else
                 End If
                 ' Last word on the pitch pair: if Pitch Up is on "AXIS 0 Y", Pitch Down shows it
                 ' as well, even if Pitch Down was read as something else.
-                If rKeyOut = "AXIS 0 Y" Then
+                If RInfo.rKeyOut = "AXIS 0 Y" Then
                     tb_mJPitchDown.Text = "AXIS 0 Y"
                 Else
                 End If
 
                 'Roll Right
-                ReadMBInfo(mJRollRight)
-                tb_mJRollRight.Text = rKeyOut
+                RInfo.ReadMBInfo(mJRollRight)
+                tb_mJRollRight.Text = RInfo.rKeyOut
                 ' As with pitch, a defaulted Roll Right does not trigger the copy below, because
                 ' the check tests rKeyOut.
-                If isThere = False Then
+                If RInfo.isThere = False Then
                     tb_mJRollRight.Text = "AXIS 0 X"
                 Else
                 End If
-                If rKeyOut = "AXIS 0 X" Then
+                If RInfo.rKeyOut = "AXIS 0 X" Then
                     tb_mJRollLeft.Text = "AXIS 0 X"
                 Else
                 End If
 
                 'Roll Left
-                ReadMBInfo(mJRollLeft)
-                tb_mJRollLeft.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadMBInfo(mJRollLeft)
+                tb_mJRollLeft.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mJRollLeft.Text = "AXIS 0 X"
                 Else
                 End If
                 ' Runs after both roll reads, so an axis on Roll Left ends up in both roll boxes.
-                If rKeyOut = "AXIS 0 X" Then
+                If RInfo.rKeyOut = "AXIS 0 X" Then
                     tb_mJRollRight.Text = "AXIS 0 X"
                 Else
                 End If
 
                 'AfterBurner Hold
-                ReadMBInfo(mJAfterBurnerHold)
-                tb_mJAfterburnerHold.Text = rKeyOut
+                RInfo.ReadMBInfo(mJAfterBurnerHold)
+                tb_mJAfterburnerHold.Text = RInfo.rKeyOut
 
                 'Toggle Chase Camera
-                ReadMBInfo(mJToggleChaseCamera)
-                tb_mJToggleChaseCamera.Text = rKeyOut
+                RInfo.ReadMBInfo(mJToggleChaseCamera)
+                tb_mJToggleChaseCamera.Text = RInfo.rKeyOut
 
                 'FreeLook Hold
-                ReadMBInfo(mJFreeLookHold)
+                RInfo.ReadMBInfo(mJFreeLookHold)
                 ' Freelook Hold is the only jet mouse button with a default; fire and weapon
                 ' buttons show rKeyOut as read.
-                tb_mJFreelookHold.Text = rKeyOut
-                If isThere = False Then
+                tb_mJFreelookHold.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mJFreelookHold.Text = "RMB"
                 Else
                 End If
 
                 'FreeLook Up
-                ReadMBInfo(mJFreeLookUp)
-                tb_mJFreelookUp.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadMBInfo(mJFreeLookUp)
+                tb_mJFreelookUp.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mJFreelookUp.Text = "AXIS 0 Y"
                 Else
                 End If
                 ' The Freelook Down read below overwrites this copy. Its own check then decides
                 ' the pair.
-                If rKeyOut = "AXIS 0 Y" Then
+                If RInfo.rKeyOut = "AXIS 0 Y" Then
                     tb_mJFreelookDown.Text = "AXIS 0 Y"
                 Else
                 End If
 
                 'FreeLook Down
-                ReadMBInfo(mJFreeLookDown)
-                tb_mJFreelookDown.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadMBInfo(mJFreeLookDown)
+                tb_mJFreelookDown.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mJFreelookDown.Text = "AXIS 0 Y"
                 Else
                 End If
                 ' Runs after both freelook vertical reads, so an axis on Freelook Down shows in
                 ' both boxes.
-                If rKeyOut = "AXIS 0 Y" Then
+                If RInfo.rKeyOut = "AXIS 0 Y" Then
                     tb_mJFreelookUp.Text = "AXIS 0 Y"
                 Else
                 End If
 
                 'FreeLook Right
-                ReadMBInfo(mJFreeLookRight)
-                tb_mJFreelookRight.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadMBInfo(mJFreeLookRight)
+                tb_mJFreelookRight.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mJFreelookRight.Text = "AXIS 0 X"
                 Else
                 End If
                 ' The Freelook Left read below overwrites this copy. Its own check then decides
                 ' the pair.
-                If rKeyOut = "AXIS 0 X" Then
+                If RInfo.rKeyOut = "AXIS 0 X" Then
                     tb_mJFreelookLeft.Text = "AXIS 0 X"
                 Else
                 End If
 
                 'FreeLook Left
-                ReadMBInfo(mJFreeLookLeft)
-                tb_mJFreelookLeft.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadMBInfo(mJFreeLookLeft)
+                tb_mJFreelookLeft.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mJFreelookLeft.Text = "AXIS 0 X"
                 Else
                 End If
                 ' Runs after both freelook horizontal reads, so an axis on Freelook Left shows in
                 ' both boxes.
-                If rKeyOut = "AXIS 0 X" Then
+                If RInfo.rKeyOut = "AXIS 0 X" Then
                     tb_mJFreelookRight.Text = "AXIS 0 X"
                 Else
                 End If
 
                 'Fire
-                ReadMBInfo(mJFire)
-                tb_mJFire.Text = rKeyOut
+                RInfo.ReadMBInfo(mJFire)
+                tb_mJFire.Text = RInfo.rKeyOut
 
                 'Reload
-                ReadMBInfo(mJReload)
-                tb_mJReload.Text = rKeyOut
+                RInfo.ReadMBInfo(mJReload)
+                tb_mJReload.Text = RInfo.rKeyOut
 
                 'SwitchWeapon
-                ReadMBInfo(mJSwitchWeapon)
-                tb_mJSwitchWeapon.Text = rKeyOut
+                RInfo.ReadMBInfo(mJSwitchWeapon)
+                tb_mJSwitchWeapon.Text = RInfo.rKeyOut
 
 
                 'Select Primary Weapon
-                ReadMBInfo(mJSelectPrimaryWeapon)
-                tb_mJSelectPrimaryWeapon.Text = rKeyOut
+                RInfo.ReadMBInfo(mJSelectPrimaryWeapon)
+                tb_mJSelectPrimaryWeapon.Text = RInfo.rKeyOut
 
                 'Select Secondary Weapon
-                ReadMBInfo(mJSelectSecondaryWeapon)
-                tb_mJSelectSecondaryWeapon.Text = rKeyOut
+                RInfo.ReadMBInfo(mJSelectSecondaryWeapon)
+                tb_mJSelectSecondaryWeapon.Text = RInfo.rKeyOut
 
                 'Fire Counter Measures
-                ReadMBInfo(mJFireCounterMeasures)
-                tb_mJFireCounterMeasures.Text = rKeyOut
+                RInfo.ReadMBInfo(mJFireCounterMeasures)
+                tb_mJFireCounterMeasures.Text = RInfo.rKeyOut
 
                 'Enter Exit Vehicle
-                ReadMBInfo(mJEnterExitVehicle)
-                tb_mJEnterExitVehicle.Text = rKeyOut
+                RInfo.ReadMBInfo(mJEnterExitVehicle)
+                tb_mJEnterExitVehicle.Text = RInfo.rKeyOut
             Catch ex As Exception
 
             End Try
@@ -1468,202 +1468,202 @@ Partial Public Class Form1
             Try
                 'Controls Vehicle Heli Keyboard
                 'Throttle Up
-                ReadKBInfo(kHThrottleUp)
-                tb_kHThrottleUp.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kHThrottleUp)
+                tb_kHThrottleUp.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kHThrottleUp.Text = "W"
                 Else
                 End If
 
                 'Throttle Down
-                ReadKBInfo(kHThrottleDown)
-                tb_kHThrottleDown.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kHThrottleDown)
+                tb_kHThrottleDown.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kHThrottleDown.Text = "S"
                 Else
                 End If
 
                 'yaw right
-                ReadKBInfo(kHYawRight)
-                tb_kHYawRight.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kHYawRight)
+                tb_kHYawRight.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kHYawRight.Text = "D"
                 Else
                 End If
 
                 'yaw left
-                ReadKBInfo(kHYawLeft)
-                tb_kHYawLeft.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kHYawLeft)
+                tb_kHYawLeft.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kHYawLeft.Text = "A"
                 Else
                 End If
 
                 'pitch down
-                ReadKBInfo(kHPitchDown)
-                tb_kHPitchDown.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kHPitchDown)
+                tb_kHPitchDown.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kHPitchDown.Text = "UP"
                 Else
                 End If
 
                 'pitch up
-                ReadKBInfo(kHPitchUp)
-                tb_kHPitchUp.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kHPitchUp)
+                tb_kHPitchUp.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kHPitchUp.Text = "DOWN"
                 Else
                 End If
 
                 'roll right
-                ReadKBInfo(kHRollRight)
-                tb_kHRollRight.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kHRollRight)
+                tb_kHRollRight.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kHRollRight.Text = "RIGHT"
                 Else
                 End If
 
                 'roll left
-                ReadKBInfo(kHRollLeft)
-                tb_kHRollLeft.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kHRollLeft)
+                tb_kHRollLeft.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kHRollLeft.Text = "LEFT"
                 Else
                 End If
 
                 'Toggle Chase Camera
-                ReadKBInfo(kHToggleChaseCamera)
-                tb_kHToggleChaseCamera.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kHToggleChaseCamera)
+                tb_kHToggleChaseCamera.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kHToggleChaseCamera.Text = "C"
                 Else
                 End If
 
                 'Freelook Hold
-                ReadKBInfo(kHFreeLookHold)
-                tb_kHFreelookHold.Text = rKeyOut
+                RInfo.ReadKBInfo(kHFreeLookHold)
+                tb_kHFreelookHold.Text = RInfo.rKeyOut
 
                 'freelook up
-                ReadKBInfo(kHFreeLookUp)
-                tb_kHFreelookUp.Text = rKeyOut
+                RInfo.ReadKBInfo(kHFreeLookUp)
+                tb_kHFreelookUp.Text = RInfo.rKeyOut
 
                 'Freelook down
-                ReadKBInfo(kHFreeLookDown)
-                tb_kHFreelookDown.Text = rKeyOut
+                RInfo.ReadKBInfo(kHFreeLookDown)
+                tb_kHFreelookDown.Text = RInfo.rKeyOut
 
                 'freelook right
-                ReadKBInfo(kHFreeLookRight)
-                tb_kHFreelookRight.Text = rKeyOut
+                RInfo.ReadKBInfo(kHFreeLookRight)
+                tb_kHFreelookRight.Text = RInfo.rKeyOut
 
                 'freelook left
-                ReadKBInfo(kHFreeLookLeft)
-                tb_kHFreelookLeft.Text = rKeyOut
+                RInfo.ReadKBInfo(kHFreeLookLeft)
+                tb_kHFreelookLeft.Text = RInfo.rKeyOut
 
                 'Fire
-                ReadKBInfo(kHFire)
-                tb_kHFire.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kHFire)
+                tb_kHFire.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kHFire.Text = "SPACE"
                 Else
                 End If
 
                 'Reload
-                ReadKBInfo(kHReload)
-                tb_kHReload.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kHReload)
+                tb_kHReload.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kHReload.Text = "R"
                 Else
                 End If
 
                 'Switch Weapons
-                ReadKBInfo(kHSwitchWeapon)
-                tb_kHSwitchWeapon.Text = rKeyOut
+                RInfo.ReadKBInfo(kHSwitchWeapon)
+                tb_kHSwitchWeapon.Text = RInfo.rKeyOut
 
-                If isThere = False Then
+                If RInfo.isThere = False Then
                     tb_kHSwitchWeapon.Text = "F"
                 Else
                 End If
 
                 'Select Primary Weapon
-                ReadKBInfo(kHSelectPrimaryWeapon)
-                tb_kHSelectPrimaryWeapon.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kHSelectPrimaryWeapon)
+                tb_kHSelectPrimaryWeapon.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kHSelectPrimaryWeapon.Text = "1"
                 Else
                 End If
 
                 'Select secondary Weapon
-                ReadKBInfo(kHSelectSecondaryWeapon)
-                tb_kHSelectSecondaryWeapon.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kHSelectSecondaryWeapon)
+                tb_kHSelectSecondaryWeapon.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kHSelectSecondaryWeapon.Text = "2"
                 Else
                 End If
 
                 'Fire Counter Measures
-                ReadKBInfo(kHFireCounterMeasures)
-                tb_kHFireCounterMeasures.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kHFireCounterMeasures)
+                tb_kHFireCounterMeasures.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kHFireCounterMeasures.Text = "X"
                 Else
                 End If
 
                 'Enter Exit Vehicle
-                ReadKBInfo(kHEnterExitVehicle)
-                tb_kHEnterExitVehicle.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kHEnterExitVehicle)
+                tb_kHEnterExitVehicle.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kHEnterExitVehicle.Text = "E"
                 Else
                 End If
 
                 'Switch Seat
-                ReadKBInfo(kHSwitchSeat)
-                tb_kHSwitchSeat.Text = rKeyOut
+                RInfo.ReadKBInfo(kHSwitchSeat)
+                tb_kHSwitchSeat.Text = RInfo.rKeyOut
 
                 'Vehicle Seat 1
-                ReadKBInfo(kHVehicleSeat1)
-                tb_kHVehicleSeat1.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kHVehicleSeat1)
+                tb_kHVehicleSeat1.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kHVehicleSeat1.Text = "F1"
                 Else
                 End If
 
                 'Vehicle Seat 2
-                ReadKBInfo(kHVehicleSeat2)
-                tb_kHVehicleSeat2.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kHVehicleSeat2)
+                tb_kHVehicleSeat2.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kHVehicleSeat2.Text = "F2"
                 Else
                 End If
 
                 'Vehicle Seat 3
-                ReadKBInfo(kHVehicleSeat3)
-                tb_kHVehicleSeat3.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kHVehicleSeat3)
+                tb_kHVehicleSeat3.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kHVehicleSeat3.Text = "F3"
                 Else
                 End If
 
                 'Vehicle Seat 4
-                ReadKBInfo(kHVehicleSeat4)
-                tb_kHVehicleSeat4.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kHVehicleSeat4)
+                tb_kHVehicleSeat4.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kHVehicleSeat4.Text = "F4"
                 Else
                 End If
 
                 'Vehicle Seat 5
-                ReadKBInfo(kHVehicleSeat5)
-                tb_kHVehicleSeat5.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kHVehicleSeat5)
+                tb_kHVehicleSeat5.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kHVehicleSeat5.Text = "F5"
                 Else
                 End If
 
                 'Vehicle Seat 6
-                ReadKBInfo(kHVehicleSeat6)
-                tb_kHVehicleSeat6.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kHVehicleSeat6)
+                tb_kHVehicleSeat6.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kHVehicleSeat6.Text = "F6"
                 Else
                 End If
@@ -1671,204 +1671,204 @@ Partial Public Class Form1
                 'Controls Vehicle Heli Mouse
                 'Throttle up
 
-                ReadMBInfo(mHThrottleUp)
-                tb_mHThrottleUp.Text = rKeyOut
+                RInfo.ReadMBInfo(mHThrottleUp)
+                tb_mHThrottleUp.Text = RInfo.rKeyOut
 
                 ' The Throttle Down read below replaces this copy unless it throws.
-                If rKeyOut = "AXIS 0 Y" Then
+                If RInfo.rKeyOut = "AXIS 0 Y" Then
                     tb_mHThrottleDown.Text = "AXIS 0 Y"
                 Else
                 End If
                 'Throttle Down
-                ReadMBInfo(mHThrottleDown)
-                tb_mHThrottleDown.Text = rKeyOut
+                RInfo.ReadMBInfo(mHThrottleDown)
+                tb_mHThrottleDown.Text = RInfo.rKeyOut
 
                 ' Runs after both helicopter throttle reads, so an axis on Throttle Down shows in
                 ' both boxes.
-                If rKeyOut = "AXIS 0 Y" Then
+                If RInfo.rKeyOut = "AXIS 0 Y" Then
                     tb_mHThrottleUp.Text = "AXIS 0 Y"
                 Else
                 End If
 
                 'YawRight
-                ReadMBInfo(mHYawRight)
-                tb_mHYawRight.Text = rKeyOut
+                RInfo.ReadMBInfo(mHYawRight)
+                tb_mHYawRight.Text = RInfo.rKeyOut
 
                 ' The Yaw Left read below replaces this copy unless it throws.
-                If rKeyOut = "AXIS 0 X" Then
+                If RInfo.rKeyOut = "AXIS 0 X" Then
                     tb_mHYawLeft.Text = "AXIS 0 X"
                 Else
                 End If
 
                 'Yaw Left
-                ReadMBInfo(mHYawLeft)
-                tb_mHYawLeft.Text = rKeyOut
+                RInfo.ReadMBInfo(mHYawLeft)
+                tb_mHYawLeft.Text = RInfo.rKeyOut
 
                 ' Runs after both helicopter yaw reads, so an axis on Yaw Left shows in both
                 ' boxes.
-                If rKeyOut = "AXIS 0 X" Then
+                If RInfo.rKeyOut = "AXIS 0 X" Then
                     tb_mHYawRight.Text = "AXIS 0 X"
                 Else
                 End If
 
                 'Pitch Down
-                ReadMBInfo(mHPitchDown)
-                tb_mHPitchDown.Text = rKeyOut
+                RInfo.ReadMBInfo(mHPitchDown)
+                tb_mHPitchDown.Text = RInfo.rKeyOut
                 ' The default only fills the box; the copy below tests rKeyOut, so a defaulted
                 ' Pitch Down is not mirrored.
-                If isThere = False Then
+                If RInfo.isThere = False Then
                     tb_mHPitchDown.Text = "AXIS 0 Y"
                 Else
                 End If
-                If rKeyOut = "AXIS 0 Y" Then
+                If RInfo.rKeyOut = "AXIS 0 Y" Then
                     tb_mHPitchUp.Text = "AXIS 0 Y"
                 Else
                 End If
 
                 'Pitch Up
-                ReadMBInfo(mHPitchUp)
-                tb_mHPitchUp.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadMBInfo(mHPitchUp)
+                tb_mHPitchUp.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mHPitchUp.Text = "AXIS 0 Y"
                 Else
                 End If
                 ' Runs after both helicopter pitch reads, so Pitch Up's value decides the pair.
-                If rKeyOut = "AXIS 0 Y" Then
+                If RInfo.rKeyOut = "AXIS 0 Y" Then
                     tb_mHPitchDown.Text = "AXIS 0 Y"
                 Else
                 End If
 
                 'Roll Right
-                ReadMBInfo(mHRollRight)
-                tb_mHRollRight.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadMBInfo(mHRollRight)
+                tb_mHRollRight.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mHRollRight.Text = "AXIS 0 X"
                 Else
                 End If
-                If rKeyOut = "AXIS 0 X" Then
+                If RInfo.rKeyOut = "AXIS 0 X" Then
                     tb_mHRollLeft.Text = "AXIS 0 X"
                 Else
                 End If
 
                 'Roll Left
-                ReadMBInfo(mHRollLeft)
-                tb_mHRollLeft.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadMBInfo(mHRollLeft)
+                tb_mHRollLeft.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mHRollLeft.Text = "AXIS 0 X"
                 Else
                 End If
                 ' Runs after both helicopter roll reads, so Roll Left's value decides the pair.
-                If rKeyOut = "AXIS 0 X" Then
+                If RInfo.rKeyOut = "AXIS 0 X" Then
                     tb_mHRollRight.Text = "AXIS 0 X"
                 Else
                 End If
 
                 'Toggle Chase Camera
-                ReadMBInfo(mHToggleChaseCamera)
-                tb_mHToggleChaseCamera.Text = rKeyOut
+                RInfo.ReadMBInfo(mHToggleChaseCamera)
+                tb_mHToggleChaseCamera.Text = RInfo.rKeyOut
 
                 'FreeLook Hold
-                ReadMBInfo(mHFreeLookHold)
-                tb_mHFreelookHold.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadMBInfo(mHFreeLookHold)
+                tb_mHFreelookHold.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mHFreelookHold.Text = "RMB"
                 Else
                 End If
 
                 'FreeLook Up
-                ReadMBInfo(mHFreeLookUp)
+                RInfo.ReadMBInfo(mHFreeLookUp)
                 ' Unlike the jet freelook, helicopter freelook axes are never copied into the
                 ' opposite direction. Each box shows only its own read or its default.
-                tb_mHFreelookUp.Text = rKeyOut
-                If isThere = False Then
+                tb_mHFreelookUp.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mHFreelookUp.Text = "AXIS 0 Y"
                 Else
                 End If
 
                 'FreeLook Down
-                ReadMBInfo(mHFreeLookDown)
-                tb_mHFreelookDown.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadMBInfo(mHFreeLookDown)
+                tb_mHFreelookDown.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mHFreelookDown.Text = "AXIS 0 Y"
                 Else
                 End If
 
                 'FreeLook Right
-                ReadMBInfo(mHFreeLookRight)
-                tb_mHFreelookRight.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadMBInfo(mHFreeLookRight)
+                tb_mHFreelookRight.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mHFreelookRight.Text = "AXIS 0 X"
                 Else
                 End If
 
                 'FreeLook Left
-                ReadMBInfo(mHFreeLookLeft)
-                tb_mHFreelookLeft.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadMBInfo(mHFreeLookLeft)
+                tb_mHFreelookLeft.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mHFreelookLeft.Text = "AXIS 0 X"
                 Else
                 End If
 
                 'Fire
-                ReadMBInfo(mHFire)
-                tb_mHFire.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadMBInfo(mHFire)
+                tb_mHFire.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_mHFire.Text = "LMB"
                 Else
                 End If
 
                 'Reload
-                ReadMBInfo(mHReload)
-                tb_mHReload.Text = rKeyOut
+                RInfo.ReadMBInfo(mHReload)
+                tb_mHReload.Text = RInfo.rKeyOut
 
                 'SwitchWeapon
-                ReadMBInfo(mHSwitchWeapon)
-                tb_mHSwitchWeapon.Text = rKeyOut
+                RInfo.ReadMBInfo(mHSwitchWeapon)
+                tb_mHSwitchWeapon.Text = RInfo.rKeyOut
 
 
                 'Select Primary Weapon
-                ReadMBInfo(mHSelectPrimaryWeapon)
-                tb_mHSelectPrimaryWeapon.Text = rKeyOut
+                RInfo.ReadMBInfo(mHSelectPrimaryWeapon)
+                tb_mHSelectPrimaryWeapon.Text = RInfo.rKeyOut
 
                 'Select Secondary Weapon
-                ReadMBInfo(mHSelectSecondaryWeapon)
-                tb_mHSelectSecondaryWeapon.Text = rKeyOut
+                RInfo.ReadMBInfo(mHSelectSecondaryWeapon)
+                tb_mHSelectSecondaryWeapon.Text = RInfo.rKeyOut
 
                 'Fire Counter Measures
-                ReadMBInfo(mHFireCounterMeasures)
-                tb_mHFireCounterMeasures.Text = rKeyOut
+                RInfo.ReadMBInfo(mHFireCounterMeasures)
+                tb_mHFireCounterMeasures.Text = RInfo.rKeyOut
 
                 'Enter Exit Vehicle
-                ReadMBInfo(mHEnterExitVehicle)
-                tb_mHEnterExitVehicle.Text = rKeyOut
+                RInfo.ReadMBInfo(mHEnterExitVehicle)
+                tb_mHEnterExitVehicle.Text = RInfo.rKeyOut
 
                 'Switch Seat
-                ReadMBInfo(mHSwitchSeat)
-                tb_mHSwitchSeat.Text = rKeyOut
+                RInfo.ReadMBInfo(mHSwitchSeat)
+                tb_mHSwitchSeat.Text = RInfo.rKeyOut
 
                 'Vehicle Seat 1
-                ReadMBInfo(mHVehicleSeat1)
-                tb_mHVehicleSeat1.Text = rKeyOut
+                RInfo.ReadMBInfo(mHVehicleSeat1)
+                tb_mHVehicleSeat1.Text = RInfo.rKeyOut
 
                 'Vehicle Seat 2
-                ReadMBInfo(mHVehicleSeat2)
-                tb_mHVehicleSeat2.Text = rKeyOut
+                RInfo.ReadMBInfo(mHVehicleSeat2)
+                tb_mHVehicleSeat2.Text = RInfo.rKeyOut
 
                 'Vehicle Seat 3
-                ReadMBInfo(mHVehicleSeat3)
-                tb_mHVehicleSeat3.Text = rKeyOut
+                RInfo.ReadMBInfo(mHVehicleSeat3)
+                tb_mHVehicleSeat3.Text = RInfo.rKeyOut
 
                 'Vehicle Seat 4
-                ReadMBInfo(mHVehicleSeat4)
-                tb_mHVehicleSeat4.Text = rKeyOut
+                RInfo.ReadMBInfo(mHVehicleSeat4)
+                tb_mHVehicleSeat4.Text = RInfo.rKeyOut
 
                 'Vehicle Seat 5
-                ReadMBInfo(mHVehicleSeat5)
-                tb_mHVehicleSeat5.Text = rKeyOut
+                RInfo.ReadMBInfo(mHVehicleSeat5)
+                tb_mHVehicleSeat5.Text = RInfo.rKeyOut
 
                 'Vehicle Seat 6
-                ReadMBInfo(mHVehicleSeat6)
-                tb_mHVehicleSeat6.Text = rKeyOut
+                RInfo.ReadMBInfo(mHVehicleSeat6)
+                tb_mHVehicleSeat6.Text = RInfo.rKeyOut
             Catch ex As Exception
 
             End Try
@@ -1877,64 +1877,64 @@ Partial Public Class Form1
             ' default.
             Try
                 'Communications
-                ReadKBInfo(kCScoreBoard)
-                tb_kCScoreBoard.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kCScoreBoard)
+                tb_kCScoreBoard.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kCScoreBoard.Text = "TAB"
                 Else
                 End If
 
-                ReadKBInfo(kCChatall)
-                tb_kCChatAll.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kCChatall)
+                tb_kCChatAll.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kCChatAll.Text = "J"
                 Else
                 End If
 
-                ReadKBInfo(kCChatTeam)
-                tb_kCChatTeam.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kCChatTeam)
+                tb_kCChatTeam.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kCChatTeam.Text = "K"
                 Else
                 End If
 
-                ReadKBInfo(kCChatSquad)
-                tb_kCChatSquad.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kCChatSquad)
+                tb_kCChatSquad.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kCChatSquad.Text = "L"
                 Else
                 End If
 
 
-                ReadKBInfo(kCSpotCommunications)
-                tb_kCSpotCommunications.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kCSpotCommunications)
+                tb_kCSpotCommunications.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kCSpotCommunications.Text = "Q"
                 Else
                 End If
 
                 'Communications
 
-                ReadKBInfo(kCMenu)
-                tb_kCMenu.Text = rKeyOut
+                RInfo.ReadKBInfo(kCMenu)
+                tb_kCMenu.Text = RInfo.rKeyOut
 
-                ReadKBInfo(kCFullMap)
-                tb_kCFullMap.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kCFullMap)
+                tb_kCFullMap.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kCFullMap.Text = "M"
                 Else
                 End If
 
-                ReadKBInfo(kCZoomMiniMap)
-                tb_kCZoomMinimap.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kCZoomMiniMap)
+                tb_kCZoomMinimap.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kCZoomMinimap.Text = "N"
                 Else
                 End If
 
-                ReadKBInfo(kCToggleChat)
-                tb_kCToggleChat.Text = rKeyOut
-                If isThere = False Then
+                RInfo.ReadKBInfo(kCToggleChat)
+                tb_kCToggleChat.Text = RInfo.rKeyOut
+                If RInfo.isThere = False Then
                     tb_kCToggleChat.Text = "H"
                 Else
                 End If
@@ -1944,24 +1944,24 @@ Partial Public Class Form1
 
             Try
                 'Advanced Graphics
-                ReadUserCBInfo(aDrawFPS)
+                RInfo.ReadUserCBInfo(aDrawFPS)
                 ' The advanced graphics flags go through ReadUserCBInfo, but the result is still
                 ' taken from rcbOut like the other check boxes.
-                cb_DrawFPS.CheckState = rcbOut
-                ReadUserCBInfo(aTrippleBufferingEnable)
-                cb_TrippleBufferingEnable.CheckState = rcbOut
-                ReadUserCBInfo(aFxaaEnable)
-                cb_FXAA.CheckState = rcbOut
-                ReadUserCBInfo(aDx11Enable)
-                cb_DX11.CheckState = rcbOut
-                ReadUserCBInfo(aPerfOverLayEnable)
-                cb_PerfOverlayEnable.CheckState = rcbOut
-                ReadUserCBInfo(aDynamicAOEnable)
-                cb_DynamicAO.CheckState = rcbOut
-                ReadUserCBInfo(aDeviceVSyncEnable)
-                cb_DeviceVSyncEnable.CheckState = rcbOut
-                ReadUserCBInfo(aMotionBlurEnable)
-                cb_MotionBlurEnable.CheckState = rcbOut
+                cb_DrawFPS.CheckState = RInfo.rcbOut
+                RInfo.ReadUserCBInfo(aTrippleBufferingEnable)
+                cb_TrippleBufferingEnable.CheckState = RInfo.rcbOut
+                RInfo.ReadUserCBInfo(aFxaaEnable)
+                cb_FXAA.CheckState = RInfo.rcbOut
+                RInfo.ReadUserCBInfo(aDx11Enable)
+                cb_DX11.CheckState = RInfo.rcbOut
+                RInfo.ReadUserCBInfo(aPerfOverLayEnable)
+                cb_PerfOverlayEnable.CheckState = RInfo.rcbOut
+                RInfo.ReadUserCBInfo(aDynamicAOEnable)
+                cb_DynamicAO.CheckState = RInfo.rcbOut
+                RInfo.ReadUserCBInfo(aDeviceVSyncEnable)
+                cb_DeviceVSyncEnable.CheckState = RInfo.rcbOut
+                RInfo.ReadUserCBInfo(aMotionBlurEnable)
+                cb_MotionBlurEnable.CheckState = RInfo.rcbOut
             Catch ex As Exception
 
             End Try
