@@ -69,6 +69,7 @@ Public Class Browser
                 'Change Back Tool Bar
                 AddHandler Browser1.ProgressChanged, AddressOf Loading
                 AddHandler Browser1.DocumentCompleted, AddressOf Done
+                AddHandler Browser1.Navigated, AddressOf WebBrowser1_Navigated
 
                 'Adds Number to Tab
                 int = int + 1
@@ -91,6 +92,7 @@ Public Class Browser
             'Change Back Tool Bar
             AddHandler Browser1.ProgressChanged, AddressOf Loading
             AddHandler Browser1.DocumentCompleted, AddressOf Done
+            AddHandler Browser1.Navigated, AddressOf WebBrowser1_Navigated
 
             'Adds Number to Tab
             int = int + 1
@@ -224,6 +226,7 @@ Public Class Browser
                 'Change Back Tool Bar
                 AddHandler Browser1.ProgressChanged, AddressOf Loading
                 AddHandler Browser1.DocumentCompleted, AddressOf Done
+                AddHandler Browser1.Navigated, AddressOf WebBrowser1_Navigated
 
                 'Adds Number to Tab
                 int = int + 1

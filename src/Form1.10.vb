@@ -172,7 +172,7 @@ Partial Public Class Form1
         ConfirmKey.TB_Key.Focus()
     End Sub
 
-    Private Sub tb_kSpotCommunications_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub tb_kSpotCommunications_DoubleClick(sender As Object, e As EventArgs) Handles tb_kCSpotCommunications.DoubleClick
         My.Settings.Keybind = tb_kCSpotCommunications.Text
         My.Settings.Save()
         ConfirmKey.ShowDialog()

@@ -383,25 +383,25 @@ Partial Public Class Form1
         My.Forms.ConfirmKey.ShowDialog()
         tb_kVToggleChaseCamera.Text = My.Forms.ConfirmKey.TB_Key.Text.ToUpper()
     End Sub
-    Private Sub tb_kvFreelookUp_DoubleClick(sender As System.Object, e As System.EventArgs)
+    Private Sub tb_kvFreelookUp_DoubleClick(sender As System.Object, e As System.EventArgs) Handles tb_kvFreelookUp.DoubleClick
         My.Settings.Keybind = tb_kvFreelookUp.Text
         My.Settings.Save()
         My.Forms.ConfirmKey.ShowDialog()
         tb_kvFreelookUp.Text = My.Forms.ConfirmKey.TB_Key.Text.ToUpper()
     End Sub
-    Private Sub tb_kvFreelookDown_DoubleClick(sender As System.Object, e As System.EventArgs)
+    Private Sub tb_kvFreelookDown_DoubleClick(sender As System.Object, e As System.EventArgs) Handles tb_kvFreelookDown.DoubleClick
         My.Settings.Keybind = tb_kvFreelookDown.Text
         My.Settings.Save()
         My.Forms.ConfirmKey.ShowDialog()
         tb_kvFreelookDown.Text = My.Forms.ConfirmKey.TB_Key.Text.ToUpper()
     End Sub
-    Private Sub tb_kvFreelookRight_DoubleClick(sender As System.Object, e As System.EventArgs)
+    Private Sub tb_kvFreelookRight_DoubleClick(sender As System.Object, e As System.EventArgs) Handles tb_kvFreelookRight.DoubleClick
         My.Settings.Keybind = tb_kvFreelookRight.Text
         My.Settings.Save()
         My.Forms.ConfirmKey.ShowDialog()
         tb_kvFreelookRight.Text = My.Forms.ConfirmKey.TB_Key.Text.ToUpper()
     End Sub
-    Private Sub tb_kvFreelookLeft_DoubleClick(sender As System.Object, e As System.EventArgs)
+    Private Sub tb_kvFreelookLeft_DoubleClick(sender As System.Object, e As System.EventArgs) Handles tb_kvFreelookLeft.DoubleClick
         My.Settings.Keybind = tb_kVFreelookLeft.Text
         My.Settings.Save()
         My.Forms.ConfirmKey.ShowDialog()

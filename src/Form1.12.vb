@@ -189,35 +189,35 @@ Partial Public Class Form1
         tb_mVCrawlspeedHold.Text = ConfirmMouse.rKeyOut.ToUpper
     End Sub
 
-    Private Sub tb_mVToggleChaseCamera_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tb_mVToggleChaseCamera_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_mVToggleChaseCamera.DoubleClick
         My.Settings.mousebind = tb_mVToggleChaseCamera.Text
         My.Settings.Save()
         ConfirmMouse.ShowDialog()
         tb_mVToggleChaseCamera.Text = ConfirmMouse.rKeyOut.ToUpper
     End Sub
 
-    Private Sub tb_mVFreelookUp_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tb_mVFreelookUp_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_mVFreelookUp.DoubleClick
         My.Settings.mousebind = tb_mVFreelookUp.Text
         My.Settings.Save()
         ConfirmMouse.ShowDialog()
         tb_mVFreelookUp.Text = ConfirmMouse.rKeyOut.ToUpper
     End Sub
 
-    Private Sub tb_mVFreelookDown_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tb_mVFreelookDown_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_mVFreelookDown.DoubleClick
         My.Settings.mousebind = tb_mVFreelookDown.Text
         My.Settings.Save()
         ConfirmMouse.ShowDialog()
         tb_mVFreelookDown.Text = ConfirmMouse.rKeyOut.ToUpper
     End Sub
 
-    Private Sub tb_mVFreelookRight_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tb_mVFreelookRight_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_mVFreelookRight.DoubleClick
         My.Settings.mousebind = tb_mVFreelookRight.Text
         My.Settings.Save()
         ConfirmMouse.ShowDialog()
         tb_mVFreelookRight.Text = ConfirmMouse.rKeyOut.ToUpper
     End Sub
 
-    Private Sub tb_mVFreelookLeft_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tb_mVFreelookLeft_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_mVFreelookLeft.DoubleClick
         My.Settings.mousebind = tb_mVFreelookLeft.Text
         My.Settings.Save()
         ConfirmMouse.ShowDialog()

@@ -434,37 +434,37 @@ Partial Public Class Form1
     ''' saved is this field's text from before the double-click.
     ''' </summary>
     Private Sub tb_mHThrottleUp_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_mHThrottleUp.DoubleClick
-        My.Settings.Keybind = tb_mHThrottleUp.Text
+        My.Settings.mousebind = tb_mHThrottleUp.Text
         My.Settings.Save()
-        ConfirmKey.ShowDialog()
-        tb_mHThrottleUp.Text = ConfirmKey.TB_Key.Text.ToUpper
+        ConfirmMouse.ShowDialog()
+        tb_mHThrottleUp.Text = ConfirmMouse.rKeyOut.ToUpper
     End Sub
 
     Private Sub tb_mHThrottleDown_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_mHThrottleDown.DoubleClick
-        My.Settings.Keybind = tb_mHThrottleDown.Text
+        My.Settings.mousebind = tb_mHThrottleDown.Text
         My.Settings.Save()
-        ConfirmKey.ShowDialog()
-        tb_mHThrottleDown.Text = ConfirmKey.TB_Key.Text.ToUpper
+        ConfirmMouse.ShowDialog()
+        tb_mHThrottleDown.Text = ConfirmMouse.rKeyOut.ToUpper
     End Sub
 
     Private Sub tb_mHYawRight_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_mHYawRight.DoubleClick
-        My.Settings.Keybind = tb_mHYawRight.Text
+        My.Settings.mousebind = tb_mHYawRight.Text
         My.Settings.Save()
-        ConfirmKey.ShowDialog()
-        tb_mHYawRight.Text = ConfirmKey.TB_Key.Text.ToUpper
+        ConfirmMouse.ShowDialog()
+        tb_mHYawRight.Text = ConfirmMouse.rKeyOut.ToUpper
     End Sub
 
     Private Sub tb_mHYawLeft_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_mHYawLeft.DoubleClick
-        My.Settings.Keybind = tb_mHYawLeft.text
+        My.Settings.mousebind = tb_mHYawLeft.text
         My.Settings.Save()
-        ConfirmKey.ShowDialog()
-        tb_mHYawLeft.Text = ConfirmKey.TB_Key.Text.ToUpper
+        ConfirmMouse.ShowDialog()
+        tb_mHYawLeft.Text = ConfirmMouse.rKeyOut.ToUpper
     End Sub
 
     Private Sub tb_mHPitchDown_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_mHPitchDown.DoubleClick
-        My.Settings.Keybind = tb_mHPitchDown.Text
+        My.Settings.mousebind = tb_mHPitchDown.Text
         My.Settings.Save()
-        ConfirmKey.ShowDialog()
-        tb_mHPitchDown.Text = ConfirmKey.TB_Key.Text.ToUpper
+        ConfirmMouse.ShowDialog()
+        tb_mHPitchDown.Text = ConfirmMouse.rKeyOut.ToUpper
     End Sub
 End Class

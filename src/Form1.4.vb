@@ -27,6 +27,7 @@ Partial Public Class Form1
         End Try
         Try
             If My.Settings.AutoUpdate = True Then
+                CheckForUpdate()
                 ' This is a substring test, not a version comparison. The dialog appears only when
                 ' the current version text does not occur anywhere in newestversion. If either
                 ' value is Nothing, the exception is swallowed and no dialog appears.
