@@ -29,4 +29,115 @@ Public Class Form1Tests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub SaveWritesTheChangedControlsToTheProfile()
+        LayOut()
+        Run(Sub()
+                Dim main = StartForm1()
+                main.tb_Width.Text = "1920"
+                main.cb_FullScreen.CheckState = CheckState.Unchecked
+                main.cmb_Texture.Text = "Ultra"
+                main.tbar_MusicVolume.Value = 750000
+                Click(main.bt_Save)
+                Assert.Equal("1920", ValueIn(ProfileFile, "GstRender.ResolutionWidth"))
+                Assert.Equal("0", ValueIn(ProfileFile, "GstRender.FullscreenEnabled"))
+                Assert.Equal("3", ValueIn(ProfileFile, "GstRender.TextureQuality"))
+                Assert.Equal("0.750000", ValueIn(ProfileFile, "GstAudio.MusicVolume"))
+                Assert.Equal({"New Settings Saved!"}, Messages)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BackupThenResetPutsTheBackedUpProfileBack()
+        LayOut(withBackup:=False)
+        Run(Sub()
+                Dim main = StartForm1()
+                Assert.Equal({"Click the Backup Button at the bottom before making any changes!"}, Messages)
+                Assert.False(main.bt_Reset.Visible)
+                Dim original = File.ReadAllText(ProfileFile)
+                Click(main.bt_Backup)
+                Assert.Equal(original, File.ReadAllText(BackupFile))
+                Assert.True(main.bt_Reset.Visible)
+                main.tb_Width.Text = "800"
+                Click(main.bt_Save)
+                Assert.Equal("800", ValueIn(ProfileFile, "GstRender.ResolutionWidth"))
+                Click(main.bt_Reset)
+                Assert.Equal(original, File.ReadAllText(ProfileFile))
+                Assert.Equal("1680", main.tb_Width.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TextSaveWritesTheProfileAndUndoPutsTheLastOneBack()
+        LayOut()
+        Run(Sub()
+                Dim main = StartForm1()
+                Dim original = File.ReadAllText(ProfileFile)
+                main.tb_Settings.Text = main.tb_Settings.Text.Replace("GstRender.ResolutionWidth 1680", "GstRender.ResolutionWidth 1600")
+                Click(main.Bt_ConfigSave)
+                Assert.Equal("1600", ValueIn(ProfileFile, "GstRender.ResolutionWidth"))
+                Assert.Equal("1600", main.tb_Width.Text)
+                Click(main.bt_ConfigUndo)
+                Assert.Equal(original, File.ReadAllText(ProfileFile))
+                Assert.Equal("1680", main.tb_Width.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub StartGameStartsTheGame()
+        LayOut()
+        Dim log = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "bf3-started.log")
+        File.Delete(log)
+        Run(Sub() Click(StartForm1().bt_StartGame))
+        Dim waited = Diagnostics.Stopwatch.StartNew()
+        While Not File.Exists(log) AndAlso waited.Elapsed.TotalSeconds < 20
+            Threading.Thread.Sleep(100)
+        End While
+        Assert.True(File.Exists(log))
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub FivePointOneLocksStereoAndNarrowsTheSoundSystems()
+        LayOut()
+        Run(Sub()
+                Dim main = StartForm1()
+                main.cb_StereoMode.CheckState = CheckState.Checked
+                main.cmb_YourSoundSystem.Text = "TV"
+                main.cb_FivePointOne.CheckState = CheckState.Checked
+                Assert.False(main.cb_StereoMode.Enabled)
+                Assert.Equal(CheckState.Unchecked, main.cb_StereoMode.CheckState)
+                Assert.Equal("HIFI", main.cmb_YourSoundSystem.Text)
+                Assert.Equal({"HIFI", "Home Cinema", "War Tapes"}, main.cmb_YourSoundSystem.Items.Cast(Of String)())
+                Assert.Equal(1, Global.BF3_Config_Utility.My.MySettings.Default.FivePointone)
+                main.cb_FivePointOne.CheckState = CheckState.Unchecked
+                Assert.True(main.cb_StereoMode.Enabled)
+                Assert.Equal(5, main.cmb_YourSoundSystem.Items.Count)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SelectingAProfileShowsItsText()
+        LayOut()
+        Run(Sub()
+                Dim main = StartForm1()
+                main.ListBoxProfile.SelectedIndex = 1
+                Assert.Equal(File.ReadAllText(Path.Combine(SettingsDir, "Pilot_Profiles")), main.tb_ProfileTextSettings.Text)
+                Assert.Equal("Profile Pilot", main.lbl_Profile.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExitClosesTheMainWindow()
+        LayOut()
+        Run(Sub()
+                Dim main = StartForm1()
+                Click(main.bt_Exit)
+                Assert.True(main.IsDisposed)
+                main = StartForm1()
+                main.ExitToolStripMenuItem.PerformClick()
+                Assert.True(main.IsDisposed)
+            End Sub)
+    End Sub
+
 End Class
