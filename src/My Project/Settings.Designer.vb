@@ -149,7 +149,7 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("GstKeyBinding.Common.ScoreBoard.0.button 15" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "GstKeyBinding.Common.Chatall.0.button 36" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
@@ -160,16 +160,13 @@ Namespace My
             "GstKeyBinding.Common.FullMap.0.button 50" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "GstKeyBinding.Common.ZoomMiniMap.0.button 49" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "GstKeyBinding.Common.ToggleChat.0.button 35" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10))> _
-        Public Property COMMON() As String
+        Public ReadOnly Property COMMON() As String
             Get
                 Return CType(Me("COMMON"), String)
             End Get
-            Set(ByVal value As String)
-                Me("COMMON") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("GstKeyBinding.Heli.ThrottleUp.0.button 17" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "GstKeyBinding.Heli.ThrottleDown.0.button 31" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
@@ -227,16 +224,13 @@ Namespace My
             "GstKeyBinding.Heli.VehicleSeat4.1.button 8" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "GstKeyBinding.Heli.VehicleSeat5.1.button 8" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "GstKeyBinding.Heli.VehicleSeat6.1.button 8" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10))> _
-        Public Property INHELI() As String
+        Public ReadOnly Property INHELI() As String
             Get
                 Return CType(Me("INHELI"), String)
             End Get
-            Set(ByVal value As String)
-                Me("INHELI") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("GstKeyBinding.OnFoot.Forward.0.button 17" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "GstKeyBinding.OnFoot.Backward.0.button 31" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
@@ -328,16 +322,13 @@ Namespace My
             "GstKeyBinding.OnFoot.VehicleSeat4.1.button 8" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "GstKeyBinding.OnFoot.VehicleSeat5.1.button 8" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "GstKeyBinding.OnFoot.VehicleSeat6.1.button 8" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10))> _
-        Public Property ONFOOT() As String
+        Public ReadOnly Property ONFOOT() As String
             Get
                 Return CType(Me("ONFOOT"), String)
             End Get
-            Set(ByVal value As String)
-                Me("ONFOOT") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("GstKeyBinding.Jet.ThrottleUp.0.button 17" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "GstKeyBinding.Jet.ThrottleDown.0.button 31" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
@@ -383,16 +374,13 @@ Namespace My
             "GstKeyBinding.Jet.SelectSecondaryWeapon.1.button 8" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "GstKeyBinding.Jet.FireCounterMeasures.1.button 8" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "GstKeyBinding.Jet.EnterExitVehicle.1.button 8" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10))> _
-        Public Property INJET() As String
+        Public ReadOnly Property INJET() As String
             Get
                 Return CType(Me("INJET"), String)
             End Get
-            Set(ByVal value As String)
-                Me("INJET") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("GstKeyBinding.Vehicle.Accelerate.0.button 17" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "GstKeyBinding.Vehicle.BrakeReverse.0.button 31" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
@@ -458,13 +446,10 @@ Namespace My
             "GstKeyBinding.Vehicle.VehicleSeat4.1.button 8" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "GstKeyBinding.Vehicle.VehicleSeat5.1.button 8" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "GstKeyBinding.Vehicle.VehicleSeat6.1.button 8" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10))> _
-        Public Property VEHICLE() As String
+        Public ReadOnly Property VEHICLE() As String
             Get
                 Return CType(Me("VEHICLE"), String)
             End Get
-            Set(ByVal value As String)
-                Me("VEHICLE") = value
-            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _

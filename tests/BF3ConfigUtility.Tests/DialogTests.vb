@@ -1,14 +1,7 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' ConfirmKey and ConfirmMouse, the dialogs that capture a new binding.
 ''' </summary>
 Public Class DialogTests
-
-    Private Shared Sub Press(ByVal dialog As Form, ByVal key As Keys)
-        Dim processCmdKey = dialog.GetType().GetMethod("ProcessCmdKey", BindingFlags.NonPublic Or BindingFlags.Instance)
-        processCmdKey.Invoke(dialog, {New Message(), key})
-    End Sub
 
     <Fact>
     Public Sub ConfirmKeyNamesThePressedKeyAndCancelKeepsTheOldOne()

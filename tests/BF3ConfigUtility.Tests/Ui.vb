@@ -96,6 +96,12 @@ Public Module Ui
         Raise(target, "OnClick", EventArgs.Empty)
     End Sub
 
+    ''' <summary>A key press reaching a dialog, as the message loop hands it on.</summary>
+    Public Sub Press(ByVal dialog As Form, ByVal key As Keys)
+        Dim processCmdKey = dialog.GetType().GetMethod("ProcessCmdKey", BindingFlags.NonPublic Or BindingFlags.Instance)
+        processCmdKey.Invoke(dialog, {New Message(), key})
+    End Sub
+
     Public Sub DoubleClick(ByVal target As Control)
         Raise(target, "OnDoubleClick", EventArgs.Empty)
     End Sub
