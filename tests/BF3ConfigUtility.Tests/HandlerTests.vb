@@ -58,6 +58,9 @@ Public Class HandlerTests
                 Assert.Equal("http://battlelog.battlefield.com/bf3/", browser.tb_Address.Text)
                 Click(browser.bt_AddTab)
                 Assert.Equal(2, browser.TabControl1.TabCount)
+                For Each button In {browser.bt_Go, browser.bt_Back, browser.bt_Forward, browser.bt_Home, browser.bt_Refresh}
+                    Click(button)
+                Next
                 Dim refresh = MyProject.Forms.AutoRefresh
                 OnDialog = Sub(dialog)
                                refresh.cb_AutoRefresh.CheckState = CheckState.Checked
