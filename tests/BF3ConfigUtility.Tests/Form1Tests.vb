@@ -140,4 +140,34 @@ Public Class Form1Tests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub TheProgramStartsAndKeepsItsSettingsForTheNextStart()
+        ' The program itself, started under Mono with a home of its own: its main form loads and
+        ' saves the settings, which must hold their values (not blanks) for the next start.
+        LayOut()
+        Dim home = Path.Combine(Path.GetTempPath(), "bf3-config-utility-start")
+        If Directory.Exists(home) Then Directory.Delete(home, True)
+        Directory.CreateDirectory(Path.Combine(home, "Battlefield 3", "settings"))
+        For Each file In Directory.GetFiles(SettingsDir)
+            IO.File.Copy(file, Path.Combine(home, "Battlefield 3", "settings", Path.GetFileName(file)))
+        Next
+        Dim program As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BF3ConfigUtility.exe")
+        Dim start As New Diagnostics.ProcessStartInfo("mono", """" & program & """") With {.UseShellExecute = False}
+        start.EnvironmentVariables("HOME") = home
+        Dim config As String = Nothing
+        Using running = Diagnostics.Process.Start(start)
+            Dim waited = Diagnostics.Stopwatch.StartNew()
+            While config Is Nothing AndAlso Not running.HasExited AndAlso waited.Elapsed.TotalSeconds < 60
+                Threading.Thread.Sleep(200)
+                config = Directory.GetFiles(home, "user.config", SearchOption.AllDirectories).FirstOrDefault()
+            End While
+            Threading.Thread.Sleep(500)
+            Assert.False(running.HasExited)
+            running.Kill()
+        End Using
+        Dim saved = File.ReadAllText(config)
+        Assert.Contains("<value>http://localhost:8000/version.txt</value>", saved)
+        Assert.Contains("<value>90</value>", saved)
+    End Sub
+
 End Class
