@@ -50,7 +50,7 @@ Partial Public Class Form1
             ' "75".
             Call WInfo.WriterTBarInfo(dDialogueVolume, CStr(tbar_DialogueVolume.Value))
             Call WInfo.WriterTBarInfo(dMusicVolume, CStr(tbar_MusicVolume.Value))
-            ' Four steps of 10 take the bar to 40 across the writes. It is then set to 100 once
+            ' Nine steps of 10 take the bar to 90 across the writes. It is then set to 100 once
             ' everything is done.
             P1.Value = P1.Value + 10
             Call WInfo.WriterCMBInfo(dTextureQuality, cmb_Texture.Text)
