@@ -153,10 +153,10 @@ Public Class Browser
     'Trying to change the tool bar of the web page is done loading
     Private Sub Done(ByVal sender As Object, ByVal e As WebBrowserDocumentCompletedEventArgs)
         Try
-            ' Uses the selected tab rather than the sender. If the user switches tabs before
-            ' loading ends, the title goes to whichever tab is showing.
-            TabControl1.SelectedTab.Text = CType(TabControl1.SelectedTab.Controls(0), WebBrowser).DocumentTitle
-            tb_Address.Text = CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Url.ToString()
+            ' The title goes to the tab of the browser that finished loading, and its address to
+            ' the address bar only while that tab is the one showing.
+            CType(sender, WebBrowser).Parent.Text = CType(sender, WebBrowser).DocumentTitle
+            If CType(sender, WebBrowser).Parent Is TabControl1.SelectedTab Then tb_Address.Text = CType(sender, WebBrowser).Url.ToString()
             bt_AddTab.Enabled = True
         Catch ex As Exception
 
@@ -251,11 +251,12 @@ Public Class Browser
         ' buttons.
         If TabControl1.TabPages.Count = 1 Then
         Else
-            TabControl1.TabPages.RemoveAt(TabControl1.SelectedIndex)
-            ' After removal, the last tab is selected and int is lowered to match the new count.
+            TabControl1.SelectedTab.Dispose()
+            ' Disposing the tab removes it with its browser. After that, the last tab is selected
+            ' and int is lowered to match the new count.
             TabControl1.SelectTab(TabControl1.TabPages.Count - 1)
             int = int - 1
-            tb_Address.Text = CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Url.ToString()
+            tb_Address.Text = CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Url?.ToString()
         End If
     End Sub
 #End Region

@@ -45,8 +45,10 @@ Public Class ConfirmKey
                 keyName = "LSHIFT"
             Case Keys.RShiftKey
                 keyName = "RSHIFT"
-            Case Keys.Menu, Keys.LMenu, Keys.RMenu
+            Case Keys.Menu, Keys.LMenu
                 keyName = "LALT"
+            Case Keys.RMenu
+                keyName = "RALT"
             Case Keys.OemSemicolon
                 keyName = ";"
             Case Keys.OemQuotes

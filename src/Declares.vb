@@ -21,14 +21,10 @@ Public Class Keyboardinfo
     Public Sub WriteKeyboardInfo(ByVal wKyIn As String)
         Dim keyIn As String
         Dim keyOut As String
-        ' The key name is taken from the field wKeyIn, not from the argument wKyIn, so a caller
-        ' sets wKeyIn before calling and then reads wkeyOut.
-        keyIn = wKeyIn
+        keyIn = wKyIn
         keyOut = wkeyOut
         keyOut = ""
-        ' There is no Case Else and wkeyOut is not cleared first, so a name not listed leaves the
-        ' code from the previous call in wkeyOut. Select Case takes only the first matching Case,
-        ' so each name yields one code.
+        ' Select Case takes only the first matching Case, so each name yields one code.
         Select Case keyIn
             Case "ESC"
                 wkeyOut = "1"
@@ -180,7 +176,7 @@ Public Class Keyboardinfo
                 wkeyOut = "183"
             Case "RCTRL"
                 wkeyOut = "157"
-            Case "LALT"
+            Case "RALT"
                 wkeyOut = "184"
             Case "UP"
                 wkeyOut = "200"
@@ -196,9 +192,9 @@ Public Class Keyboardinfo
                 wkeyOut = "220"
             Case "APPMENU"
                 wkeyOut = "221"
-            ' An empty name stands for an unbound key. In Visual Basic a Nothing string compares
-            ' equal to "", so Nothing also ends up here.
-            Case ""
+            ' An empty name, or one not listed, stands for an unbound key. In Visual Basic a
+            ' Nothing string compares equal to "", so Nothing also ends up here.
+            Case Else
                 wkeyOut = "255"
         End Select
     End Sub
@@ -211,8 +207,8 @@ Public Class Keyboardinfo
         keyIn = rkyIn
         keyOut = rKeyOut
         keyOut = ""
-        ' Unlike the write direction, rKeyOut is emptied before matching, so any code not listed,
-        ' such as 41 or 71 to 77, reads back as no key.
+        ' As in the write direction, anything not listed means no key: rKeyOut is emptied before
+        ' matching, so a code such as 41 or 71 to 77 reads back as no key.
         rKeyOut = keyOut
         rKeyIn = rkyIn
         ' Both "0" and "255" read as an empty name, meaning unbound. Writing an empty name always
@@ -372,7 +368,7 @@ Public Class Keyboardinfo
             Case "157"
                 rKeyOut = "RCTRL"
             Case "184"
-                rKeyOut = "LALT"
+                rKeyOut = "RALT"
             Case "200"
                 rKeyOut = "UP"
             Case "203"
@@ -415,8 +411,8 @@ Public Class MouseInfo
     Public Sub WriteMouseInfo(ByVal wKyIn As String)
         wKeyIn = wKyIn
         ' Buttons are numbered from 0: LMB is 0, RMB is 1, and MOUSE2 to MOUSE7 keep their own
-        ' digit. An empty name writes 8, the unbound code, which ReadMouseInfo turns back into an
-        ' empty name. A name not listed leaves wkeyOut unchanged from the last call.
+        ' digit. An empty name, or one not listed such as an axis, writes 8, the unbound code,
+        ' which ReadMouseInfo turns back into an empty name.
         Select Case wKeyIn
             Case "LMB"
                 wkeyOut = "0"
@@ -434,7 +430,7 @@ Public Class MouseInfo
                 wkeyOut = "6"
             Case "MOUSE7"
                 wkeyOut = "7"
-            Case ""
+            Case Else
                 wkeyOut = "8"
         End Select
         wKyIn = ""

@@ -4,8 +4,8 @@ Partial Public Class Form1
 #Region "Start Game"
 
     ''' <summary>
-    ''' Launches the game by passing GameStart to Process.Start; the handlers around it wrap
-    ''' only that one call.
+    ''' Launches the game by passing GameStart to Process.Start; the inner handler passes a
+    ''' failure on to the outer one, which says the game was not found.
     ''' </summary>
     Private Sub bt_StartGame_Click(sender As Object, e As EventArgs) Handles bt_StartGame.Click
         Try
@@ -14,7 +14,7 @@ Partial Public Class Form1
                 ' GameStart can be an executable path or anything the shell can open.
                 Process.Start(GameStart)
             Catch ex As Exception
-
+                Throw
             End Try
         Catch exp As Exception
             MessageBox.Show("Game excutibule not found!", "Can not Find")

@@ -27,7 +27,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Reads the newest version's text from My.Settings.UpdateAddress into newestversion and the
-    ''' program's own version into Currentversion. False when the address gives no answer.
+    ''' program's own version into Currentversion. False when the address gives no answer or no
+    ''' version number.
     ''' </summary>
     Private Function CheckForUpdate() As Boolean
         Currentversion = My.Application.Info.Version.ToString
@@ -36,7 +37,7 @@ Partial Public Class Form1
             request.Timeout = 10000
             response = CType(request.GetResponse(), HttpWebResponse)
             sr = New StreamReader(response.GetResponseStream())
-            newestversion = sr.ReadToEnd.Trim
+            newestversion = New Version(sr.ReadToEnd.Trim).ToString
             sr.Close()
             response.Close()
             Return True
@@ -48,7 +49,7 @@ Partial Public Class Form1
     Private Sub CheckForUpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckForUpdateToolStripMenuItem.Click, bt_BF3ConfigUtilityWeb.Click
         If CheckForUpdate() = False Then
             MessageBox.Show("The update server did not answer. Please try again later.", "Check for Update")
-        ElseIf newestversion.Contains(Currentversion) Then
+        ElseIf New Version(newestversion) <= New Version(Currentversion) Then
             MessageBox.Show("You have the newest version, " & Currentversion & ".", "Check for Update")
         Else
             GetUpdate.ShowDialog()

@@ -28,10 +28,10 @@ Partial Public Class Form1
         Try
             If My.Settings.AutoUpdate = True Then
                 CheckForUpdate()
-                ' This is a substring test, not a version comparison. The dialog appears only when
-                ' the current version text does not occur anywhere in newestversion. If either
-                ' value is Nothing, the exception is swallowed and no dialog appears.
-                If newestversion.Contains(Currentversion) Then
+                ' The two are compared as versions. The dialog appears only when newestversion is
+                ' the higher one. If either value is missing or no version, the exception is
+                ' swallowed and no dialog appears.
+                If New Version(newestversion) <= New Version(Currentversion) Then
                 Else
                     ' Shown modally from Load, so the rest of the form's setup waits until the
                     ' update dialog is closed.

@@ -360,7 +360,7 @@ Partial Public Class Form1
             'User.cfg additional Setting's.
             Try
                 ' A failure in this inner block only shows the administrator message. The main
-                ' settings already written stay written, the outer retry is not triggered, and the
+                ' settings already written stay written, the outer error is not shown, and the
                 ' save goes on to the display steps.
                 If caDrawFPS = "1" Then
                     Call WInfo.WriterAInfo(aDrawFPS, CStr(cb_DrawFPS.CheckState))
@@ -438,29 +438,29 @@ Partial Public Class Form1
 
         Catch
 
-            ' Any failure in the outer block runs this whole handler again from the start,
-            ' re-reading and re-writing every setting.
-            bt_Save.PerformClick()
+            ' Any failure in the outer block, such as a missing or locked settings file, is
+            ' reported and the save stops there.
+            MessageBox.Show("Error! Settings not saved! Please check directory read, write permission.", "Error")
 
         End Try
         'Save FOV Limit
-        My.Settings.hFOV = CInt(cmb_hFOV.Text)
+        If IsNumeric(cmb_hFOV.Text) Then My.Settings.hFOV = CInt(cmb_hFOV.Text)
         ' The FOV limit is stored after the Try block, so it is saved whether the writes above
-        ' succeeded or went through the retry.
+        ' succeeded or failed. Text that is not a number leaves the stored limit as it was.
         My.Settings.Save()
     End Sub
 
     Private Sub bt_Backup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_Backup.Click
         'Read and Write Config File for Backup.
-        Dim cf As String = ConfigFile ' Start Reading Config File.
-        ' The read happens before the Try, so only the write of the copy is covered by the error
-        ' message below.
-        Dim sr As New System.IO.StreamReader(cf)
-        Dim cfcontent As String = sr.ReadToEnd()
-        sr.Close()
-        Dim ConfigFileContent As String = cfcontent 'Stop Reading.
-
         Try 'Write Config File.
+            Dim cf As String = ConfigFile ' Start Reading Config File.
+            ' The read is inside the Try, so a missing or unreadable settings file gets the error
+            ' message below, like a failed write of the copy.
+            Dim sr As New System.IO.StreamReader(cf)
+            Dim cfcontent As String = sr.ReadToEnd()
+            sr.Close()
+            Dim ConfigFileContent As String = cfcontent 'Stop Reading.
+
             ' The StreamWriter path constructor replaces any existing backup file with the current
             ' settings.
             Dim oWrite As New System.IO.StreamWriter(ConfigFileBackup)

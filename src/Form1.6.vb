@@ -25,10 +25,11 @@ Partial Public Class Form1
             Dim configLocation As String = ConfigFile
             ' This StreamWriter constructor creates the file or truncates an existing one, so the
             ' old settings are gone from here on. Every settings read below runs after the writer
-            ' is closed, so the restored text is already flushed to disk when they start.
-            Dim configDataIn As StreamWriter = New StreamWriter(configLocation)
-            configDataIn.Write(backupInput)
-            configDataIn.Close()
+            ' is closed, so the restored text is already flushed to disk when they start. Using
+            ' closes it even when the write fails.
+            Using configDataIn As StreamWriter = New StreamWriter(configLocation)
+                configDataIn.Write(backupInput)
+            End Using
             'BF3 Config File has been reset
 
             Try 'Graphics

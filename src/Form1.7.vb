@@ -9,8 +9,8 @@ Partial Public Class Form1
             Dim D1 As String
             ' For an item "Soldier" this reads "<My Documents>\Battlefield
             ' 3\settings\Soldier_Profiles". If nothing is selected, the name is just "_Profiles".
-            ' Any error opening or reading the file is swallowed, and the text box keeps its
-            ' earlier text.
+            ' Any error opening or reading the file empties the text box, so it shows no other
+            ' profile's text.
             Dim File1 As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Battlefield 3\settings\" & ListBoxProfile.SelectedItem & "_Profiles"
             Dim sr As StreamReader = New StreamReader(File1)
             line = sr.ReadToEnd
@@ -18,7 +18,7 @@ Partial Public Class Form1
             D1 = line
             tb_ProfileTextSettings.Text = line.ToString
         Catch ex As Exception
-
+            tb_ProfileTextSettings.Text = ""
         End Try
     End Sub
 

@@ -19,8 +19,7 @@ Partial Public Class Form1
         '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
         Try
             ' The old text is read before anything is written. If ConfigFile is missing or locked,
-            ' this read throws, the empty Catch swallows it, and the write below is skipped
-            ' entirely.
+            ' this read throws, the write below is skipped, and the Catch reports it.
             Dim FileName As String
             Dim builder As String
             FileName = ConfigFile
@@ -48,7 +47,8 @@ Partial Public Class Form1
             sWriter.Close()
 
         Catch ex As Exception
-
+            MessageBox.Show("Error! Settings not saved! Please check directory read, write permission.", "Error")
+            Exit Sub
         End Try
 
         '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
@@ -1444,8 +1444,8 @@ Partial Public Class Form1
             Catch ex As Exception
 
             End Try
-            ' This message appears whenever loading gets this far. The write at the top sits in
-            ' its own Try, and its outcome is not checked before this message.
+            ' This message appears whenever loading gets this far. A failed write at the top has
+            ' already been reported and ended the handler.
             MessageBox.Show("New Settings Saved!", "Saved!")
 
         Catch ex As Exception

@@ -7,9 +7,8 @@ Partial Public Class Form1
     ''' buttons to match whether a backup exists.
     ''' </summary>
     Private Sub bt_ConfigUndo_Click_1(sender As System.Object, e As System.EventArgs) Handles bt_ConfigUndo.Click
-        ' A failure while restoring is ignored. The handler still goes on to reload whatever
-        ' ConfigFile holds at that point. If LastSetting is empty, the file is left empty, and
-        ' every binding below that has a default shows that default.
+        ' A failure while restoring is reported and ends the handler. If LastSetting is empty,
+        ' the file is left empty, and every binding below that has a default shows that default.
         Try
             ' Opening the writer on a path creates the file or cuts it to zero length straight
             ' away, before LastSetting is written.
@@ -26,7 +25,8 @@ Partial Public Class Form1
             ' that read throws.
             tb_Settings.Text = My.Settings.LastSetting
         Catch ex As Exception
-
+            MessageBox.Show("Error! Settings not saved! Please check directory read, write permission.", "Error")
+            Exit Sub
         End Try
 
         ' The list is cleared first so repeated clicks do not stack duplicate entries. With 5.1

@@ -621,10 +621,10 @@ Public Class Writer
 
         ifindkey = myInfo
         Dim yIfindkey As String
-        ' wtextin is converted to a Double and the product back to text. For example, slider
-        ' 750000 gives 0.75, 1000000 gives 1 and 0 gives 0, so slider positions map to 0 through 1
-        ' in millionths.
-        fInfo = (wtextin * 0.000001)
+        ' wtextin is converted to a Double and the product back to text with a dot, whatever the
+        ' culture. For example, slider 750000 gives 0.75, 1000000 gives 1 and 0 gives 0, so slider
+        ' positions map to 0 through 1 in millionths.
+        fInfo = (wtextin * 0.000001).ToString(Globalization.CultureInfo.InvariantCulture)
 
         ' Pads the text to six decimals so it has the shape the pattern below expects: "1" becomes
         ' "1.000000" and "0.75" (length 4) becomes "0.750000". A length of 2, or 8 and more, is
@@ -674,7 +674,7 @@ Public Class Writer
         Dim yIfindkey As String
         ' Same conversion as in WriterTBarInfo: 250000 gives 0.25, which is padded below to
         ' 0.250000.
-        fInfo = (wtextin * 0.000001)
+        fInfo = (wtextin * 0.000001).ToString(Globalization.CultureInfo.InvariantCulture)
 
         If fInfo.Length = 1 Then
             fInfo = (fInfo & ".000000")
@@ -866,7 +866,7 @@ Public Class Writer
     ''' <summary>
     ''' Sets key wkyin in user.cfg to 1 when rtxtin is 1 and to 0 otherwise. When the key is absent,
     ''' it appends the pair as a new line. Every exception, including access errors under Program
-    ''' Files, is caught and not reported.
+    ''' Files, is passed on to the caller, which reports it.
     ''' </summary>
     Public Sub WriterAInfo(ByVal wkyin As String, ByVal rtxtin As String)
         wKeyIn = wkyin
@@ -885,9 +885,9 @@ Public Class Writer
                 myInfo = gConfigRead.ReadToEnd
                 gConfigRead.Close()
                 gInfo = myInfo
-                ' This is a plain substring test, so the key inside a longer name also counts as
-                ' present.
-                If gInfo.Contains(wKeyIn) = True Then
+                ' The key counts as present only where the pattern below finds it with its value,
+                ' not inside a longer name.
+                If Regex.IsMatch(gInfo, wKeyIn & "\s\d") = True Then
 
                     ' Uses the same numeric comparison as WriterCBInfo, so non-numeric text throws
                     ' and the Catch swallows it.
@@ -1021,6 +1021,7 @@ Public Class Writer
 
             End If
         Catch SaveEx As Exception
+            Throw
         End Try
     End Sub
 #End Region

@@ -68,6 +68,27 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub SaveTextSaveAndBackupSayWhenTheProfileCannotBeWritten()
+        LayOut(withBackup:=False)
+        Run(Sub()
+                Dim main = StartForm1()
+                main.cmb_hFOV.Text = "wide"
+                Click(main.bt_Save)
+                Assert.Equal(90, Global.BF3_Config_Utility.My.MySettings.Default.hFOV)
+                main.tb_Settings.Text = "GstRender.ResolutionWidth 1600"
+                Using locked As New FileStream(ProfileFile, FileMode.Open, FileAccess.Read, FileShare.Read)
+                    Click(main.Bt_ConfigSave)
+                End Using
+                File.Delete(ProfileFile)
+                Click(main.bt_Save)
+                Click(main.bt_Backup)
+                Dim notSaved = "Error! Settings not saved! Please check directory read, write permission."
+                Assert.Equal({"Click the Backup Button at the bottom before making any changes!", "New Settings Saved!", notSaved, notSaved,
+                              "Error! Backup not complete! Please check directory read, write permission."}, Messages)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TextSaveWritesTheProfileAndUndoPutsTheLastOneBack()
         LayOut()
         Run(Sub()
@@ -95,6 +116,9 @@ Public Class Form1Tests
         End While
         Assert.True(File.Exists(log))
         Assert.Empty(Messages)
+        File.Delete(Path.Combine(GameDir, "bf3.exe"))
+        Run(Sub() Click(StartForm1().bt_StartGame))
+        Assert.Equal({"Game excutibule not found!"}, Messages)
     End Sub
 
     <Fact>

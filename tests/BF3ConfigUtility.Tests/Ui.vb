@@ -45,6 +45,7 @@ Public Module Ui
     ''' <summary>Runs body on a new UI thread; closes every form it left open.</summary>
     Public Sub Run(ByVal body As Action)
         Dim failure As Exception = Nothing
+        Dim finished As Boolean = False
         Dim thread As New Thread(
             Sub()
                 Dim closer As New System.Windows.Forms.Timer With {.Interval = 50}
@@ -52,6 +53,7 @@ Public Module Ui
                 closer.Start()
                 Try
                     body()
+                    finished = True
                 Catch ex As Exception
                     failure = ex
                 Finally
@@ -65,6 +67,7 @@ Public Module Ui
         thread.Start()
         If Not thread.Join(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("the UI thread did not finish")
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
+        If Not finished Then Throw New Exception("the UI thread ended before the test did")
     End Sub
 
     Private Sub AnswerDialogs(sender As Object, e As EventArgs)

@@ -15,6 +15,16 @@ Public Class WriterReaderTests
         Assert.Equal("0", ValueIn(ProfileFile, "GstRender.FullscreenEnabled"))
         Assert.Equal("0.750000", ValueIn(ProfileFile, "GstAudio.MusicVolume"))
         Assert.Equal("3", ValueIn(ProfileFile, "GstRender.TextureQuality"))
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            writer.WriterTBarInfo("GstAudio.MusicVolume", "250000")
+            writer.WriterTBar2Info("GstInput.JoystickSensitivity", "2500000")
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Equal("0.250000", ValueIn(ProfileFile, "GstAudio.MusicVolume"))
+        Assert.Equal("2.500000", ValueIn(ProfileFile, "GstInput.JoystickSensitivity"))
     End Sub
 
     <Fact>
