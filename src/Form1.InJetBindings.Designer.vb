@@ -6,7 +6,7 @@ Partial Public Class Form1
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart6()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeInJetBindings()
         '
         'tb_mVBrakeReverse
         '

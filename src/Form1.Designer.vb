@@ -946,12 +946,12 @@ Partial Class Form1
         Me.cmb_hFOV.Name = "cmb_hFOV"
         Me.cmb_hFOV.Size = New System.Drawing.Size(47, 21)
         Me.cmb_hFOV.TabIndex = 33
-        Call InitializeComponentPart2()
-        Call InitializeComponentPart3()
-        Call InitializeComponentPart4()
-        Call InitializeComponentPart5()
-        Call InitializeComponentPart6()
-        Call InitializeComponentPart7()
-        Call InitializeComponentPart8()
+        Call InitializeMainTabs()
+        Call InitializeCommandsAndControlsTabs()
+        Call InitializeOnFootBindings()
+        Call InitializeInVehicleBindings()
+        Call InitializeInJetBindings()
+        Call InitializeInHelicopterBindings()
+        Call InitializeCommonBindingsAndMenu()
     End Sub
 End Class

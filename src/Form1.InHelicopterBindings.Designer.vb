@@ -5,7 +5,7 @@ Partial Class Form1
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart7()
+    Private Sub InitializeInHelicopterBindings()
         Panel4.Controls.Add(Me.tb_kHSelectSecondaryWeapon)
         Panel4.Controls.Add(Me.Label143)
         Panel4.Controls.Add(Me.tb_jHSelectPrimaryWeapon)

@@ -4,7 +4,7 @@ Partial Public Class Form1
 #Region " Windows Form Designer generated code "
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeOnFootBindings()
 
         '
         'tb_mEnterExitVehicle
