@@ -1,6 +1,4 @@
 Option Strict On
-Imports System.Runtime.InteropServices
-
 
 ''' <summary>
 ''' Translates keyboard bindings both ways between key names and the game's numeric codes. The
@@ -18,12 +16,7 @@ Public Class Keyboardinfo
 
 
     ' The first part will translate textual Input | Output for the user from and to Configfile.txt | BF3 | 'or C# Bindkey[] {} array -> INPUT | OUTPUT via the GUI control.
-    Public Sub WriteKeyboardInfo(ByVal wKyIn As String)
-        Dim keyIn As String
-        Dim keyOut As String
-        keyIn = wKyIn
-        keyOut = wkeyOut
-        keyOut = ""
+    Public Sub WriteKeyboardInfo(ByVal keyIn As String)
         ' Select Case takes only the first matching Case, so each name yields one code.
         Select Case keyIn
             Case "ESC"
@@ -201,22 +194,16 @@ Public Class Keyboardinfo
 
 
     ' The second part will translate code Input | Output from BF3 | or via the C# Bindkey[] {} array -> via CnfgEditor.textbox fields.
-    Public Sub ReadKeyBoardInfo(ByVal rkyIn As String)
-        Dim keyIn As String
-        Dim keyOut As String
-        keyIn = rkyIn
-        keyOut = rKeyOut
-        keyOut = ""
+    Public Sub ReadKeyBoardInfo(ByVal keyIn As String)
         ' As in the write direction, anything not listed means no key: rKeyOut is emptied before
         ' matching, so a code such as 41 or 71 to 77 reads back as no key.
-        rKeyOut = keyOut
-        rKeyIn = rkyIn
+        rKeyOut = ""
+        rKeyIn = keyIn
         ' Both "0" and "255" read as an empty name, meaning unbound. Writing an empty name always
         ' gives "255", so a 0 read from the settings is saved back as 255.
         Select Case keyIn
             Case "0"
-                keyOut = ""
-                rKeyOut = keyOut
+                rKeyOut = ""
             Case "1"
                 rKeyOut = "ESC"
             Case "2"
@@ -386,7 +373,6 @@ Public Class Keyboardinfo
             Case "255"
                 rKeyOut = ""
         End Select
-        rkyIn = ""
         ' rKeyIn holds the input only while the call runs; the result stays in rKeyOut until the
         ' next call changes it.
         rKeyIn = ""
@@ -408,8 +394,8 @@ Public Class MouseInfo
 
 
     ' The first part will translate textual Input | Output for the user from and to Configfile.txt | BF3 | 'or C# Bindkey[] {} array -> INPUT | OUTPUT via the GUI control.
-    Public Sub WriteMouseInfo(ByVal wKyIn As String)
-        wKeyIn = wKyIn
+    Public Sub WriteMouseInfo(ByVal keyIn As String)
+        wKeyIn = keyIn
         ' Buttons are numbered from 0: LMB is 0, RMB is 1, and MOUSE2 to MOUSE7 keep their own
         ' digit. An empty name, or one not listed such as an axis, writes 8, the unbound code,
         ' which ReadMouseInfo turns back into an empty name.
@@ -433,14 +419,13 @@ Public Class MouseInfo
             Case Else
                 wkeyOut = "8"
         End Select
-        wKyIn = ""
         ' wKeyIn is cleared so it holds input only during the call; the code stays in wkeyOut.
         wKeyIn = ""
     End Sub
 
     ' The second part will translate code Input | Output from BF3 | or via the C# Bindkey[] {} array -> via CnfgEditor.textbox fields.
-    Public Sub ReadMouseInfo(ByVal rkyIn As String)
-        rKeyIn = rkyIn
+    Public Sub ReadMouseInfo(ByVal keyIn As String)
+        rKeyIn = keyIn
         ' Empty input is treated as "8", the unbound code, so it yields an empty name instead of
         ' leaving the last result in rKeyOut.
         If rKeyIn = "" Then ' Sanity fallback
@@ -468,7 +453,6 @@ Public Class MouseInfo
             Case "8"
                 rKeyOut = ""
         End Select
-        rkyIn = ""
         rKeyIn = ""
     End Sub
 
@@ -476,15 +460,14 @@ Public Class MouseInfo
     ''' Reads a mouse wheel axis code into its display name. This is kept apart from ReadMouseInfo
     ''' because button codes and wheel codes are separate number ranges.
     ''' </summary>
-    Public Sub ReadMouseWheelInfo(ByVal rkyIn As String)
-        rKeyIn = rkyIn
+    Public Sub ReadMouseWheelInfo(ByVal keyIn As String)
+        rKeyIn = keyIn
         ' Only wheel code 13 is known. Any other code, including an empty one, leaves rKeyOut as
         ' it was.
         Select Case rKeyIn
             Case "13"
                 rKeyOut = "AXIS 2 Y"               ' East-west mouse wheel control.
         End Select
-        rkyIn = ""
         rKeyIn = ""
     End Sub
 

@@ -1,7 +1,4 @@
 Option Strict On
-Imports System
-Imports Microsoft
-Imports System.Drawing
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form

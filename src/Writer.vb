@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Text.RegularExpressions
-Imports System.Object
 
 ''' <summary>
 ''' Each public method reads a whole file, replaces one "key value" pair found by a regex, and
@@ -69,8 +68,7 @@ Public Class Writer
             wtextin = rtxtin
 
             Dim myInfo As String
-            Dim rConfigFile As String = ConfigFile
-            Dim ConfigReader As New StreamReader(rConfigFile)
+            Dim ConfigReader As New StreamReader(ConfigFile)
             Dim ifindkey As String
             myInfo = ConfigReader.ReadToEnd
             ConfigReader.Close()
@@ -81,16 +79,14 @@ Public Class Writer
             ' pattern has no anchors, so the first "key value" text anywhere is taken, even the
             ' tail of a longer name. \d+ takes the whole number, so "Key 12" with value 3 becomes
             ' "Key 3".
-            yIfindkey = Regex.Match(ifindkey, wKeyIn & "\s\d+").Value.ToString()
-            Dim newValue As String = wtextin
+            yIfindkey = Regex.Match(ifindkey, wKeyIn & "\s\d+").Value
             ' Replace changes every occurrence of the matched text in the whole file, not only the
             ' first match.
-            wkeyOut = myInfo.Replace(yIfindkey, wKeyIn & " " & newValue)
-            Dim wConfigFile As String = ConfigFile
+            wkeyOut = myInfo.Replace(yIfindkey, wKeyIn & " " & wtextin)
             ' The writer is opened only after Replace has run. A missing key leaves the match
             ' empty and Replace then throws ArgumentException, so the failure happens before the
             ' profile is truncated.
-            Dim ConfigWriter As New StreamWriter(wConfigFile)
+            Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
             ConfigWriter.Close()
         Catch ex As Exception
@@ -102,11 +98,10 @@ Public Class Writer
     Public Sub WriterCBInfo(ByVal wkyin As String, ByVal rtxtin As String)
         Try
             wKeyIn = wkyin
-            wtextin = (rtxtin)
+            wtextin = rtxtin
 
             Dim myInfo As String
-            Dim rConfigFile As String = ConfigFile
-            Dim ConfigReader As New StreamReader(rConfigFile)
+            Dim ConfigReader As New StreamReader(ConfigFile)
             Dim ifindkey As String
             myInfo = ConfigReader.ReadToEnd
             ConfigReader.Close()
@@ -120,10 +115,9 @@ Public Class Writer
                 ' \s\d takes only the first digit after the key, so the stored value is assumed to
                 ' be a single digit.
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
-                Dim wConfigFile As String = ConfigFile
-                Dim ConfigWriter As New StreamWriter(wConfigFile)
+                Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
                 ConfigWriter.Close()
                 Return
@@ -132,10 +126,9 @@ Public Class Writer
             ' Every value other than 1 writes 0.
             Dim offKey As String = wKeyIn & " 0"
             Dim offPattern As String = wKeyIn & "\s\d"
-            Dim offMatch As String = Regex.Match(ifindkey, offPattern).Value.ToString()
+            Dim offMatch As String = Regex.Match(ifindkey, offPattern).Value
             wkeyOut = myInfo.Replace(offMatch, offKey)
-            Dim sConfigFile As String = ConfigFile
-            Dim sConfigWriter As New StreamWriter(sConfigFile)
+            Dim sConfigWriter As New StreamWriter(ConfigFile)
             sConfigWriter.Write(wkeyOut)
             sConfigWriter.Close()
         Catch ex As Exception
@@ -151,11 +144,10 @@ Public Class Writer
     Public Sub WriterSSInfo(ByVal wkyin As String, ByVal rtxtin As String)
         Try
             wKeyIn = wkyin
-            wtextin = (rtxtin)
+            wtextin = rtxtin
 
             Dim myInfo As String
-            Dim rConfigFile As String = ConfigFile
-            Dim ConfigReader As New StreamReader(rConfigFile)
+            Dim ConfigReader As New StreamReader(ConfigFile)
             Dim ifindkey As String
             myInfo = ConfigReader.ReadToEnd
             ConfigReader.Close()
@@ -165,10 +157,9 @@ Public Class Writer
             If wtextin = "TV" Then
                 Dim wcrdkey As String = wKeyIn & " 1"
                 Dim wildcardkey As String = wkyin & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
-                Dim wConfigFile As String = ConfigFile
-                Dim ConfigWriter As New StreamWriter(wConfigFile)
+                Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
                 ConfigWriter.Close()
                 Return
@@ -176,37 +167,33 @@ Public Class Writer
             If wtextin = "HIFI" Then
                 Dim wcrdkey As String = wKeyIn & " 2"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
-                Dim wConfigFile As String = ConfigFile
-                Dim ConfigWriter As New StreamWriter(wConfigFile)
+                Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
                 ConfigWriter.Close()
             ElseIf wtextin = "Home Cinema" Then
                 Dim wcrdkey As String = wKeyIn & " 3"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
-                Dim wConfigFile As String = ConfigFile
-                Dim ConfigWriter As New StreamWriter(wConfigFile)
+                Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
                 ConfigWriter.Close()
             ElseIf wtextin = "Head Phones" Then
                 Dim wcrdkey As String = wKeyIn & " 4"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
-                Dim wConfigFile As String = ConfigFile
-                Dim ConfigWriter As New StreamWriter(wConfigFile)
+                Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
                 ConfigWriter.Close()
             ElseIf wtextin = "War Tapes" Then
                 Dim wcrdkey As String = wKeyIn & " 0"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
-                Dim wConfigFile As String = ConfigFile
-                Dim ConfigWriter As New StreamWriter(wConfigFile)
+                Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
                 ConfigWriter.Close()
             End If
@@ -226,8 +213,7 @@ Public Class Writer
             wtextin = rtxtin
 
             Dim myInfo As String
-            Dim rConfigFile As String = ConfigFile
-            Dim ConfigReader As New StreamReader(rConfigFile)
+            Dim ConfigReader As New StreamReader(ConfigFile)
             Dim ifindkey As String
             myInfo = ConfigReader.ReadToEnd
             ConfigReader.Close()
@@ -237,10 +223,9 @@ Public Class Writer
             If wtextin = "Ultra" Then
                 Dim wcrdkey As String = wKeyIn & " 3"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
-                Dim wConfigFile As String = ConfigFile
-                Dim ConfigWriter As New StreamWriter(wConfigFile)
+                Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
                 ConfigWriter.Close()
                 Return
@@ -249,19 +234,17 @@ Public Class Writer
             If wtextin = "high" Then
                 Dim wcrdkey As String = wKeyIn & " 2"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
-                Dim wConfigFile As String = ConfigFile
-                Dim ConfigWriter As New StreamWriter(wConfigFile)
+                Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
                 ConfigWriter.Close()
             ElseIf wtextin = "medium" Then
                 Dim wcrdkey As String = wKeyIn & " 1"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
-                Dim wConfigFile As String = ConfigFile
-                Dim ConfigWriter As New StreamWriter(wConfigFile)
+                Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
                 ConfigWriter.Close()
             Else
@@ -270,10 +253,9 @@ Public Class Writer
                 wtextin = "low"
                 Dim wcrdkey As String = wKeyIn & " 0"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
-                Dim wConfigFile As String = ConfigFile
-                Dim ConfigWriter As New StreamWriter(wConfigFile)
+                Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
                 ConfigWriter.Close()
             End If
@@ -293,8 +275,7 @@ Public Class Writer
             wtextin = rtxtin
 
             Dim myInfo As String
-            Dim rConfigFile As String = ConfigFile
-            Dim ConfigReader As New StreamReader(rConfigFile)
+            Dim ConfigReader As New StreamReader(ConfigFile)
             Dim ifindkey As String
             myInfo = ConfigReader.ReadToEnd
             ConfigReader.Close()
@@ -304,10 +285,9 @@ Public Class Writer
             If wtextin = "Off" Then
                 Dim wcrdkey As String = wKeyIn & " 0"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
-                Dim wConfigFile As String = ConfigFile
-                Dim ConfigWriter As New StreamWriter(wConfigFile)
+                Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
                 ConfigWriter.Close()
                 Return
@@ -316,37 +296,33 @@ Public Class Writer
             If wtextin = "2x MSAA" Then
                 Dim wcrdkey As String = wKeyIn & " 1"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
-                Dim wConfigFile As String = ConfigFile
-                Dim ConfigWriter As New StreamWriter(wConfigFile)
+                Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
                 ConfigWriter.Close()
             ElseIf wtextin = "4x MSAA" Then
                 Dim wcrdkey As String = wKeyIn & " 2"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
-                Dim wConfigFile As String = ConfigFile
-                Dim ConfigWriter As New StreamWriter(wConfigFile)
+                Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
                 ConfigWriter.Close()
             ElseIf wtextin = "8x MSAA" Then
                 Dim wcrdkey As String = wKeyIn & " 3"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
-                Dim wConfigFile As String = ConfigFile
-                Dim ConfigWriter As New StreamWriter(wConfigFile)
+                Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
                 ConfigWriter.Close()
             ElseIf wtextin = "16x MSAA" Then
                 Dim wcrdkey As String = wKeyIn & " 4"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
-                Dim wConfigFile As String = ConfigFile
-                Dim ConfigWriter As New StreamWriter(wConfigFile)
+                Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
                 ConfigWriter.Close()
             End If
@@ -362,10 +338,9 @@ Public Class Writer
     ''' </summary>
     Public Sub WriterAAPInfo(ByVal wkyin As String, ByVal rtxtin As String)
         wKeyIn = wkyin
-        wtextin = (rtxtin)
+        wtextin = rtxtin
         Dim myInfo As String
-        Dim rConfigFile As String = ConfigFile
-        Dim ConfigReader As New StreamReader(rConfigFile)
+        Dim ConfigReader As New StreamReader(ConfigFile)
         Dim ifindkey As String
         myInfo = ConfigReader.ReadToEnd
         ConfigReader.Close()
@@ -375,37 +350,33 @@ Public Class Writer
         If wtextin = "Off" Then
             Dim wcrdkey As String = wKeyIn & " 0"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
-            Dim wConfigFile As String = ConfigFile
-            Dim ConfigWriter As New StreamWriter(wConfigFile)
+            Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
             ConfigWriter.Close()
         ElseIf wtextin = "Low" Then
             Dim wcrdkey As String = wKeyIn & " 1"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
-            Dim wConfigFile As String = ConfigFile
-            Dim ConfigWriter As New StreamWriter(wConfigFile)
+            Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
             ConfigWriter.Close()
         ElseIf wtextin = "Medium" Then
             Dim wcrdkey As String = wKeyIn & " 2"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
-            Dim wConfigFile As String = ConfigFile
-            Dim ConfigWriter As New StreamWriter(wConfigFile)
+            Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
             ConfigWriter.Close()
         ElseIf wtextin = "High" Then
             Dim wcrdkey As String = wKeyIn & " 3"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
-            Dim wConfigFile As String = ConfigFile
-            Dim ConfigWriter As New StreamWriter(wConfigFile)
+            Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
             ConfigWriter.Close()
         End If
@@ -420,10 +391,9 @@ Public Class Writer
     ''' </summary>
     Public Sub WriterAFInfo(ByVal wkyin As String, ByVal rtxtin As String)
         wKeyIn = wkyin
-        wtextin = (rtxtin)
+        wtextin = rtxtin
         Dim myInfo As String
-        Dim rConfigFile As String = ConfigFile
-        Dim ConfigReader As New StreamReader(rConfigFile)
+        Dim ConfigReader As New StreamReader(ConfigFile)
         Dim ifindkey As String
         myInfo = ConfigReader.ReadToEnd
         ConfigReader.Close()
@@ -433,46 +403,41 @@ Public Class Writer
         If wtextin = "1x" Then
             Dim wcrdkey As String = wKeyIn & " 0"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
-            Dim wConfigFile As String = ConfigFile
-            Dim ConfigWriter As New StreamWriter(wConfigFile)
+            Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
             ConfigWriter.Close()
         ElseIf wtextin = "2x" Then
             Dim wcrdkey As String = wKeyIn & " 1"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
-            Dim wConfigFile As String = ConfigFile
-            Dim ConfigWriter As New StreamWriter(wConfigFile)
+            Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
             ConfigWriter.Close()
         ElseIf wtextin = "4x" Then
             Dim wcrdkey As String = wKeyIn & " 2"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
-            Dim wConfigFile As String = ConfigFile
-            Dim ConfigWriter As New StreamWriter(wConfigFile)
+            Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
             ConfigWriter.Close()
         ElseIf wtextin = "8x" Then
             Dim wcrdkey As String = wKeyIn & " 3"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
-            Dim wConfigFile As String = ConfigFile
-            Dim ConfigWriter As New StreamWriter(wConfigFile)
+            Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
             ConfigWriter.Close()
         ElseIf wtextin = "16x" Then
             Dim wcrdkey As String = wKeyIn & " 4"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
-            Dim wConfigFile As String = ConfigFile
-            Dim ConfigWriter As New StreamWriter(wConfigFile)
+            Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
             ConfigWriter.Close()
         End If
@@ -486,10 +451,9 @@ Public Class Writer
     ''' </summary>
     Public Sub WriterAOInfo(ByVal wkyin As String, ByVal rtxtin As String)
         wKeyIn = wkyin
-        wtextin = (rtxtin)
+        wtextin = rtxtin
         Dim myInfo As String
-        Dim rConfigFile As String = ConfigFile
-        Dim ConfigReader As New StreamReader(rConfigFile)
+        Dim ConfigReader As New StreamReader(ConfigFile)
         Dim ifindkey As String
         myInfo = ConfigReader.ReadToEnd
         ConfigReader.Close()
@@ -499,28 +463,25 @@ Public Class Writer
         If wtextin = "Off" Then
             Dim wcrdkey As String = wKeyIn & " 0"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
-            Dim wConfigFile As String = ConfigFile
-            Dim ConfigWriter As New StreamWriter(wConfigFile)
+            Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
             ConfigWriter.Close()
         ElseIf wtextin = "SSAO" Then
             Dim wcrdkey As String = wKeyIn & " 1"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
-            Dim wConfigFile As String = ConfigFile
-            Dim ConfigWriter As New StreamWriter(wConfigFile)
+            Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
             ConfigWriter.Close()
         ElseIf wtextin = "HBAO" Then
             Dim wcrdkey As String = wKeyIn & " 2"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
-            Dim wConfigFile As String = ConfigFile
-            Dim ConfigWriter As New StreamWriter(wConfigFile)
+            Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
             ConfigWriter.Close()
         End If
@@ -535,10 +496,9 @@ Public Class Writer
     ''' </summary>
     Public Sub WriterOGQInfo(ByVal wkyin As String, ByVal rtxtin As String)
         wKeyIn = wkyin
-        wtextin = (rtxtin)
+        wtextin = rtxtin
         Dim myInfo As String
-        Dim rConfigFile As String = ConfigFile
-        Dim ConfigReader As New StreamReader(rConfigFile)
+        Dim ConfigReader As New StreamReader(ConfigFile)
         Dim ifindkey As String
         myInfo = ConfigReader.ReadToEnd
         ConfigReader.Close()
@@ -548,55 +508,49 @@ Public Class Writer
         If wtextin = "Auto" Then
             Dim wcrdkey As String = wKeyIn & " 0"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
-            Dim wConfigFile As String = ConfigFile
-            Dim ConfigWriter As New StreamWriter(wConfigFile)
+            Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
             ConfigWriter.Close()
         ElseIf wtextin = "Low" Then
             Dim wcrdkey As String = wKeyIn & " 1"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
-            Dim wConfigFile As String = ConfigFile
-            Dim ConfigWriter As New StreamWriter(wConfigFile)
+            Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
             ConfigWriter.Close()
         ElseIf wtextin = "Medium" Then
             Dim wcrdkey As String = wKeyIn & " 2"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
-            Dim wConfigFile As String = ConfigFile
-            Dim ConfigWriter As New StreamWriter(wConfigFile)
+            Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
             ConfigWriter.Close()
         ElseIf wtextin = "High" Then
             Dim wcrdkey As String = wKeyIn & " 3"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
-            Dim wConfigFile As String = ConfigFile
-            Dim ConfigWriter As New StreamWriter(wConfigFile)
+            Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
             ConfigWriter.Close()
         ElseIf wtextin = "Ultra" Then
             Dim wcrdkey As String = wKeyIn & " 4"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
-            Dim wConfigFile As String = ConfigFile
-            Dim ConfigWriter As New StreamWriter(wConfigFile)
+            Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
             ConfigWriter.Close()
         ElseIf wtextin = "Custom" Then
             Dim wcrdkey As String = wKeyIn & " 5"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value.ToString()
+            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
-            Dim wConfigFile As String = ConfigFile
-            Dim ConfigWriter As New StreamWriter(wConfigFile)
+            Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
             ConfigWriter.Close()
         End If
@@ -610,10 +564,9 @@ Public Class Writer
     ''' </summary>
     Public Sub WriterTBarInfo(ByVal wkyin As String, ByVal rtxtin As String)
         wKeyIn = wkyin
-        wtextin = (rtxtin)
+        wtextin = rtxtin
         Dim myInfo As String
-        Dim rConfigFile As String = ConfigFile
-        Dim ConfigReader As New StreamReader(rConfigFile)
+        Dim ConfigReader As New StreamReader(ConfigFile)
         Dim fInfo As String
         Dim ifindkey As String
         myInfo = ConfigReader.ReadToEnd
@@ -645,11 +598,10 @@ Public Class Writer
         Dim newKey As String = (wKeyIn & " " & fInfo)
         ' Matches one digit, any single character (the dot is unescaped) and exactly six digits,
         ' as in "Key 0.500000". A stored value with a different number of decimals gives no match.
-        yIfindkey = Regex.Match(ifindkey, wKeyIn & "\s\d.\d\d\d\d\d\d").Value.ToString()
+        yIfindkey = Regex.Match(ifindkey, wKeyIn & "\s\d.\d\d\d\d\d\d").Value
 
         wkeyOut = myInfo.Replace(yIfindkey, newKey)
-        Dim wConfigFile As String = ConfigFile
-        Dim ConfigWriter As New StreamWriter(wConfigFile)
+        Dim ConfigWriter As New StreamWriter(ConfigFile)
         ConfigWriter.Write(wkeyOut)
         ConfigWriter.Close()
     End Sub
@@ -661,10 +613,9 @@ Public Class Writer
     ''' </summary>
     Public Sub WriterTBar2Info(ByVal wkyin As String, ByVal rtxtin As String)
         wKeyIn = wkyin
-        wtextin = (rtxtin)
+        wtextin = rtxtin
         Dim myInfo As String
-        Dim rConfigFile As String = ConfigFile
-        Dim ConfigReader As New StreamReader(rConfigFile)
+        Dim ConfigReader As New StreamReader(ConfigFile)
         Dim fInfo As String
         Dim ifindkey As String
         myInfo = ConfigReader.ReadToEnd
@@ -690,11 +641,10 @@ Public Class Writer
             fInfo = (fInfo & "0")
         End If
         Dim newKey As String = (wKeyIn & " " & fInfo)
-        yIfindkey = Regex.Match(ifindkey, wKeyIn & "\s\d.\d\d\d\d\d\d").Value.ToString()
+        yIfindkey = Regex.Match(ifindkey, wKeyIn & "\s\d.\d\d\d\d\d\d").Value
 
         wkeyOut = myInfo.Replace(yIfindkey, newKey)
-        Dim wConfigFile As String = ConfigFile
-        Dim ConfigWriter As New StreamWriter(wConfigFile)
+        Dim ConfigWriter As New StreamWriter(ConfigFile)
         ConfigWriter.Write(wkeyOut)
         ConfigWriter.Close()
     End Sub
@@ -712,8 +662,7 @@ Public Class Writer
         Negate = Ngt
         [Type] = typ
         Dim myInfo As String
-        Dim rConfigFile As String = ConfigFile
-        Dim ConfigReader As New StreamReader(rConfigFile)
+        Dim ConfigReader As New StreamReader(ConfigFile)
         Dim ifindkey As String
         myInfo = ConfigReader.ReadToEnd
         ConfigReader.Close()
@@ -730,15 +679,14 @@ Public Class Writer
             rKeyOut = kbInfo.wKeyIn
             Dim wildcardkey As String
             Dim wcrdkey As String
-            wildcardkey = Regex.Match(myInfo, wKeyIn & _Button & "\s\d+").Value.ToString()
+            wildcardkey = Regex.Match(myInfo, wKeyIn & _Button & "\s\d+").Value
             yIfindkey = wildcardkey
             wcrdkey = wKeyIn & _Button & "\s\d+"
             yfindkey = Regex.Match(yIfindkey, wcrdkey).ToString()
             ' The new number comes from kbInfo.wkeyOut as set by the WriteKeyboardInfo call above.
             ifindkey = (wKeyIn & _Button & " " & kbInfo.wkeyOut)
             wkeyOut = myInfo.Replace(wildcardkey, ifindkey)
-            Dim wConfigFile As String = ConfigFile
-            Dim ConfigWriter As New StreamWriter(wConfigFile)
+            Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
             ConfigWriter.Close()
 
@@ -774,14 +722,13 @@ Public Class Writer
             wcrdkey = wKeyIn & _Button & "\s\d+"
             ' If the defaults do not contain this key, the match is empty and Replace throws. The
             ' appended defaults stay in the file in that case.
-            wildcardkey = Regex.Match(myInfo, wcrdkey).Value.ToString()
+            wildcardkey = Regex.Match(myInfo, wcrdkey).Value
             yIfindkey = wildcardkey
             yfindkey = wKeyIn & _Button & "\s\d+"
             Dim KbInfo2 As String = Regex.Match(yIfindkey, wcrdkey).ToString()
             ifindkey = (wKeyIn & _Button & " " & kbInfo.wkeyOut)
             wkeyOut = myInfo.Replace(wildcardkey, ifindkey)
-            Dim wConfigFile As String = ConfigFile
-            Dim ConfigWriter As New StreamWriter(wConfigFile)
+            Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
             ConfigWriter.Close()
 
@@ -801,8 +748,7 @@ Public Class Writer
         wKeyIn = wkyin
         wtextin = rtxtin
         Dim myInfo As String
-        Dim rConfigFile As String = ConfigFile
-        Dim ConfigReader As New StreamReader(rConfigFile)
+        Dim ConfigReader As New StreamReader(ConfigFile)
         Dim ifindkey As String
         myInfo = ConfigReader.ReadToEnd
         ConfigReader.Close()
@@ -816,7 +762,7 @@ Public Class Writer
             mbInfo.WriteMouseInfo(mbInfo.wKeyIn)
             Dim wildcardkey As String
             Dim wcrdkey As String
-            wildcardkey = Regex.Match(myInfo, wKeyIn & _Button & "\s\d+").Value.ToString()
+            wildcardkey = Regex.Match(myInfo, wKeyIn & _Button & "\s\d+").Value
             yIfindkey = wildcardkey
             wcrdkey = wKeyIn & _Button & "\s\d+"
             ' Matching the same pattern against the matched text returns that text again, so
@@ -824,8 +770,7 @@ Public Class Writer
             yfindkey = Regex.Match(yIfindkey, wcrdkey).ToString()
             ifindkey = (wKeyIn & _Button & " " & mbInfo.wkeyOut)
             wkeyOut = myInfo.Replace(yfindkey, ifindkey)
-            Dim wConfigFile As String = ConfigFile
-            Dim ConfigWriter As New StreamWriter(wConfigFile)
+            Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
             ConfigWriter.Close()
 
@@ -846,14 +791,13 @@ Public Class Writer
 
             Dim wildcardkey As String
             Dim wcrdkey As String
-            wildcardkey = Regex.Match(myInfo, wKeyIn & _Button & "\s\d+").Value.ToString()
+            wildcardkey = Regex.Match(myInfo, wKeyIn & _Button & "\s\d+").Value
             yIfindkey = wildcardkey
             wcrdkey = wKeyIn & _Button & "\s\d+"
             yfindkey = Regex.Match(yIfindkey, wcrdkey).ToString()
             ifindkey = (wKeyIn & _Button & " " & mbInfo.wkeyOut)
             wkeyOut = myInfo.Replace(yfindkey, ifindkey)
-            Dim wConfigFile As String = ConfigFile
-            Dim ConfigWriter As New StreamWriter(wConfigFile)
+            Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
             ConfigWriter.Close()
         End If
@@ -870,14 +814,13 @@ Public Class Writer
     ''' </summary>
     Public Sub WriterAInfo(ByVal wkyin As String, ByVal rtxtin As String)
         wKeyIn = wkyin
-        wtextin = (rtxtin)
+        wtextin = rtxtin
 
         Try
 
             If File.Exists(Game_Dir) Then
 
-                Dim gConfigFile As String = Game_Dir
-                Dim gConfigRead As New StreamReader(gConfigFile)
+                Dim gConfigRead As New StreamReader(Game_Dir)
 
                 Dim myInfo As String
                 Dim gInfo As String
@@ -898,10 +841,9 @@ Public Class Writer
 
                         Dim config2key As String
                         wildcardkey = wKeyIn & "\s\d"
-                        config2key = Regex.Match(gInfo, wildcardkey).Value.ToString()
+                        config2key = Regex.Match(gInfo, wildcardkey).Value
                         rUser = (myInfo.Replace(config2key, wcrdkey))
-                        Dim wConfigFile As String = Game_Dir
-                        Dim cConfigFile As New StreamWriter(wConfigFile)
+                        Dim cConfigFile As New StreamWriter(Game_Dir)
                         cConfigFile.Write(rUser)
                         cConfigFile.Close()
 
@@ -914,10 +856,9 @@ Public Class Writer
 
                         Dim config2key As String
                         wildcardkey = wKeyIn & "\s\d"
-                        config2key = Regex.Match(gInfo, wildcardkey).Value.ToString()
+                        config2key = Regex.Match(gInfo, wildcardkey).Value
                         rUser = (myInfo.Replace(config2key, wcrdkey))
-                        Dim wConfigFile As String = Game_Dir
-                        Dim cConfigFile As New StreamWriter(wConfigFile)
+                        Dim cConfigFile As New StreamWriter(Game_Dir)
                         cConfigFile.Write(rUser)
                         cConfigFile.Close()
                         Return
@@ -955,8 +896,7 @@ Public Class Writer
                 sConfigWriter.Write("")
                 sConfigWriter.Close()
 
-                Dim fConfigFile As String = Game_Dir
-                Dim fConfigRead As New StreamReader(fConfigFile)
+                Dim fConfigRead As New StreamReader(Game_Dir)
 
                 Dim myInfo As String
                 Dim fInfo As String
@@ -974,10 +914,9 @@ Public Class Writer
 
                         Dim config2key As String
                         wildcardkey = wKeyIn & "\s\d"
-                        config2key = Regex.Match(fInfo, wildcardkey).Value.ToString()
+                        config2key = Regex.Match(fInfo, wildcardkey).Value
                         rUser = (myInfo.Replace(config2key, wcrdkey))
-                        Dim wConfigFile As String = Game_Dir
-                        Dim cConfigFile As New StreamWriter(wConfigFile)
+                        Dim cConfigFile As New StreamWriter(Game_Dir)
                         cConfigFile.Write(rUser)
                         cConfigFile.Close()
 
@@ -988,10 +927,9 @@ Public Class Writer
 
                         Dim config2key As String
                         wildcardkey = wKeyIn & "\s\d"
-                        config2key = Regex.Match(fInfo, wildcardkey).Value.ToString()
+                        config2key = Regex.Match(fInfo, wildcardkey).Value
                         rUser = (myInfo.Replace(config2key, wcrdkey))
-                        Dim wConfigFile As String = Game_Dir
-                        Dim cConfigFile As New StreamWriter(wConfigFile)
+                        Dim cConfigFile As New StreamWriter(Game_Dir)
                         cConfigFile.Write(rUser)
                         cConfigFile.Close()
 
