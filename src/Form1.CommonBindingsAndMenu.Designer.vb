@@ -543,13 +543,13 @@ Partial Class Form1
         Me.t1.Enabled = True
         Me.t1.Interval = 1000
         '
-        'P1
+        'pb_Save
         '
-        Me.P1.Location = New System.Drawing.Point(556, 0)
-        Me.P1.Name = "P1"
-        Me.P1.Size = New System.Drawing.Size(100, 24)
-        Me.P1.Style = System.Windows.Forms.ProgressBarStyle.Continuous
-        Me.P1.TabIndex = 58
+        Me.pb_Save.Location = New System.Drawing.Point(556, 0)
+        Me.pb_Save.Name = "pb_Save"
+        Me.pb_Save.Size = New System.Drawing.Size(100, 24)
+        Me.pb_Save.Style = System.Windows.Forms.ProgressBarStyle.Continuous
+        Me.pb_Save.TabIndex = 58
         '
         'bt_Exit
         '
@@ -597,7 +597,7 @@ Partial Class Form1
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Black
         Me.ClientSize = New System.Drawing.Size(656, 572)
-        Me.Controls.Add(Me.P1)
+        Me.Controls.Add(Me.pb_Save)
         Me.Controls.Add(Me.cb_AutoUpdate)
         Me.Controls.Add(Me.bt_StartGame)
         Me.Controls.Add(Me.bt_Donate)

@@ -11,7 +11,7 @@ Partial Public Class Form1
     ''' control from it. Each settings group has its own Try, so a bad value stops the rest of its
     ''' group but not later groups.
     ''' </summary>
-    Private Sub Bt_ConfigSave_Click_1(sender As Object, e As EventArgs) Handles Bt_ConfigSave.Click
+    Private Sub Bt_ConfigSave_Click(sender As Object, e As EventArgs) Handles Bt_ConfigSave.Click
 
 
         '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
@@ -20,10 +20,8 @@ Partial Public Class Form1
         Try
             ' The old text is read before anything is written. If ConfigFile is missing or locked,
             ' this read throws, the write below is skipped, and the Catch reports it.
-            Dim FileName As String
             Dim builder As String
-            FileName = ConfigFile
-            Dim sReader As New StreamReader(FileName)
+            Dim sReader As New StreamReader(ConfigFile)
             builder = sReader.ReadToEnd()
             ' The full previous file text goes into the user settings and is saved to disk before
             ' the overwrite, so it survives even if the write fails. Each save replaces it, so
@@ -104,20 +102,17 @@ Partial Public Class Form1
                 bt_Reset.Visible = False
                 bt_Reset.Enabled = False
             End If
-            Dim FileName As String
             Dim builder As String
-            FileName = ConfigFile
             ' The file is re-read instead of reusing tb_Settings.Text, so the form shows what is
             ' actually on disk. If the write above failed silently, the old file text comes back
             ' into the box. A missing or unreadable file throws here and goes to the outer Catch,
             ' and every control keeps what it showed before.
-            Dim sReader As New StreamReader(FileName)
+            Dim sReader As New StreamReader(ConfigFile)
             builder = sReader.ReadToEnd()
             sReader.Close()
 
-            Dim builder1 = builder
             ' Edits in tb_Settings that failed to save are replaced here by the text on disk.
-            tb_Settings.Text = builder.ToString
+            tb_Settings.Text = builder
 
 
             '''''''''''''''''''''''''''''''''''''''

@@ -6,7 +6,7 @@ Partial Public Class Form1
     ''' refills every control from it. It also warns about a backup and sets the Backup and Reset
     ''' buttons to match whether a backup exists.
     ''' </summary>
-    Private Sub bt_ConfigUndo_Click_1(sender As System.Object, e As System.EventArgs) Handles bt_ConfigUndo.Click
+    Private Sub bt_ConfigUndo_Click(sender As System.Object, e As System.EventArgs) Handles bt_ConfigUndo.Click
         ' A failure while restoring is reported and ends the handler. If LastSetting is empty,
         ' the file is left empty, and every binding below that has a default shows that default.
         Try
@@ -76,17 +76,15 @@ Partial Public Class Form1
             End If
 
             Dim DataFromWriter As String
-            Dim sConfigFile As String = ConfigFile
             ' If ConfigFile is missing or unreadable, this throws and control jumps to the outer
             ' catch. None of the groups below are loaded, and the load error message is shown
             ' instead of the reset message.
-            Dim InfoFromWriter As New IO.StreamReader(sConfigFile)
+            Dim InfoFromWriter As New IO.StreamReader(ConfigFile)
             DataFromWriter = InfoFromWriter.ReadToEnd
             InfoFromWriter.Close()
-            Dim ConfigDocument As String = DataFromWriter
             ' The settings box now shows the file as read back, replacing the LastSetting text
             ' placed there above.
-            tb_Settings.Text = DataFromWriter.ToString
+            tb_Settings.Text = DataFromWriter
 
             'Video Settings
             Try

@@ -15,7 +15,7 @@ Partial Class Form1
     Friend WithEvents bt_UserCfgUndo As System.Windows.Forms.Button
     Friend WithEvents bt_UserCfgSave As System.Windows.Forms.Button
     Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
-    Friend WithEvents P1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents pb_Save As System.Windows.Forms.ProgressBar
     Friend WithEvents cb_MotionBlurEnable As System.Windows.Forms.CheckBox
     Friend WithEvents cb_DeviceVSyncEnable As System.Windows.Forms.CheckBox
     Friend WithEvents Label36 As System.Windows.Forms.Label

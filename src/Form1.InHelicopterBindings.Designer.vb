@@ -290,13 +290,13 @@ Partial Class Form1
         Me.Label157.TabIndex = 413
         Me.Label157.Text = "VEHICLE SEAT 2"
         '
-        'TextBox80
+        'tb_jHVehicleSeat1
         '
-        Me.TextBox80.Location = New System.Drawing.Point(413, 612)
-        Me.TextBox80.Name = "TextBox80"
-        Me.TextBox80.ReadOnly = true
-        Me.TextBox80.Size = New System.Drawing.Size(100, 20)
-        Me.TextBox80.TabIndex = 412
+        Me.tb_jHVehicleSeat1.Location = New System.Drawing.Point(413, 612)
+        Me.tb_jHVehicleSeat1.Name = "tb_jHVehicleSeat1"
+        Me.tb_jHVehicleSeat1.ReadOnly = true
+        Me.tb_jHVehicleSeat1.Size = New System.Drawing.Size(100, 20)
+        Me.tb_jHVehicleSeat1.TabIndex = 412
         '
         'tb_mHVehicleSeat1
         '

@@ -25,7 +25,7 @@ Partial Class Form1
     Friend WithEvents tb_mHVehicleSeat2 As System.Windows.Forms.TextBox
     Friend WithEvents tb_kHVehicleSeat2 As System.Windows.Forms.TextBox
     Friend WithEvents Label157 As System.Windows.Forms.Label
-    Friend WithEvents TextBox80 As System.Windows.Forms.TextBox
+    Friend WithEvents tb_jHVehicleSeat1 As System.Windows.Forms.TextBox
     Friend WithEvents tb_mHVehicleSeat1 As System.Windows.Forms.TextBox
     Friend WithEvents tb_kHVehicleSeat1 As System.Windows.Forms.TextBox
     Friend WithEvents Label158 As System.Windows.Forms.Label

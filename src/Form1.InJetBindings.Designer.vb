@@ -1114,7 +1114,7 @@ Partial Public Class Form1
         Me.Panel4.Controls.Add(Me.tb_mHVehicleSeat2)
         Me.Panel4.Controls.Add(Me.tb_kHVehicleSeat2)
         Me.Panel4.Controls.Add(Me.Label157)
-        Me.Panel4.Controls.Add(Me.TextBox80)
+        Me.Panel4.Controls.Add(Me.tb_jHVehicleSeat1)
         Me.Panel4.Controls.Add(Me.tb_mHVehicleSeat1)
         Me.Panel4.Controls.Add(Me.tb_kHVehicleSeat1)
         Me.Panel4.Controls.Add(Me.Label158)

@@ -99,32 +99,26 @@ Partial Public Class Form1
             ' Everything from here down to the advanced tab sits inside one outer Try. If the
             ' settings file cannot be opened, all tabs are skipped and only the error message
             ' below is shown.
-            Dim fileLoc As String
-            fileLoc = ConfigFile
             Dim SR As StreamReader
             Dim Line As String
-            Dim Text As String
-            SR = New StreamReader(fileLoc)
+            SR = New StreamReader(ConfigFile)
             Line = SR.ReadToEnd
             SR.Close()
-            Text = Line
             ' The raw settings text is shown unchanged. The individual fields below are parsed by
             ' RInfo, not from this box.
-            tb_Settings.Text = Line.ToString
+            tb_Settings.Text = Line
             Try
                 ' The user config file is optional. When it exists, its full text is shown and
                 ' also saved into My.Settings.UserConfig. When it is missing, that setting keeps
                 ' whatever an earlier run stored.
                 If File.Exists(UserConfig) Then
-                    Dim fileLoc3 As String
-                    fileLoc3 = UserConfig
                     Dim SR3 As StreamReader
                     Dim Line3 As String
-                    SR3 = New StreamReader(fileLoc3)
+                    SR3 = New StreamReader(UserConfig)
                     Line3 = SR3.ReadToEnd
                     SR3.Close()
-                    tb_kUserCfg.Text = Line3.ToString
-                    My.Settings.UserConfig = Line3.ToString
+                    tb_kUserCfg.Text = Line3
+                    My.Settings.UserConfig = Line3
                     My.Settings.Save()
                 End If
             Catch ex As Exception

@@ -6,7 +6,6 @@ Partial Public Class Form1
     Private Sub ListBoxProfile_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBoxProfile.SelectedValueChanged
         Try
             Dim line As String
-            Dim D1 As String
             ' For an item "Soldier" this reads "<My Documents>\Battlefield
             ' 3\settings\Soldier_Profiles". If nothing is selected, the name is just "_Profiles".
             ' Any error opening or reading the file empties the text box, so it shows no other
@@ -15,8 +14,7 @@ Partial Public Class Form1
             Dim sr As StreamReader = New StreamReader(File1)
             line = sr.ReadToEnd
             sr.Close()
-            D1 = line
-            tb_ProfileTextSettings.Text = line.ToString
+            tb_ProfileTextSettings.Text = line
         Catch ex As Exception
             tb_ProfileTextSettings.Text = ""
         End Try

@@ -10,25 +10,22 @@ Partial Public Class Form1
     Private Sub bt_Reset_Click(sender As System.Object, e As System.EventArgs) Handles bt_Reset.Click
         Try
             Dim backupInput As String
-            Dim backupLocation As String = ConfigFileBackup
             ' The backup is read in full before the settings file is opened. If the backup is
             ' missing or unreadable, the exception goes straight to the outer Catch and the
             ' settings file is never touched.
-            Dim backupDataIn As StreamReader = New StreamReader(backupLocation)
+            Dim backupDataIn As StreamReader = New StreamReader(ConfigFileBackup)
             backupInput = backupDataIn.ReadToEnd()
             ' The settings box is filled before the settings file is written, so it shows the
             ' backup text even if the write then fails.
-            tb_Settings.Text = backupInput.ToString
+            tb_Settings.Text = backupInput
             backupDataIn.Close()
 
-            Dim configDataOut As String = backupInput
-            Dim configLocation As String = ConfigFile
             ' This StreamWriter constructor creates the file or truncates an existing one, so the
             ' old settings are gone from here on. Every settings read below runs after the writer
             ' is closed, so the restored text is already flushed to disk when they start. Using
             ' closes it even when the write fails.
-            Using configDataIn As StreamWriter = New StreamWriter(configLocation)
-                configDataIn.Write(backupInput)
+            Using configDataOut As StreamWriter = New StreamWriter(ConfigFile)
+                configDataOut.Write(backupInput)
             End Using
             'BF3 Config File has been reset
 

@@ -20,18 +20,13 @@ Partial Public Class Form1
     ''' user.cfg into My.Settings, then stores the FOV limit.
     ''' </summary>
     Private Sub bt_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_Save.Click, SaveToolStripMenuItem.Click
-        Dim RBB As New Keyboardinfo
-        Dim RBBa As New MouseInfo
-
         Try 'Read Config File for Backup
 
             ' This first read shows the settings file as it was before any of the writes below.
-            Dim cf As String = ConfigFile ' Start Reading Config File.
-            Dim sr As New System.IO.StreamReader(cf)
+            Dim sr As New System.IO.StreamReader(ConfigFile) ' Start Reading Config File.
             Dim cfcontent As String = sr.ReadToEnd()
-            tb_Settings.Text = cfcontent.ToString()
-            sr.Close()
-            Dim ConfigFileContent As String = cfcontent 'Stop Reading.
+            tb_Settings.Text = cfcontent
+            sr.Close() ' Stop Reading.
 
             'User.cfg Settings.
             Call WInfo.WriterInfo(dWidth, tb_Width.Text)
@@ -49,7 +44,7 @@ Partial Public Class Form1
             Call WInfo.WriterTBarInfo(dMusicVolume, CStr(tbar_MusicVolume.Value))
             ' Nine steps of 10 take the bar to 90 across the writes. It is then set to 100 once
             ' everything is done.
-            P1.Value = P1.Value + 10
+            pb_Save.Value = pb_Save.Value + 10
             Call WInfo.WriterCMBInfo(dTextureQuality, cmb_Texture.Text)
             Call WInfo.WriterCMBInfo(dShadowQuality, cmb_Shadow.Text)
             Call WInfo.WriterCMBInfo(dEffectsQuality, cmb_Effects.Text)
@@ -64,7 +59,7 @@ Partial Public Class Form1
             Call WInfo.WriterCBInfo(dTransparentShadows, CStr(cb_TransparentShadows.CheckState))
             Call WInfo.WriterCBInfo(dEnlighten, CStr(cb_Enlighten.CheckState))
             Call WInfo.WriterOGQInfo(dOverallGraphicsQuality, cmb_OverallGraphicsQuality.Text)
-            P1.Value = P1.Value + 10
+            pb_Save.Value = pb_Save.Value + 10
             Call WInfo.WriterCBInfo(dMouseRawInput, CStr(cb_MouseRawInput.CheckState))
             Call WInfo.WriterCBInfo(dHoldButtonToZoom, CStr(cb_HoldButtonToZoom.CheckState))
             Call WInfo.WriterCBInfo(dVibration, CStr(cb_Vibration.CheckState))
@@ -72,12 +67,12 @@ Partial Public Class Form1
             Call WInfo.WriterTBarInfo(dContrast, CStr(tbar_Contrast.Value))
             Call WInfo.WriterTBarInfo(dBrightness, CStr(tbar_Brightness.Value))
             Call WInfo.WriterTBarInfo(dDeadZone, CStr(tbar_DeadZone.Value))
-            P1.Value = P1.Value + 10
+            pb_Save.Value = pb_Save.Value + 10
             Call WInfo.WriterTBarInfo(dMouseSensitivity, CStr(tbar_MouseSensitivity.Value))
             Call WInfo.WriterTBarInfo(dMouseSensitivityVehicle, CStr(tbar_MouseSensitivityVehicle.Value))
             Call WInfo.WriterCBInfo(dVerticalLook, CStr(cb_VerticalLook.CheckState))
             Call WInfo.WriterCBInfo(dVerticalFlight, CStr(cb_VerticalFlight.CheckState))
-            P1.Value = P1.Value + 10
+            pb_Save.Value = pb_Save.Value + 10
 
             'Key and mouse bindings, one tab at a time.
             'Foot
@@ -171,7 +166,7 @@ Partial Public Class Form1
             Call WInfo.WriterMBInfo(mVehicleSeat4, tb_mVehicleSeat4.Text, "", "", "")
             Call WInfo.WriterMBInfo(mVehicleSeat5, tb_mVehicleSeat5.Text, "", "", "")
             Call WInfo.WriterMBInfo(mVehicleSeat6, tb_mVehicleSeat6.Text, "", "", "")
-            P1.Value = P1.Value + 10
+            pb_Save.Value = pb_Save.Value + 10
             'Vehicle
             Call WInfo.WriterKBInfo(kVAccelerate, tb_kVAccelerate.Text, "", "", "")
             Call WInfo.WriterKBInfo(kVBrakeReverse, tb_kVBrakeReverse.Text, "", "", "")
@@ -237,7 +232,7 @@ Partial Public Class Form1
             Call WInfo.WriterMBInfo(mVVehicleSeat4, tb_mVVehicleSeat4.Text, "", "", "")
             Call WInfo.WriterMBInfo(mVVehicleSeat5, tb_mVVehicleSeat5.Text, "", "", "")
             Call WInfo.WriterMBInfo(mVVehicleSeat6, tb_mVVehicleSeat6.Text, "", "", "")
-            P1.Value = P1.Value + 10
+            pb_Save.Value = pb_Save.Value + 10
             'Jet
             Call WInfo.WriterKBInfo(kJThrottleUp, tb_kJThrottleUp.Text, "", "", "")
             Call WInfo.WriterKBInfo(kJThrottleDown, tb_kJThrottleDown.Text, "", "", "")
@@ -283,7 +278,7 @@ Partial Public Class Form1
             Call WInfo.WriterMBInfo(mJSelectSecondaryWeapon, tb_mJSelectSecondaryWeapon.Text, "", "", "")
             Call WInfo.WriterMBInfo(mJFireCounterMeasures, tb_mJFireCounterMeasures.Text, "", "", "")
             Call WInfo.WriterMBInfo(mJEnterExitVehicle, tb_mJEnterExitVehicle.Text, "", "", "")
-            P1.Value = P1.Value + 10
+            pb_Save.Value = pb_Save.Value + 10
             'Helicopter
             Call WInfo.WriterKBInfo(kHThrottleUp, tb_kHThrottleUp.Text, "", "", "")
             Call WInfo.WriterKBInfo(kHThrottleDown, tb_kHThrottleDown.Text, "", "", "")
@@ -341,7 +336,7 @@ Partial Public Class Form1
             Call WInfo.WriterMBInfo(mHVehicleSeat4, tb_mHVehicleSeat4.Text, "", "", "")
             Call WInfo.WriterMBInfo(mHVehicleSeat5, tb_mHVehicleSeat5.Text, "", "", "")
             Call WInfo.WriterMBInfo(mHVehicleSeat6, tb_mHVehicleSeat6.Text, "", "", "")
-            P1.Value = P1.Value + 10
+            pb_Save.Value = pb_Save.Value + 10
             'Communications
             Call WInfo.WriterKBInfo(kCScoreBoard, tb_kCScoreBoard.Text, "", "", "")
             Call WInfo.WriterKBInfo(kCChatall, tb_kCChatAll.Text, "", "", "")
@@ -352,7 +347,7 @@ Partial Public Class Form1
             Call WInfo.WriterKBInfo(kCFullMap, tb_kCFullMap.Text, "", "", "")
             Call WInfo.WriterKBInfo(kCZoomMiniMap, tb_kCZoomMinimap.Text, "", "", "")
             Call WInfo.WriterKBInfo(kCToggleChat, tb_kCToggleChat.Text, "", "", "")
-            P1.Value = P1.Value + 10
+            pb_Save.Value = pb_Save.Value + 10
 
             'User.cfg additional Setting's.
             Try
@@ -399,39 +394,35 @@ Partial Public Class Form1
             End Try
 
             'Read Config File for Display
-            Dim b_cf As String = ConfigFile ' Start Reading Config File.
             ' This second read runs after the writes, so the box shows the file as it was left by
             ' them.
-            Dim b_sr As New System.IO.StreamReader(b_cf)
+            Dim b_sr As New System.IO.StreamReader(ConfigFile) ' Start Reading Config File.
             Dim b_cfcontent As String = b_sr.ReadToEnd()
-            tb_Settings.Text = b_cfcontent.ToString()
+            tb_Settings.Text = b_cfcontent
             b_sr.Close() ' Stop Reading.
 
             'Store Config for Backup.
             If IO.File.Exists(UserConfig) Then
                 ' When user.cfg is absent, this block is skipped and the box below shows whatever
                 ' copy an earlier save stored in My.Settings.
-                Dim ucfg As String
-                Dim userconfigc = UserConfig
-                Dim uc_sr As New System.IO.StreamReader(userconfigc)
+                Dim uc_sr As New System.IO.StreamReader(UserConfig)
                 Dim uc_Content As String = uc_sr.ReadToEnd()
                 uc_sr.Close()
-                ucfg = uc_Content
-                tb_kUserCfg.Text = uc_Content.ToString()
+                tb_kUserCfg.Text = uc_Content
                 ' Keeping the text in My.Settings lets it be shown again on a later run, even
                 ' after the file is gone.
-                My.Settings.UserConfig = ucfg.ToString
+                My.Settings.UserConfig = uc_Content
                 My.Settings.Save()
             End If
 
             'Diplay User.Cfg Content from My.Settings
-            tb_kUserCfg.Text = My.Settings.UserConfig.ToString
+            tb_kUserCfg.Text = My.Settings.UserConfig
 
             ' The bar is reset to 0 after the message box closes, so the next save starts counting
             ' from 0.
-            P1.Value = 100
+            pb_Save.Value = 100
             MessageBox.Show("New Settings Saved!", "Saved!")
-            P1.Value = 0
+            pb_Save.Value = 0
 
         Catch
 
@@ -450,13 +441,11 @@ Partial Public Class Form1
     Private Sub bt_Backup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_Backup.Click
         'Read and Write Config File for Backup.
         Try 'Write Config File.
-            Dim cf As String = ConfigFile ' Start Reading Config File.
             ' The read is inside the Try, so a missing or unreadable settings file gets the error
             ' message below, like a failed write of the copy.
-            Dim sr As New System.IO.StreamReader(cf)
+            Dim sr As New System.IO.StreamReader(ConfigFile) ' Start Reading Config File.
             Dim cfcontent As String = sr.ReadToEnd()
-            sr.Close()
-            Dim ConfigFileContent As String = cfcontent 'Stop Reading.
+            sr.Close() ' Stop Reading.
 
             ' The StreamWriter path constructor replaces any existing backup file with the current
             ' settings.

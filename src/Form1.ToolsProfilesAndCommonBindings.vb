@@ -157,7 +157,7 @@ Partial Public Class Form1
         End If
         Try
             tb_Settings.Text = File.ReadAllText(ProfileDir & ListBoxProfile.SelectedItem.ToString & "_Profiles")
-            Bt_ConfigSave_Click_1(sender, e)
+            Bt_ConfigSave_Click(sender, e)
         Catch ex As Exception
             MessageBox.Show("Error! Profile not loaded!", "Error")
         End Try
