@@ -1,6 +1,6 @@
 Public Class Browser
     Dim WebPage As String = "http://battlelog.battlefield.com/bf3/"
-    Dim int As Integer = 0
+    Dim tabCount As Integer = 0
 
 #Region "Exit/Main"
     Private Sub bt2_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt2_Exit.Click
@@ -10,7 +10,7 @@ Public Class Browser
         ' it.
         Me.Close()
     End Sub
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Browser_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If e.CloseReason = CloseReason.UserClosing Then
             ' A user close is cancelled and the form is hidden, so its tabs survive until it is
             ' shown again. Other close reasons close the form normally.
@@ -23,7 +23,7 @@ Public Class Browser
 #End Region
 
 #Region "Initial Start"
-    Private Sub Form1_BF3Browser(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Browser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Form1.Hide()
         tb_Address.Text = WebPage
 
@@ -72,7 +72,7 @@ Public Class Browser
                 AddHandler Browser1.Navigated, AddressOf WebBrowser1_Navigated
 
                 'Adds Number to Tab
-                int = int + 1
+                tabCount = tabCount + 1
 
                 'Navigate
                 CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate(WebPage)
@@ -95,7 +95,7 @@ Public Class Browser
             AddHandler Browser1.Navigated, AddressOf WebBrowser1_Navigated
 
             'Adds Number to Tab
-            int = int + 1
+            tabCount = tabCount + 1
 
             'Navigate
             CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate(WebPage)
@@ -105,7 +105,7 @@ Public Class Browser
         End Try
     End Sub
     'Size Change Form
-    Private Sub Form1_Resize(sender As Object, e As System.EventArgs) Handles MyBase.Resize
+    Private Sub Browser_Resize(sender As Object, e As System.EventArgs) Handles MyBase.Resize
         TabControl1.Height = Me.Height - 104
         TabControl1.Width = Me.Width - 30
     End Sub
@@ -167,7 +167,7 @@ Public Class Browser
 
 #Region "Auto Refresh"
     'Auto Refresh Button
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_AutoRefresh.Click
+    Private Sub bt_AutoRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_AutoRefresh.Click
         AutoRefresh.ShowDialog()
 
     End Sub
@@ -213,9 +213,9 @@ Public Class Browser
                 'Add New Tab
                 Dim Browser1 As New WebBrowser
                 TabControl1.TabPages.Add("New Page")
-                ' The counter int tracks the number of tabs. Before it is incremented, it equals
-                ' the index of the page just added, so this selects the new tab.
-                TabControl1.SelectTab(int)
+                ' The counter tabCount tracks the number of tabs. Before it is incremented, it
+                ' equals the index of the page just added, so this selects the new tab.
+                TabControl1.SelectTab(tabCount)
                 Browser1.Name = "Web Browser"
                 Browser1.Dock = DockStyle.Fill
                 TabControl1.SelectedTab.Controls.Add(Browser1)
@@ -229,7 +229,7 @@ Public Class Browser
                 AddHandler Browser1.Navigated, AddressOf WebBrowser1_Navigated
 
                 'Adds Number to Tab
-                int = int + 1
+                tabCount = tabCount + 1
 
                 'Navigate
                 CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate(WebPage)
@@ -253,9 +253,9 @@ Public Class Browser
         Else
             TabControl1.SelectedTab.Dispose()
             ' Disposing the tab removes it with its browser. After that, the last tab is selected
-            ' and int is lowered to match the new count.
+            ' and tabCount is lowered to match the new count.
             TabControl1.SelectTab(TabControl1.TabPages.Count - 1)
-            int = int - 1
+            tabCount = tabCount - 1
             tb_Address.Text = CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Url?.ToString()
         End If
     End Sub

@@ -1359,12 +1359,12 @@ Partial Public Class Form1
         '
         '***************************************************
         Try
-            Dim strlook As String
+            Dim profilesList As String
             ' Profiles is opened as a file under My Documents, and each line is added as one entry
             ' in the list. If the file is missing, the exception is swallowed and the list stays
             ' empty.
-            strlook = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\Battlefield 3\settings\Profiles"
-            Dim InputProfiles As New StreamReader(strlook)
+            profilesList = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\Battlefield 3\settings\Profiles"
+            Dim InputProfiles As New StreamReader(profilesList)
             ' Peek returns -1 at end of file, so the loop stops after the last line. Blank lines
             ' are added as empty entries.
             While InputProfiles.Peek > -1

@@ -125,8 +125,8 @@ Partial Public Class Form1
     Dim sr As StreamReader
 
     ''' <summary>
-    ''' Both versions are Strings, and string comparison works character by character. So "1.10"
-    ''' sorts before "1.9", and "1.0" and "1.0 " are not equal.
+    ''' Both versions are kept as text and compared as Version values, so "1.10" is newer than
+    ''' "1.9".
     ''' </summary>
     Friend newestversion As String
     Friend Currentversion As String

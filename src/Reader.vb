@@ -22,7 +22,7 @@ Public Class Reader
 
 #Region "Input Declarations"
     Dim ConfigFile As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\Battlefield 3\settings\PROF_SAVE_profile"
-    Dim Game_Dir As String = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) + "\Origin Games\Battlefield 3\user.cfg"
+    Dim UserConfig As String = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) + "\Origin Games\Battlefield 3\user.cfg"
 #End Region
 
 #Region "Find Value"
@@ -58,7 +58,7 @@ Public Class Reader
     Public Sub ReadUserCBInfo(ByVal rkyin As String)
         rcbOut = 0
         isThere = False
-        If File.Exists(Game_Dir) AndAlso FindValue(Game_Dir, rkyin, "\d") = "1" Then
+        If File.Exists(UserConfig) AndAlso FindValue(UserConfig, rkyin, "\d") = "1" Then
             rcbOut = 1
         End If
     End Sub

@@ -44,7 +44,7 @@ Public Class Writer
     ''' In a 32-bit process on 64-bit Windows, ProgramFiles resolves to the x86 Program Files
     ''' folder.
     ''' </summary>
-    Dim Game_Dir As String = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) + "\Origin Games\Battlefield 3\user.cfg"
+    Dim UserConfig As String = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) + "\Origin Games\Battlefield 3\user.cfg"
 #End Region
 
 #Region "Declarations"
@@ -818,22 +818,20 @@ Public Class Writer
 
         Try
 
-            If File.Exists(Game_Dir) Then
+            If File.Exists(UserConfig) Then
 
-                Dim gConfigRead As New StreamReader(Game_Dir)
+                Dim gConfigRead As New StreamReader(UserConfig)
 
                 Dim myInfo As String
-                Dim gInfo As String
 
                 myInfo = gConfigRead.ReadToEnd
                 gConfigRead.Close()
-                gInfo = myInfo
                 ' The key counts as present only where the pattern below finds it with its value,
                 ' not inside a longer name.
-                If Regex.IsMatch(gInfo, wKeyIn & "\s\d") = True Then
+                If Regex.IsMatch(myInfo, wKeyIn & "\s\d") = True Then
 
                     ' Uses the same numeric comparison as WriterCBInfo, so non-numeric text throws
-                    ' and the Catch swallows it.
+                    ' and the Catch passes it on.
                     If wtextin = 1 Then
 
                         Dim wcrdkey As String = wKeyIn & " 1"
@@ -841,11 +839,11 @@ Public Class Writer
 
                         Dim config2key As String
                         wildcardkey = wKeyIn & "\s\d"
-                        config2key = Regex.Match(gInfo, wildcardkey).Value
+                        config2key = Regex.Match(myInfo, wildcardkey).Value
                         rUser = (myInfo.Replace(config2key, wcrdkey))
-                        Dim cConfigFile As New StreamWriter(Game_Dir)
-                        cConfigFile.Write(rUser)
-                        cConfigFile.Close()
+                        Dim cConfigWriter As New StreamWriter(UserConfig)
+                        cConfigWriter.Write(rUser)
+                        cConfigWriter.Close()
 
                         Return
 
@@ -856,11 +854,11 @@ Public Class Writer
 
                         Dim config2key As String
                         wildcardkey = wKeyIn & "\s\d"
-                        config2key = Regex.Match(gInfo, wildcardkey).Value
+                        config2key = Regex.Match(myInfo, wildcardkey).Value
                         rUser = (myInfo.Replace(config2key, wcrdkey))
-                        Dim cConfigFile As New StreamWriter(Game_Dir)
-                        cConfigFile.Write(rUser)
-                        cConfigFile.Close()
+                        Dim cConfigWriter As New StreamWriter(UserConfig)
+                        cConfigWriter.Write(rUser)
+                        cConfigWriter.Close()
                         Return
                     End If
 
@@ -871,7 +869,7 @@ Public Class Writer
                         kbInfo.wKeyIn = wtextin
                         kbInfo.WriteKeyboardInfo(kbInfo.wKeyIn)
                         Dim tw As TextWriter
-                        tw = File.AppendText(Game_Dir)
+                        tw = File.AppendText(UserConfig)
                         tw.WriteLine(wKeyIn & " 1")
                         tw.Flush()
                         tw.Close()
@@ -879,7 +877,7 @@ Public Class Writer
                         kbInfo.wKeyIn = wtextin
                         kbInfo.WriteKeyboardInfo(kbInfo.wKeyIn)
                         Dim tw As TextWriter
-                        tw = File.AppendText(Game_Dir)
+                        tw = File.AppendText(UserConfig)
                         tw.WriteLine(wKeyIn & " 0")
                         tw.Flush()
                         tw.Close()
@@ -892,33 +890,31 @@ Public Class Writer
 
                 ' Creates the file empty. The read that follows finds nothing, so for a non-empty
                 ' key only the append branch below runs.
-                Dim sConfigWriter As New StreamWriter(Game_Dir)
+                Dim sConfigWriter As New StreamWriter(UserConfig)
                 sConfigWriter.Write("")
                 sConfigWriter.Close()
 
-                Dim fConfigRead As New StreamReader(Game_Dir)
+                Dim fConfigRead As New StreamReader(UserConfig)
 
                 Dim myInfo As String
-                Dim fInfo As String
 
                 myInfo = fConfigRead.ReadToEnd
 
                 fConfigRead.Close()
 
-                fInfo = myInfo
 
-                If fInfo.Contains(wKeyIn) = True Then
+                If myInfo.Contains(wKeyIn) = True Then
                     If wtextin = 1 Then
                         Dim wcrdkey As String = wKeyIn & " 1"
                         Dim wildcardkey As String
 
                         Dim config2key As String
                         wildcardkey = wKeyIn & "\s\d"
-                        config2key = Regex.Match(fInfo, wildcardkey).Value
+                        config2key = Regex.Match(myInfo, wildcardkey).Value
                         rUser = (myInfo.Replace(config2key, wcrdkey))
-                        Dim cConfigFile As New StreamWriter(Game_Dir)
-                        cConfigFile.Write(rUser)
-                        cConfigFile.Close()
+                        Dim cConfigWriter As New StreamWriter(UserConfig)
+                        cConfigWriter.Write(rUser)
+                        cConfigWriter.Close()
 
                     Else
 
@@ -927,11 +923,11 @@ Public Class Writer
 
                         Dim config2key As String
                         wildcardkey = wKeyIn & "\s\d"
-                        config2key = Regex.Match(fInfo, wildcardkey).Value
+                        config2key = Regex.Match(myInfo, wildcardkey).Value
                         rUser = (myInfo.Replace(config2key, wcrdkey))
-                        Dim cConfigFile As New StreamWriter(Game_Dir)
-                        cConfigFile.Write(rUser)
-                        cConfigFile.Close()
+                        Dim cConfigWriter As New StreamWriter(UserConfig)
+                        cConfigWriter.Write(rUser)
+                        cConfigWriter.Close()
 
                     End If
                 Else
@@ -941,7 +937,7 @@ Public Class Writer
                         kbInfo.wKeyIn = wtextin
                         kbInfo.WriteKeyboardInfo(kbInfo.wKeyIn)
                         Dim tw As TextWriter
-                        tw = File.AppendText(Game_Dir)
+                        tw = File.AppendText(UserConfig)
                         tw.WriteLine(wKeyIn & " 1")
                         tw.Flush()
                         tw.Close()
@@ -949,7 +945,7 @@ Public Class Writer
                         kbInfo.wKeyIn = wtextin
                         kbInfo.WriteKeyboardInfo(kbInfo.wKeyIn)
                         Dim tw As TextWriter
-                        tw = File.AppendText(Game_Dir)
+                        tw = File.AppendText(UserConfig)
                         tw.WriteLine(wKeyIn & " 0")
                         tw.Flush()
                         tw.Close()
