@@ -69,20 +69,18 @@ Public Class Writer
 
             Dim myInfo As String
             Dim ConfigReader As New StreamReader(ConfigFile)
-            Dim ifindkey As String
             myInfo = ConfigReader.ReadToEnd
             ConfigReader.Close()
 
-            ifindkey = myInfo
-            Dim yIfindkey As String
+            Dim foundKey As String
             ' The key goes into the pattern as it is, so a '.' in it matches any character. The
             ' pattern has no anchors, so the first "key value" text anywhere is taken, even the
             ' tail of a longer name. \d+ takes the whole number, so "Key 12" with value 3 becomes
             ' "Key 3".
-            yIfindkey = Regex.Match(ifindkey, wKeyIn & "\s\d+").Value
+            foundKey = Regex.Match(myInfo, wKeyIn & "\s\d+").Value
             ' Replace changes every occurrence of the matched text in the whole file, not only the
             ' first match.
-            wkeyOut = myInfo.Replace(yIfindkey, wKeyIn & " " & wtextin)
+            wkeyOut = myInfo.Replace(foundKey, wKeyIn & " " & wtextin)
             ' The writer is opened only after Replace has run. A missing key leaves the match
             ' empty and Replace then throws ArgumentException, so the failure happens before the
             ' profile is truncated.
@@ -102,11 +100,9 @@ Public Class Writer
 
             Dim myInfo As String
             Dim ConfigReader As New StreamReader(ConfigFile)
-            Dim ifindkey As String
             myInfo = ConfigReader.ReadToEnd
             ConfigReader.Close()
 
-            ifindkey = myInfo
             ' This compares a String with an Integer, so wtextin is converted to a number and "1"
             ' counts as on. Non-numeric text throws InvalidCastException, which the Catch
             ' swallows, and nothing is written.
@@ -115,7 +111,7 @@ Public Class Writer
                 ' \s\d takes only the first digit after the key, so the stored value is assumed to
                 ' be a single digit.
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+                Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
                 Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
@@ -126,7 +122,7 @@ Public Class Writer
             ' Every value other than 1 writes 0.
             Dim offKey As String = wKeyIn & " 0"
             Dim offPattern As String = wKeyIn & "\s\d"
-            Dim offMatch As String = Regex.Match(ifindkey, offPattern).Value
+            Dim offMatch As String = Regex.Match(myInfo, offPattern).Value
             wkeyOut = myInfo.Replace(offMatch, offKey)
             Dim sConfigWriter As New StreamWriter(ConfigFile)
             sConfigWriter.Write(wkeyOut)
@@ -148,16 +144,13 @@ Public Class Writer
 
             Dim myInfo As String
             Dim ConfigReader As New StreamReader(ConfigFile)
-            Dim ifindkey As String
             myInfo = ConfigReader.ReadToEnd
             ConfigReader.Close()
-
-            ifindkey = myInfo
 
             If wtextin = "TV" Then
                 Dim wcrdkey As String = wKeyIn & " 1"
                 Dim wildcardkey As String = wkyin & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+                Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
                 Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
@@ -167,7 +160,7 @@ Public Class Writer
             If wtextin = "HIFI" Then
                 Dim wcrdkey As String = wKeyIn & " 2"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+                Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
                 Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
@@ -175,7 +168,7 @@ Public Class Writer
             ElseIf wtextin = "Home Cinema" Then
                 Dim wcrdkey As String = wKeyIn & " 3"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+                Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
                 Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
@@ -183,7 +176,7 @@ Public Class Writer
             ElseIf wtextin = "Head Phones" Then
                 Dim wcrdkey As String = wKeyIn & " 4"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+                Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
                 Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
@@ -191,7 +184,7 @@ Public Class Writer
             ElseIf wtextin = "War Tapes" Then
                 Dim wcrdkey As String = wKeyIn & " 0"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+                Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
                 Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
@@ -214,16 +207,13 @@ Public Class Writer
 
             Dim myInfo As String
             Dim ConfigReader As New StreamReader(ConfigFile)
-            Dim ifindkey As String
             myInfo = ConfigReader.ReadToEnd
             ConfigReader.Close()
-
-            ifindkey = myInfo
 
             If wtextin = "Ultra" Then
                 Dim wcrdkey As String = wKeyIn & " 3"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+                Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
                 Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
@@ -234,7 +224,7 @@ Public Class Writer
             If wtextin = "high" Then
                 Dim wcrdkey As String = wKeyIn & " 2"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+                Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
                 Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
@@ -242,7 +232,7 @@ Public Class Writer
             ElseIf wtextin = "medium" Then
                 Dim wcrdkey As String = wKeyIn & " 1"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+                Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
                 Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
@@ -253,7 +243,7 @@ Public Class Writer
                 wtextin = "low"
                 Dim wcrdkey As String = wKeyIn & " 0"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+                Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
                 Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
@@ -276,16 +266,13 @@ Public Class Writer
 
             Dim myInfo As String
             Dim ConfigReader As New StreamReader(ConfigFile)
-            Dim ifindkey As String
             myInfo = ConfigReader.ReadToEnd
             ConfigReader.Close()
-
-            ifindkey = myInfo
 
             If wtextin = "Off" Then
                 Dim wcrdkey As String = wKeyIn & " 0"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+                Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
                 Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
@@ -296,7 +283,7 @@ Public Class Writer
             If wtextin = "2x MSAA" Then
                 Dim wcrdkey As String = wKeyIn & " 1"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+                Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
                 Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
@@ -304,7 +291,7 @@ Public Class Writer
             ElseIf wtextin = "4x MSAA" Then
                 Dim wcrdkey As String = wKeyIn & " 2"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+                Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
                 Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
@@ -312,7 +299,7 @@ Public Class Writer
             ElseIf wtextin = "8x MSAA" Then
                 Dim wcrdkey As String = wKeyIn & " 3"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+                Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
                 Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
@@ -320,7 +307,7 @@ Public Class Writer
             ElseIf wtextin = "16x MSAA" Then
                 Dim wcrdkey As String = wKeyIn & " 4"
                 Dim wildcardkey As String = wKeyIn & "\s\d"
-                Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+                Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
                 wkeyOut = myInfo.Replace(config2key, wcrdkey)
                 Dim ConfigWriter As New StreamWriter(ConfigFile)
                 ConfigWriter.Write(wkeyOut)
@@ -341,16 +328,13 @@ Public Class Writer
         wtextin = rtxtin
         Dim myInfo As String
         Dim ConfigReader As New StreamReader(ConfigFile)
-        Dim ifindkey As String
         myInfo = ConfigReader.ReadToEnd
         ConfigReader.Close()
-
-        ifindkey = myInfo
 
         If wtextin = "Off" Then
             Dim wcrdkey As String = wKeyIn & " 0"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+            Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
             Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
@@ -358,7 +342,7 @@ Public Class Writer
         ElseIf wtextin = "Low" Then
             Dim wcrdkey As String = wKeyIn & " 1"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+            Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
             Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
@@ -366,7 +350,7 @@ Public Class Writer
         ElseIf wtextin = "Medium" Then
             Dim wcrdkey As String = wKeyIn & " 2"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+            Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
             Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
@@ -374,7 +358,7 @@ Public Class Writer
         ElseIf wtextin = "High" Then
             Dim wcrdkey As String = wKeyIn & " 3"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+            Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
             Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
@@ -394,16 +378,13 @@ Public Class Writer
         wtextin = rtxtin
         Dim myInfo As String
         Dim ConfigReader As New StreamReader(ConfigFile)
-        Dim ifindkey As String
         myInfo = ConfigReader.ReadToEnd
         ConfigReader.Close()
-
-        ifindkey = myInfo
 
         If wtextin = "1x" Then
             Dim wcrdkey As String = wKeyIn & " 0"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+            Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
             Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
@@ -411,7 +392,7 @@ Public Class Writer
         ElseIf wtextin = "2x" Then
             Dim wcrdkey As String = wKeyIn & " 1"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+            Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
             Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
@@ -419,7 +400,7 @@ Public Class Writer
         ElseIf wtextin = "4x" Then
             Dim wcrdkey As String = wKeyIn & " 2"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+            Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
             Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
@@ -427,7 +408,7 @@ Public Class Writer
         ElseIf wtextin = "8x" Then
             Dim wcrdkey As String = wKeyIn & " 3"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+            Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
             Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
@@ -435,7 +416,7 @@ Public Class Writer
         ElseIf wtextin = "16x" Then
             Dim wcrdkey As String = wKeyIn & " 4"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+            Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
             Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
@@ -454,16 +435,13 @@ Public Class Writer
         wtextin = rtxtin
         Dim myInfo As String
         Dim ConfigReader As New StreamReader(ConfigFile)
-        Dim ifindkey As String
         myInfo = ConfigReader.ReadToEnd
         ConfigReader.Close()
-
-        ifindkey = myInfo
 
         If wtextin = "Off" Then
             Dim wcrdkey As String = wKeyIn & " 0"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+            Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
             Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
@@ -471,7 +449,7 @@ Public Class Writer
         ElseIf wtextin = "SSAO" Then
             Dim wcrdkey As String = wKeyIn & " 1"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+            Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
             Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
@@ -479,7 +457,7 @@ Public Class Writer
         ElseIf wtextin = "HBAO" Then
             Dim wcrdkey As String = wKeyIn & " 2"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+            Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
             Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
@@ -499,16 +477,13 @@ Public Class Writer
         wtextin = rtxtin
         Dim myInfo As String
         Dim ConfigReader As New StreamReader(ConfigFile)
-        Dim ifindkey As String
         myInfo = ConfigReader.ReadToEnd
         ConfigReader.Close()
-
-        ifindkey = myInfo
 
         If wtextin = "Auto" Then
             Dim wcrdkey As String = wKeyIn & " 0"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+            Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
             Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
@@ -516,7 +491,7 @@ Public Class Writer
         ElseIf wtextin = "Low" Then
             Dim wcrdkey As String = wKeyIn & " 1"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+            Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
             Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
@@ -524,7 +499,7 @@ Public Class Writer
         ElseIf wtextin = "Medium" Then
             Dim wcrdkey As String = wKeyIn & " 2"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+            Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
             Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
@@ -532,7 +507,7 @@ Public Class Writer
         ElseIf wtextin = "High" Then
             Dim wcrdkey As String = wKeyIn & " 3"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+            Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
             Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
@@ -540,7 +515,7 @@ Public Class Writer
         ElseIf wtextin = "Ultra" Then
             Dim wcrdkey As String = wKeyIn & " 4"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+            Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
             Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
@@ -548,7 +523,7 @@ Public Class Writer
         ElseIf wtextin = "Custom" Then
             Dim wcrdkey As String = wKeyIn & " 5"
             Dim wildcardkey As String = wKeyIn & "\s\d"
-            Dim config2key As String = Regex.Match(ifindkey, wildcardkey).Value
+            Dim config2key As String = Regex.Match(myInfo, wildcardkey).Value
             wkeyOut = myInfo.Replace(config2key, wcrdkey)
             Dim ConfigWriter As New StreamWriter(ConfigFile)
             ConfigWriter.Write(wkeyOut)
@@ -568,12 +543,10 @@ Public Class Writer
         Dim myInfo As String
         Dim ConfigReader As New StreamReader(ConfigFile)
         Dim fInfo As String
-        Dim ifindkey As String
         myInfo = ConfigReader.ReadToEnd
         ConfigReader.Close()
 
-        ifindkey = myInfo
-        Dim yIfindkey As String
+        Dim foundKey As String
         ' wtextin is converted to a Double and the product back to text with a dot, whatever the
         ' culture. For example, slider 750000 gives 0.75, 1000000 gives 1 and 0 gives 0, so slider
         ' positions map to 0 through 1 in millionths.
@@ -598,9 +571,9 @@ Public Class Writer
         Dim newKey As String = (wKeyIn & " " & fInfo)
         ' Matches one digit, any single character (the dot is unescaped) and exactly six digits,
         ' as in "Key 0.500000". A stored value with a different number of decimals gives no match.
-        yIfindkey = Regex.Match(ifindkey, wKeyIn & "\s\d.\d\d\d\d\d\d").Value
+        foundKey = Regex.Match(myInfo, wKeyIn & "\s\d.\d\d\d\d\d\d").Value
 
-        wkeyOut = myInfo.Replace(yIfindkey, newKey)
+        wkeyOut = myInfo.Replace(foundKey, newKey)
         Dim ConfigWriter As New StreamWriter(ConfigFile)
         ConfigWriter.Write(wkeyOut)
         ConfigWriter.Close()
@@ -617,12 +590,10 @@ Public Class Writer
         Dim myInfo As String
         Dim ConfigReader As New StreamReader(ConfigFile)
         Dim fInfo As String
-        Dim ifindkey As String
         myInfo = ConfigReader.ReadToEnd
         ConfigReader.Close()
 
-        ifindkey = myInfo
-        Dim yIfindkey As String
+        Dim foundKey As String
         ' Same conversion as in WriterTBarInfo: 250000 gives 0.25, which is padded below to
         ' 0.250000.
         fInfo = (wtextin * 0.000001).ToString(Globalization.CultureInfo.InvariantCulture)
@@ -641,9 +612,9 @@ Public Class Writer
             fInfo = (fInfo & "0")
         End If
         Dim newKey As String = (wKeyIn & " " & fInfo)
-        yIfindkey = Regex.Match(ifindkey, wKeyIn & "\s\d.\d\d\d\d\d\d").Value
+        foundKey = Regex.Match(myInfo, wKeyIn & "\s\d.\d\d\d\d\d\d").Value
 
-        wkeyOut = myInfo.Replace(yIfindkey, newKey)
+        wkeyOut = myInfo.Replace(foundKey, newKey)
         Dim ConfigWriter As New StreamWriter(ConfigFile)
         ConfigWriter.Write(wkeyOut)
         ConfigWriter.Close()
@@ -668,7 +639,7 @@ Public Class Writer
         ConfigReader.Close()
 
         ifindkey = myInfo
-        Dim yIfindkey As String
+        Dim foundKey As String
         Dim yfindkey As String
 
         ' Whether "<key>.button" is present decides if the default control blocks must be appended
@@ -680,9 +651,9 @@ Public Class Writer
             Dim wildcardkey As String
             Dim wcrdkey As String
             wildcardkey = Regex.Match(myInfo, wKeyIn & _Button & "\s\d+").Value
-            yIfindkey = wildcardkey
+            foundKey = wildcardkey
             wcrdkey = wKeyIn & _Button & "\s\d+"
-            yfindkey = Regex.Match(yIfindkey, wcrdkey).ToString()
+            yfindkey = Regex.Match(foundKey, wcrdkey).ToString()
             ' The new number comes from kbInfo.wkeyOut as set by the WriteKeyboardInfo call above.
             ifindkey = (wKeyIn & _Button & " " & kbInfo.wkeyOut)
             wkeyOut = myInfo.Replace(wildcardkey, ifindkey)
@@ -723,9 +694,9 @@ Public Class Writer
             ' If the defaults do not contain this key, the match is empty and Replace throws. The
             ' appended defaults stay in the file in that case.
             wildcardkey = Regex.Match(myInfo, wcrdkey).Value
-            yIfindkey = wildcardkey
+            foundKey = wildcardkey
             yfindkey = wKeyIn & _Button & "\s\d+"
-            Dim KbInfo2 As String = Regex.Match(yIfindkey, wcrdkey).ToString()
+            Dim KbInfo2 As String = Regex.Match(foundKey, wcrdkey).ToString()
             ifindkey = (wKeyIn & _Button & " " & kbInfo.wkeyOut)
             wkeyOut = myInfo.Replace(wildcardkey, ifindkey)
             Dim ConfigWriter As New StreamWriter(ConfigFile)
@@ -754,7 +725,7 @@ Public Class Writer
         ConfigReader.Close()
 
         ifindkey = myInfo
-        Dim yIfindkey As String
+        Dim foundKey As String
         Dim yfindkey As String
 
         If myInfo.Contains(wKeyIn & _Button) Then
@@ -763,11 +734,11 @@ Public Class Writer
             Dim wildcardkey As String
             Dim wcrdkey As String
             wildcardkey = Regex.Match(myInfo, wKeyIn & _Button & "\s\d+").Value
-            yIfindkey = wildcardkey
+            foundKey = wildcardkey
             wcrdkey = wKeyIn & _Button & "\s\d+"
             ' Matching the same pattern against the matched text returns that text again, so
             ' yfindkey equals wildcardkey.
-            yfindkey = Regex.Match(yIfindkey, wcrdkey).ToString()
+            yfindkey = Regex.Match(foundKey, wcrdkey).ToString()
             ifindkey = (wKeyIn & _Button & " " & mbInfo.wkeyOut)
             wkeyOut = myInfo.Replace(yfindkey, ifindkey)
             Dim ConfigWriter As New StreamWriter(ConfigFile)
@@ -792,9 +763,9 @@ Public Class Writer
             Dim wildcardkey As String
             Dim wcrdkey As String
             wildcardkey = Regex.Match(myInfo, wKeyIn & _Button & "\s\d+").Value
-            yIfindkey = wildcardkey
+            foundKey = wildcardkey
             wcrdkey = wKeyIn & _Button & "\s\d+"
-            yfindkey = Regex.Match(yIfindkey, wcrdkey).ToString()
+            yfindkey = Regex.Match(foundKey, wcrdkey).ToString()
             ifindkey = (wKeyIn & _Button & " " & mbInfo.wkeyOut)
             wkeyOut = myInfo.Replace(yfindkey, ifindkey)
             Dim ConfigWriter As New StreamWriter(ConfigFile)
