@@ -9,7 +9,7 @@ Public Class AutoRefresh
         ' zero times, so only the checked branch saves them.
         If cb_AutoRefresh.CheckState = CheckState.Checked Then
             Browser.bt_AutoRefresh.Image = My.Resources.AutoRefreshOn
-            Browser.T1.Enabled = True
+            Browser.AutoRefreshTimer.Enabled = True
 
             'Save settings
             My.Settings.Hours = CInt(Num_Hours.Value)
@@ -19,7 +19,7 @@ Public Class AutoRefresh
             My.Settings.Save()
         Else
             Browser.bt_AutoRefresh.Image = My.Resources.AutoRefreshOff
-            Browser.T1.Enabled = False
+            Browser.AutoRefreshTimer.Enabled = False
         End If
 
     End Sub

@@ -28,7 +28,7 @@ Partial Class Browser
         Me.tb_Address = New System.Windows.Forms.TextBox()
         Me.ProgressBar1 = New System.Windows.Forms.ProgressBar()
         Me.Panel2 = New System.Windows.Forms.Panel()
-        Me.T1 = New System.Windows.Forms.Timer(Me.components)
+        Me.AutoRefreshTimer = New System.Windows.Forms.Timer(Me.components)
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.TabControl1 = New System.Windows.Forms.TabControl()
         Me.bt_AutoRefresh = New System.Windows.Forms.Button()
@@ -88,9 +88,9 @@ Partial Class Browser
         Me.Panel2.Size = New System.Drawing.Size(1100, 22)
         Me.Panel2.TabIndex = 61
         '
-        'T1
+        'AutoRefreshTimer
         '
-        Me.T1.Interval = 1000
+        Me.AutoRefreshTimer.Interval = 1000
         '
         'TabControl1
         '
@@ -245,7 +245,7 @@ Partial Class Browser
     Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents bt_AutoRefresh As System.Windows.Forms.Button
-    Friend WithEvents T1 As System.Windows.Forms.Timer
+    Friend WithEvents AutoRefreshTimer As System.Windows.Forms.Timer
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
 End Class

@@ -38,13 +38,13 @@ Public Class Browser
 
             If AutoRefresh.cb_AutoRefresh.CheckState = CheckState.Checked Then
                 bt_AutoRefresh.Image = My.Resources.AutoRefreshOn
-                T1.Enabled = True
+                AutoRefreshTimer.Enabled = True
                 AutoRefresh.Num_Hours.Enabled = True
                 AutoRefresh.Num_Minutes.Enabled = True
                 AutoRefresh.Num_Seconds.Enabled = True
             Else
                 bt_AutoRefresh.Image = My.Resources.AutoRefreshOff
-                T1.Enabled = False
+                AutoRefreshTimer.Enabled = False
                 AutoRefresh.Num_Hours.Enabled = False
                 AutoRefresh.Num_Minutes.Enabled = False
                 AutoRefresh.Num_Seconds.Enabled = False
@@ -172,7 +172,7 @@ Public Class Browser
 
     End Sub
     'Auto Refresh Timer
-    Private Sub T1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T1.Tick
+    Private Sub AutoRefreshTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoRefreshTimer.Tick
         ' Converts the dialog's hours, minutes and seconds to milliseconds for the timer. For
         ' example, 1 h 2 m 3 s gives 3600000 + 120000 + 3000 = 3723000. A total of 0 makes the
         ' Interval assignment below throw, and the Catch turns auto refresh off.
@@ -180,21 +180,21 @@ Public Class Browser
 
         Try
             If AutoRefresh.cb_AutoRefresh.CheckState = CheckState.Checked Then
-                T1.Enabled = True
+                AutoRefreshTimer.Enabled = True
                 ' Refreshes only while a process named "bf3" is running, once for each such
                 ' process. Until one is found, the interval stays at its previous value, which is
                 ' 1000 ms from the designer.
                 For Each proc As Process In Process.GetProcessesByName("bf3")
-                    T1.Interval = TotalTime
+                    AutoRefreshTimer.Interval = TotalTime
                     CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Refresh()
                 Next
             ElseIf AutoRefresh.cb_AutoRefresh.CheckState = CheckState.Unchecked Then
-                T1.Enabled = False
+                AutoRefreshTimer.Enabled = False
             End If
         Catch ex As Exception
             ' Any exception in this tick lands here. It stops the timer, unticks the dialog's
             ' checkbox and resets the button image.
-            T1.Enabled = False
+            AutoRefreshTimer.Enabled = False
             MessageBox.Show("Refresh time has to be greater than 0.", "Warning")
             AutoRefresh.cb_AutoRefresh.CheckState = CheckState.Unchecked
             bt_AutoRefresh.Image = My.Resources.AutoRefreshOff

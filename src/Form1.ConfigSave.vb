@@ -37,9 +37,7 @@ Partial Public Class Form1
             ' StreamWriter on a path truncates an existing file or creates a new one, and it
             ' writes UTF-8 without a byte-order mark.
             Dim sWriter As New StreamWriter(ConfigFile)
-            Dim bw As String
-            bw = tb_Settings.Text
-            sWriter.Write(bw)
+            sWriter.Write(tb_Settings.Text)
             ' Close flushes the buffer. Text that was written but never flushed does not reach the
             ' file.
             sWriter.Close()

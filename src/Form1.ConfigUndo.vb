@@ -13,11 +13,9 @@ Partial Public Class Form1
             ' Opening the writer on a path creates the file or cuts it to zero length straight
             ' away, before LastSetting is written.
             Dim InfoFromWriter As New IO.StreamWriter(ConfigFile)
-            Dim SettingString As String
             ' Must come before the write, because the text written is taken back out of the box.
             tb_Settings.Text = My.Settings.LastSetting
-            SettingString = tb_Settings.Text
-            InfoFromWriter.Write(SettingString)
+            InfoFromWriter.Write(tb_Settings.Text)
             ' Close flushes the written text to disk and releases the file. The full read further
             ' down depends on that.
             InfoFromWriter.Close()

@@ -68,7 +68,7 @@ Public Class HandlerTests
                                Click(refresh.OK_Button)
                            End Sub
                 Click(browser.bt_AutoRefresh)
-                Assert.True(browser.T1.Enabled)
+                Assert.True(browser.AutoRefreshTimer.Enabled)
                 Assert.Equal(5, MySettings.Default.Minutes)
                 Click(browser.bt2_Exit)
                 Assert.True(main.Visible)
